@@ -1,0 +1,14 @@
+Namespace ZalteVikSQLiDataSetTableAdapters
+    
+    Partial Public Class BetCombinTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitConnection()
+            Me._connection = New Global.System.Data.SQLite.SQLiteConnection()
+            Me._connection.ConnectionString = "data source=D:\ZalteVik\ZalteVik\_DATA\ZalteVik.DB"
+        End Sub
+        
+    End Class
+    
+End Namespace

@@ -1,0 +1,29 @@
+Partial Class frmMDIeviSazek
+    Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents ZalteVikSQLiDataSet As ZalteVik.ZalteVikSQLiDataSet
+    Friend WithEvents BetCombinTableAdapter As ZalteVik.ZalteVikSQLiDataSetTableAdapters.BetCombinTableAdapter
+    Private daBETcombin As New ZalteVik.ZalteVikSQLiDataSetTableAdapters.BetCombinTableAdapter
+    Private dtBETcombin As New ZalteVikSQLiDataSet.BetCombinDataTable
+    Private daBETcombinPom As New ZalteVik.ZalteVikSQLiDataSetTableAdapters.BetCombinTableAdapter
+    Private dtBETcombinPom As New ZalteVikSQLiDataSet.BetCombinDataTable
+End Class

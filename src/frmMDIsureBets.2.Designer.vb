@@ -1,0 +1,49 @@
+Partial Class frmMDIsureBets
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents grbSazka0 As System.Windows.Forms.GroupBox
+    Friend WithEvents chkMeUpDo0 As System.Windows.Forms.CheckBox
+    Friend WithEvents txtVsazMe0 As System.Windows.Forms.TextBox
+    Friend WithEvents txtHodKur0 As System.Windows.Forms.TextBox
+    Friend WithEvents cmbSAKAtypKur0 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbBoEx0 As System.Windows.Forms.ComboBox
+    Friend WithEvents grbSazka1 As System.Windows.Forms.GroupBox
+    Friend WithEvents grbSazka2 As System.Windows.Forms.GroupBox
+    Friend WithEvents grbSazka3 As System.Windows.Forms.GroupBox
+    Friend WithEvents numKurzUpDo0 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents txtKoeZloSaKa0 As System.Windows.Forms.TextBox
+    Friend WithEvents txtVyhO_Vto0 As System.Windows.Forms.TextBox
+    Friend WithEvents txtVyhT_Vto0 As System.Windows.Forms.TextBox
+    Friend WithEvents txtVsazVto0 As System.Windows.Forms.TextBox
+    Friend WithEvents txtVyhrEur0 As System.Windows.Forms.TextBox
+    Friend WithEvents lblKurz0 As System.Windows.Forms.Label
+    Friend WithEvents lblTypKurzuInfo0 As System.Windows.Forms.Label
+    Friend WithEvents lblCastka_Kod_Me0 As System.Windows.Forms.Label
+    Friend WithEvents lblKurzPom0 As System.Windows.Forms.Label
+    Friend WithEvents lblVsazMe0 As System.Windows.Forms.Label
+    Friend WithEvents lblCastkaFix0 As System.Windows.Forms.Label
+    Friend WithEvents lblKod_MeVto0 As System.Windows.Forms.Label
+    Friend WithEvents lblVyhrEur0 As System.Windows.Forms.Label
+    Friend WithEvents lblKoeZloSaKa0 As System.Windows.Forms.Label
+    Friend WithEvents lblVyhraVto0 As System.Windows.Forms.Label
+    Friend WithEvents lblVyhraVtoT0 As System.Windows.Forms.Label
+    Friend WithEvents lblVyhraVto1 As System.Windows.Forms.Label
+    Friend WithEvents lblKoeZloSaKa1 As System.Windows.Forms.Label
+    Friend WithEvents lblVyhraVtoT1 As System.Windows.Forms.Label
+    Friend WithEvents chkMeUpDo1 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblKod_MeVto1 As System.Windows.Forms.Label
+    Friend WithEvents lblCastkaFix1 As System.Windows.Forms.Label
+    Friend WithEvents lblVsazMe1 As System.Windows.Forms.Label
+    Friend WithEvents lblKurzPom1 As System.Windows.Forms.Label
+    Friend WithEvents lblTypKurzuInfo1 As System.Windows.Forms.Label
+    Friend WithEvents numKurzUpDo1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblCastka_Kod_Me1 As System.Windows.Forms.Label
+    Friend WithEvents txtVyhrEur1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtKoeZloSaKa1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtVyhO_Vto1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtVyhT_Vto1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtVsazVto1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtVsazMe1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtHodKur1 As System.Windows.Forms.TextBox
+End Class

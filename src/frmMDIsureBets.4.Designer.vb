@@ -1,0 +1,66 @@
+Partial Class frmMDIsureBets
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents cmbSAKAtypKur3 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbBoEx3 As System.Windows.Forms.ComboBox
+    Friend WithEvents lblKurz3 As System.Windows.Forms.Label
+    Friend WithEvents lblVyhrEur3 As System.Windows.Forms.Label
+    Friend WithEvents grbCelkem As System.Windows.Forms.GroupBox
+    Friend WithEvents txtCelkVsazEurCom As System.Windows.Forms.TextBox
+    Friend WithEvents lblCelkVsazEurCom As System.Windows.Forms.Label
+    Friend WithEvents lblCelkVyhraEurCom As System.Windows.Forms.Label
+    Friend WithEvents txtCelkVyhraEurCom As System.Windows.Forms.TextBox
+    Friend WithEvents txtCelkKoefZlodCom As System.Windows.Forms.TextBox
+    Friend WithEvents lblCelkKoefZlodCom As System.Windows.Forms.Label
+    Friend WithEvents lblBonusyFreeB0 As System.Windows.Forms.Label
+    Friend WithEvents lblBonusyFreeB1 As System.Windows.Forms.Label
+    Friend WithEvents lblBonusyFreeB2 As System.Windows.Forms.Label
+    Friend WithEvents lblBonusyFreeB3 As System.Windows.Forms.Label
+    Friend WithEvents lblBonusySeparH0 As System.Windows.Forms.Label
+    Friend WithEvents lblBonusySeparH1 As System.Windows.Forms.Label
+    Friend WithEvents lblBonusySeparH2 As System.Windows.Forms.Label
+    Friend WithEvents lblBonusySeparH3 As System.Windows.Forms.Label
+    Friend WithEvents lblVsazEur0 As System.Windows.Forms.Label
+    Friend WithEvents lblVsazEur1 As System.Windows.Forms.Label
+    Friend WithEvents lblVsazEur2 As System.Windows.Forms.Label
+    Friend WithEvents lblBonusySeparD0 As System.Windows.Forms.Label
+    Friend WithEvents lblVsazEur3 As System.Windows.Forms.Label
+    Friend WithEvents lblBonusySeparD1 As System.Windows.Forms.Label
+    Friend WithEvents lblBonusySeparD2 As System.Windows.Forms.Label
+    Friend WithEvents lblBonusySeparD3 As System.Windows.Forms.Label
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents lblT0 As System.Windows.Forms.Label
+    Friend WithEvents lblO0 As System.Windows.Forms.Label
+    Friend WithEvents lblO1 As System.Windows.Forms.Label
+    Friend WithEvents lblT1 As System.Windows.Forms.Label
+    Friend WithEvents lblO2 As System.Windows.Forms.Label
+    Friend WithEvents lblT02 As System.Windows.Forms.Label
+    Friend WithEvents lblO3 As System.Windows.Forms.Label
+    Friend WithEvents lblT3 As System.Windows.Forms.Label
+    Friend WithEvents lblVyhraVtoO0 As System.Windows.Forms.Label
+    Friend WithEvents lblVyhraVtoO1 As System.Windows.Forms.Label
+    Friend WithEvents lblVyhraVtoO2 As System.Windows.Forms.Label
+    Friend WithEvents lblVyhraVtoO3 As System.Windows.Forms.Label
+    Friend WithEvents lblVsazenoVto0 As System.Windows.Forms.Label
+    Friend WithEvents lblVsazenoVto1 As System.Windows.Forms.Label
+    Friend WithEvents lblVsazenoVto2 As System.Windows.Forms.Label
+    Friend WithEvents lblVsazenoVto3 As System.Windows.Forms.Label
+    Friend WithEvents PanelHlav As System.Windows.Forms.Panel
+    Friend WithEvents num15minUpDo As System.Windows.Forms.NumericUpDown
+    Friend WithEvents num1denUpDo As System.Windows.Forms.NumericUpDown
+    Friend WithEvents txtMatchDescr As System.Windows.Forms.TextBox
+    Friend WithEvents lblMatchDescr2 As System.Windows.Forms.Label
+    Friend WithEvents txtMatchDescr3 As System.Windows.Forms.TextBox
+    Friend WithEvents lblMatchDescr As System.Windows.Forms.Label
+    Friend WithEvents cmdStartZitra As System.Windows.Forms.Button
+    Friend WithEvents cmdStartDnes As System.Windows.Forms.Button
+    Friend WithEvents txtMatchStartCasHH As System.Windows.Forms.TextBox
+    Friend WithEvents lblCasDvoj As System.Windows.Forms.Label
+    Friend WithEvents txtMatchStartCasMM As System.Windows.Forms.TextBox
+    Friend WithEvents lblMatchStart As System.Windows.Forms.Label
+    Friend WithEvents txtMatchStartDatYYYY As System.Windows.Forms.TextBox
+    Friend WithEvents cmbMatchStartDatMes As System.Windows.Forms.ComboBox
+    Friend WithEvents txtMatchStartDatDD As System.Windows.Forms.TextBox
+    Friend WithEvents lblMatchStartDatum As System.Windows.Forms.Label
+
+End Class

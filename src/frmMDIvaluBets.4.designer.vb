@@ -1,0 +1,66 @@
+Partial Class frmMDIvaluBets
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents labTyKu3b2 As System.Windows.Forms.Label
+    Friend WithEvents labTyKu3b1 As System.Windows.Forms.Label
+    Friend WithEvents labTyKu3b0 As System.Windows.Forms.Label
+    Friend WithEvents numUpDo3a As System.Windows.Forms.NumericUpDown
+    Friend WithEvents txtKurz3a As System.Windows.Forms.TextBox
+    Friend WithEvents cmbKomis3a As System.Windows.Forms.ComboBox
+    Friend WithEvents labTyKu3a2 As System.Windows.Forms.Label
+    Friend WithEvents labTyKu3a1 As System.Windows.Forms.Label
+    Friend WithEvents labTyKu3a0 As System.Windows.Forms.Label
+    Friend WithEvents numUpDo4c As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numUpDo4b As System.Windows.Forms.NumericUpDown
+    Friend WithEvents labKomis4c As System.Windows.Forms.Label
+    Friend WithEvents labKurz4c As System.Windows.Forms.Label
+    Friend WithEvents labKomis4b As System.Windows.Forms.Label
+    Friend WithEvents labKurz4b As System.Windows.Forms.Label
+    Friend WithEvents labKomis4a As System.Windows.Forms.Label
+    Friend WithEvents labKurz4a As System.Windows.Forms.Label
+    Friend WithEvents txtKurz4c As System.Windows.Forms.TextBox
+    Friend WithEvents cmbKomis4c As System.Windows.Forms.ComboBox
+    Friend WithEvents labTyKu4c2 As System.Windows.Forms.Label
+    Friend WithEvents labTyKu4c1 As System.Windows.Forms.Label
+    Friend WithEvents labTyKu4c0 As System.Windows.Forms.Label
+    Friend WithEvents txtKurz4b As System.Windows.Forms.TextBox
+    Friend WithEvents cmbKomis4b As System.Windows.Forms.ComboBox
+    Friend WithEvents labTyKu4b2 As System.Windows.Forms.Label
+    Friend WithEvents labTyKu4b1 As System.Windows.Forms.Label
+    Friend WithEvents labTyKu4b0 As System.Windows.Forms.Label
+    Friend WithEvents numUpDo4a As System.Windows.Forms.NumericUpDown
+    Friend WithEvents txtKurz4a As System.Windows.Forms.TextBox
+    Friend WithEvents cmbKomis4a As System.Windows.Forms.ComboBox
+    Friend WithEvents labTyKu4a2 As System.Windows.Forms.Label
+    Friend WithEvents labTyKu4a1 As System.Windows.Forms.Label
+    Friend WithEvents labTyKu4a0 As System.Windows.Forms.Label
+    Friend WithEvents numUpDo5c As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numUpDo5b As System.Windows.Forms.NumericUpDown
+    Friend WithEvents labKomis5c As System.Windows.Forms.Label
+    Friend WithEvents labKurz5c As System.Windows.Forms.Label
+    Friend WithEvents labKomis5b As System.Windows.Forms.Label
+    Friend WithEvents labKurz5b As System.Windows.Forms.Label
+    Friend WithEvents labKomis5a As System.Windows.Forms.Label
+    Friend WithEvents labKurz5a As System.Windows.Forms.Label
+    Friend WithEvents txtKurz5c As System.Windows.Forms.TextBox
+    Friend WithEvents cmbKomis5c As System.Windows.Forms.ComboBox
+    Friend WithEvents labTyKu5c2 As System.Windows.Forms.Label
+    Friend WithEvents labTyKu5c1 As System.Windows.Forms.Label
+    Friend WithEvents labTyKu5c0 As System.Windows.Forms.Label
+    Friend WithEvents txtKurz5b As System.Windows.Forms.TextBox
+    Friend WithEvents cmbKomis5b As System.Windows.Forms.ComboBox
+    Friend WithEvents labTyKu5b2 As System.Windows.Forms.Label
+    Friend WithEvents labTyKu5b1 As System.Windows.Forms.Label
+    Friend WithEvents labTyKu5b0 As System.Windows.Forms.Label
+    Friend WithEvents numUpDo5a As System.Windows.Forms.NumericUpDown
+    Friend WithEvents txtKurz5a As System.Windows.Forms.TextBox
+    Friend WithEvents cmbKomis5a As System.Windows.Forms.ComboBox
+    Friend WithEvents labTyKu5a2 As System.Windows.Forms.Label
+    Friend WithEvents labTyKu5a1 As System.Windows.Forms.Label
+    Friend WithEvents labTyKu5a0 As System.Windows.Forms.Label
+    Friend WithEvents numUpDo7c As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numUpDo7b As System.Windows.Forms.NumericUpDown
+    Friend WithEvents labKomis7c As System.Windows.Forms.Label
+    Friend WithEvents labKurz7c As System.Windows.Forms.Label
+
+End Class
