@@ -282,7 +282,6 @@ SemJdiNajloop1:
     ''' This value is used as both the minimum and the maximum width, so the window's width cannot
     ''' change.
     ''' </summary>
-    Public Const inFrmMDIasiaHandMinSizeWidth As Integer = 450 - 32
 
     ''' <summary>
     ''' Finds the first free window name by trying suffixes -1, 0, 1, 2 and 3 in order, then opens
@@ -370,7 +369,6 @@ Jediny_D3:
     ''' <summary>
     ''' Like the Asian handicap width, this is used as both the minimum and the maximum width.
     ''' </summary>
-    Public Const inFrmMDIkoefNavrMinSizeWidth As Integer = 546 - 32
 
     ''' <summary>
     ''' Same slot search as MenuAsiaHand_Click, applied to frmMDIkoefNavr names, so at most five of
@@ -450,7 +448,6 @@ Jediny_D4:
     ''' The width is fixed through this constant, while the height can grow from
     ''' inFrmMDIoddsZobrExchMinSizeHeight up to 1999.
     ''' </summary>
-    Public Const inFrmMDIoddsZobrExchMinSizeWidth As Integer = 881 - 32
 
     ''' <summary>
     ''' Public entry for opening an exchange-odds window for a given event. It does nothing unless
@@ -546,7 +543,6 @@ Jediny_D5:
     ''' <summary>
     ''' This constant is only the minimum height; the width is the literal 1002 on both size bounds.
     ''' </summary>
-    Public Const inFrmMDIoddsZobZalMinSizeHeight As Integer = 615 + 32
 
     ''' <summary>
     ''' Public entry for opening a match-odds window. It checks the login, finds the first free slot
@@ -650,7 +646,6 @@ Jediny_D2:
 #End Region
 
 #Region "PREP_EXCH"
-    Public Const inFrmMDIprepExchMinSizeHeight As Integer = 376 - 32
 
     ''' <summary>
     ''' Same slot search as the other menu handlers, applied to frmMDIprepExch names, and always

@@ -703,7 +703,7 @@ Public Class frmMDIbook
    ' failure or cancel.
    stAdrStrome_BOOK = FceStrToFileSaveDial(stSoub_BOOK, stAdr_Book, stNazevSoub_BOOK, _
                                        UCase(FceTextJA("Zápis")) & " " & stTitleBook & " " & _
-                                       FceTextJA("do textového souboru"), boBoNewPathUN, enFileTyp.TXT)
+                                       FceTextJA("do textového souboru"), boBoNewPathUN, enFileTyp.enFileTxt)
    SW_BOOK = CBool(IIf(stAdrStrome_BOOK = "", False, True))
   End If
   '----------------------
@@ -784,7 +784,7 @@ Public Class frmMDIbook
    ElseIf FceFileToStrOpenDial(stSoub_BOOK_PR, stAdr_Book, stVstupSoub_BOOK_PR, _
                                         CStr(FceTextJA("NAČTENÍ") & " " & stTitleBook & " " & _
                                         FceTextJA("z textového souboru")), _
-                                        enFileTyp.TXT) Then
+                                        enFileTyp.enFileTxt) Then
    Else
     Exit Function
    End If

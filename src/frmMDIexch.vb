@@ -787,7 +787,7 @@ Public Class frmMDIexch
             stAdrSouboru = FceStrToFileSaveDial(stHead, _
                                                 stAdr_Exch, stEXCH0000, _
                                                 UCase(FceTextJA("Zápis")) & " " & stTitleExch & " " & FceTextJA("do textového souboru"), _
-                                                boOtevrenyDialog, enFileTyp.Neurceno)
+                                                boOtevrenyDialog, enFileTyp.enFileAll)
             ' In dialog mode an empty path returned by FceStrToFileSaveDial counts as failure.
             boVypol = (stAdrSouboru <> "")
 
@@ -873,7 +873,7 @@ Public Class frmMDIexch
                                         stAdr_Exch, _
                                         stAdr_STARY, _
                                         FceTextJA("NAČTENÍ") & " " & stTitleExch & " " & FceTextJA("z textového souboru"), _
-                                        enFileTyp.Neurceno) = False Then
+                                        enFileTyp.enFileAll) = False Then
                     Exit Function 'ODCHOD, NetOpen
                 End If
 

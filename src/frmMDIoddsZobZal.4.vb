@@ -1,3 +1,4 @@
+Imports ZalteVik.modKurzyRutiny.ENtk
 Partial Public Class frmMDIoddsZobZal
     Inherits System.Windows.Forms.Form
 

@@ -4,7 +4,7 @@ Imports VB = Microsoft.VisualBasic
 Partial Public Class frmMDIoddsZobZal
 	Inherits System.Windows.Forms.Form
 
-	Private Sub SubHandKurBookma1(ByVal shIND_SazKan As Short, ByVal stHAND As String, ByVal enTK1 As modKurzyRutiny.ENtk, ByVal enTK2 As modKurzyRutiny.ENtk, ByVal enTK3 As modKurzyRutiny.ENtk, ByVal enTK4 As modKurzyRutiny.ENtk, ByVal enTK5 As modKurzyRutiny.ENtk, ByVal enTK6 As modKurzyRutiny.ENtk, ByVal enTK7 As modKurzyRutiny.ENtk, ByVal enTK8 As modKurzyRutiny.ENtk)
+	Private Sub SubHandKurBookma1(ByVal shIND_SazKan As Short, ByVal stHAND As String, ByVal enTK1 As modKurzyRutiny.ENtk, ByVal enTK2 As modKurzyRutiny.ENtk, Optional ByVal enTK3 As modKurzyRutiny.ENtk = 0, Optional ByVal enTK4 As modKurzyRutiny.ENtk = 0, Optional ByVal enTK5 As modKurzyRutiny.ENtk = 0, Optional ByVal enTK6 As modKurzyRutiny.ENtk = 0, Optional ByVal enTK7 As modKurzyRutiny.ENtk = 0, Optional ByVal enTK8 As modKurzyRutiny.ENtk = 0)
 		Dim lgRAD As Long
 		With wcTabGrid
 			If FceAsp1kurBookma(enTK1, enTK2, enTK3, enTK4, enTK5, enTK6, enTK7, enTK8) Then
@@ -34,7 +34,7 @@ Partial Public Class frmMDIoddsZobZal
 		End With
 	End Sub
 	
-	Private Sub SubGoa_KurBookma3(ByVal shIND_SazKan As Short, ByVal stGOA_ As String, ByVal enTK1 As modKurzyRutiny.ENtk, ByVal enTK2 As modKurzyRutiny.ENtk, ByVal stBack_YN As String, ByVal enTK3 As modKurzyRutiny.ENtk, ByVal enTK4 As modKurzyRutiny.ENtk, ByVal enTK5 As modKurzyRutiny.ENtk)
+	Private Sub SubGoa_KurBookma3(ByVal shIND_SazKan As Short, ByVal stGOA_ As String, ByVal enTK1 As modKurzyRutiny.ENtk, ByVal enTK2 As modKurzyRutiny.ENtk, ByVal stBack_YN As String, Optional ByVal enTK3 As modKurzyRutiny.ENtk = 0, Optional ByVal enTK4 As modKurzyRutiny.ENtk = 0, Optional ByVal enTK5 As modKurzyRutiny.ENtk = 0)
 		Dim bTisk As Boolean
 		Dim lgRAD As Long
 		With wcTabGrid

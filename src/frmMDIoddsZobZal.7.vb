@@ -8,8 +8,8 @@ Partial Public Class frmMDIoddsZobZal
     ''' column unset; for example, enTK3 = 0 leaves column 7 empty.
     ''' </summary>
     Private Sub SubHandBacLayExchan1(ByVal shIND_SazKan As Int16, ByVal stHAND As String, _
-                                     ByVal enTK1 As ENtk, ByVal enTK2 As ENtk, ByVal enTK3 As ENtk, ByVal enTK4 As ENtk, _
-                                     ByVal enTK5 As ENtk, ByVal enTK6 As ENtk, ByVal enTK7 As ENtk, ByVal enTK8 As ENtk)
+                                     ByVal enTK1 As ENtk, ByVal enTK2 As ENtk, Optional ByVal enTK3 As ENtk = 0, Optional ByVal enTK4 As ENtk = 0, _
+                                     Optional ByVal enTK5 As ENtk = 0, Optional ByVal enTK6 As ENtk = 0, Optional ByVal enTK7 As ENtk = 0, Optional ByVal enTK8 As ENtk = 0)
         'BAC / LAY
         With Me.wcTabGrid
             ' Both checks run before AddSR, so no half-filled row is left in the grid when they
@@ -97,7 +97,7 @@ Partial Public Class frmMDIoddsZobZal
     ''' enGoals3_4 lines, only enTK4 decides whether a row is created.
     ''' </summary>
     Private Sub SubGoa_BacLayExchan3(ByVal shIND_SazKan As Int16, ByVal stGOA_ As String, _
-                                     ByVal enTK1 As ENtk, ByVal enTK2 As ENtk, ByVal stBack_YN As String, ByVal enTK3 As ENtk, ByVal enTK4 As ENtk, ByVal enTK5 As ENtk)
+                                     ByVal enTK1 As ENtk, ByVal enTK2 As ENtk, ByVal stBack_YN As String, Optional ByVal enTK3 As ENtk = 0, Optional ByVal enTK4 As ENtk = 0, Optional ByVal enTK5 As ENtk = 0)
         ' Holds the check result first for the "Bac/Lay" row and then for the "->B/->L" row.
         Dim boVytvoritRadek As Boolean
         'BAC / LAY

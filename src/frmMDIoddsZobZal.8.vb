@@ -440,7 +440,7 @@ Partial Public Class frmMDIoddsZobZal
     ''' Same test as FceAsp1kurBookma, with the same skip-on-zero and early-True rules, but it reads
     ''' arBLaExchan.
     ''' </summary>
-    Private Function FceAsp1BLaExchan(ByVal enTK1 As modKurzyRutiny.ENtk, ByVal enTK2 As modKurzyRutiny.ENtk, ByVal enTK3 As modKurzyRutiny.ENtk, ByVal enTK4 As modKurzyRutiny.ENtk, ByVal enTK5 As modKurzyRutiny.ENtk, ByVal enTK6 As modKurzyRutiny.ENtk, ByVal enTK7 As modKurzyRutiny.ENtk, ByVal enTK8 As modKurzyRutiny.ENtk)
+    Private Function FceAsp1BLaExchan(ByVal enTK1 As modKurzyRutiny.ENtk, ByVal enTK2 As modKurzyRutiny.ENtk, ByVal enTK3 As modKurzyRutiny.ENtk, ByVal enTK4 As modKurzyRutiny.ENtk, ByVal enTK5 As modKurzyRutiny.ENtk, ByVal enTK6 As modKurzyRutiny.ENtk, Optional ByVal enTK7 As modKurzyRutiny.ENtk = 0, Optional ByVal enTK8 As modKurzyRutiny.ENtk = 0)
         ' 20120731
         FceAsp1BLaExchan = True
         If enTK1 <> 0 Then
@@ -473,7 +473,7 @@ Partial Public Class frmMDIoddsZobZal
     ''' Same eight-slot test again, this time against ar_BlExchan. It returns True on the first
     ''' non-zero slot whose column 0 is positive, and False otherwise.
     ''' </summary>
-    Private Function FceAsp1_BlExchan(ByVal enTK1 As modKurzyRutiny.ENtk, ByVal enTK2 As modKurzyRutiny.ENtk, ByVal enTK3 As modKurzyRutiny.ENtk, ByVal enTK4 As modKurzyRutiny.ENtk, ByVal enTK5 As modKurzyRutiny.ENtk, ByVal enTK6 As modKurzyRutiny.ENtk, ByVal enTK7 As modKurzyRutiny.ENtk, ByVal enTK8 As modKurzyRutiny.ENtk)
+    Private Function FceAsp1_BlExchan(ByVal enTK1 As modKurzyRutiny.ENtk, ByVal enTK2 As modKurzyRutiny.ENtk, ByVal enTK3 As modKurzyRutiny.ENtk, ByVal enTK4 As modKurzyRutiny.ENtk, ByVal enTK5 As modKurzyRutiny.ENtk, ByVal enTK6 As modKurzyRutiny.ENtk, Optional ByVal enTK7 As modKurzyRutiny.ENtk = 0, Optional ByVal enTK8 As modKurzyRutiny.ENtk = 0)
         ' 20171220
         FceAsp1_BlExchan = True
         If enTK1 <> 0 Then

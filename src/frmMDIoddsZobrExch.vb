@@ -148,8 +148,7 @@ Public Class frmMDIoddsZobrExch
     End Sub
 
     Private Sub frmMDIoddsZobr_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' This fill uses the adapter's connection as it stands before the connection string is
-        ' assigned below.
+        Me.View_ListMatch_OddsExch1TableAdapter.Connection.ConnectionString = stConnectionString_ZalteVikSQLiAktualni
         Me.View_ListMatch_OddsExch1TableAdapter.Fill(Me.ZalteVikSQLiDataSet.View_ListMatch_OddsExch1)
         Timer1.Enabled = True
         Me.ShowIcon = False

@@ -213,6 +213,8 @@ Partial Public Class frmMDIparent
             stEvArg = Replace(stEvArg, """", "")
             If Trim(stEvArg) <> "" Then boVstupniSoubor = True
         End If
+        ' Mono's command line carries no quoted executable path; there the parsed arguments tell.
+        If inPosDirBin = 0 AndAlso Environment.GetCommandLineArgs().Length > 1 Then boVstupniSoubor = True
 
         ' The input fields of every tool form are cleared, so only the one form chosen in the
         ' dispatch below receives values.
@@ -420,6 +422,7 @@ InitBook:
         ' 50 selects 1X2, 20 selects Sco, and 200 selects Gol only with boProfi.
         If shTypKurzuPrvPOSL <= 1 Or (Not boProfi And shTypKurzuPrvPOSL >= 178) Then
             Try
+                frmMDIvstuKoKu.KombTypSazTableAdapter.Connection.ConnectionString = stConnectionString_ZalteVikSQLiAktualni
                 frmMDIvstuKoKu.KombTypSazTableAdapter.DeleteQuery_ALL()
             Catch ex As Exception
                 If boVyvojProstr Then Stop

@@ -151,7 +151,7 @@ Public Class frmMDIprepExch
             End If
         End If
     End Sub
-    Private Sub cmbProcKomis_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub cmbProcKomis_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cmbProcKomis.Validating
         Dim dsDSV As Double
         If Not FceDoubleTryParseOK(cmbProcKomis.Text, dsDSV, 0) Then
             e.Cancel = True

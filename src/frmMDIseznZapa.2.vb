@@ -19,7 +19,7 @@ Partial Public Class frmMDIseznZapa
 
     End Sub
 
-    Private Sub frmMDIseznZapa_GotFocus(sender As Object, e As System.EventArgs)
+    Private Sub frmMDIseznZapa_GotFocus(sender As Object, e As System.EventArgs) Handles Me.GotFocus
         If Not boFormLoaded Then Exit Sub
 
     End Sub
@@ -27,11 +27,11 @@ Partial Public Class frmMDIseznZapa
     ''' <summary>
     ''' Same layout pass as the timer, so a drag or a resize by the user is corrected at once.
     ''' </summary>
-    Private Sub frmMDIseznZapa_Resize(sender As Object, e As EventArgs)
+    Private Sub frmMDIseznZapa_Resize(sender As Object, e As EventArgs) Handles Me.Resize
         Call SubMoveResize()
     End Sub
 
-    Private Sub frmMDIseznZapa_Move(sender As Object, e As EventArgs)
+    Private Sub frmMDIseznZapa_Move(sender As Object, e As EventArgs) Handles Me.Move
         Call SubMoveResize()
     End Sub
 
@@ -172,7 +172,7 @@ Partial Public Class frmMDIseznZapa
 
     End Sub
 
-    Private Sub frmMDIseznZapa_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub frmMDIseznZapa_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
         ' The timer is stopped before saving so that no tick re-runs the layout on a form that is
         ' closing.
@@ -201,7 +201,7 @@ Partial Public Class frmMDIseznZapa
 
     End Sub
 
-    Private Sub frmMDIseznZapa_Load(sender As Object, e As EventArgs)
+    Private Sub frmMDIseznZapa_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Cleared first so that checking the option buttons below does not trigger
         ' SubFillSortedTable through their CheckedChanged handlers; it is set again only after all
         ' captions and defaults are in place.
@@ -339,6 +339,7 @@ Partial Public Class frmMDIseznZapa
             .Columns(4).HeaderText = FceTextJA("Soutěž")
 
             .Columns(5).HeaderText = "Pr"
+            byColPrio = 5
 
             .Columns(6).HeaderText = FceTextJA("Zápas")
             .Columns(7).HeaderText = "(" + Mid(FceTextJA("Region"), 1, 3) + "), " + FceTextJA("Státy")
@@ -394,7 +395,7 @@ Partial Public Class frmMDIseznZapa
     ''' Runs after Load. The three loads run in order, and the first one that fails shows a message
     ''' and closes the form, so the later ones are not attempted.
     ''' </summary>
-    Private Sub frmMDIseznZapa_Shown(sender As Object, e As EventArgs)
+    Private Sub frmMDIseznZapa_Shown(sender As Object, e As EventArgs) Handles Me.Shown
 
 
         If Not FceCti__IndexDown(stObs__IndexDown, False) Then

@@ -194,7 +194,7 @@ Partial Public Class frmMDIseznZapa
         FceDejRegStaSEZA = stX
     End Function
 
-    Private Sub frmMDIseznZapa_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) 'MH
+    Private Sub frmMDIseznZapa_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown 'MH
 
         ' Escape only hides the pop-up menu; the selected grid row is left unchanged.
         If e.KeyCode = Keys.Escape Then
@@ -515,6 +515,164 @@ Partial Public Class frmMDIseznZapa
 
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' Položka MENU: kód činnosti je ve skrytém 2. sloupci (enTypCinnSZ), údaje zápasu z aktuálního
+    ''' řádku seznamu.
+    ''' </summary>
+    Private Sub dgSubMenu_CellMouseClick(sender As Object, e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles dgSubMenu.CellMouseClick
+
+        If e.RowIndex < 0 Then Exit Sub
+        dgSubMenu.Visible = False
+        loFormMousPosiPocX = -1
+        loFormMousPosiPocY = -1
+
+        Call SubSetHodnotyProRadek()
+        stSpo3Sta3Sou5Wom3y = FceDejUdajSeznIdAut_SpoStaSouWom(loIdAutListMatchY)
+
+        Select Case dgSubMenu.Rows(e.RowIndex).Cells(1).Value
+            Case enTypCinnSZ.enTypCinnZrusRad00
+                butDelete1row_Click(sender, e)
+
+            Case enTypCinnSZ.enTypCinnDownKurzSout02
+                SubDownKurzy(False)
+
+            Case enTypCinnSZ.enTypCinnDownKurzZapa03
+                SubDownKurzy(True)
+
+            Case enTypCinnSZ.enTypCinnOddsZobrAll05
+                SubKurzyProZapas(boJenAKT_SAKA:=False)
+
+            Case enTypCinnSZ.enTypCinnValuBetsZap06
+                SubCinnValuBets(False)
+
+            Case enTypCinnSZ.enTypCinnValuBetsLea07
+                frmMDIparent.SubMenuVyhodneSazkyPro_1BOOKClickPom(True, stSpo3Sta3Sou5Wom3y)
+
+            Case enTypCinnSZ.enTypCinnSureBetsZap08
+                SubCinnSureBets(frmZalteVikDown.enKurzyDowSlowTurboAkt <> frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikTURBO)
+
+            Case enTypCinnSZ.enTypCinnSureBetsLea09
+                If Not frmLogin.FceLoginOK() Then Exit Sub
+                ' SLOW: kurzy jsou v databázi - jen výpočet, jinak download + výpočet
+                With frmZalteVikDownSuBe
+                    .enBODSB_RezimZapSout = IIf(frmZalteVikDown.enKurzyDowSlowTurboAkt = frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikSLOW, _
+                                                frmZalteVikDownSuBe.enBODSB_RezimZapSoutTyp.enBODSB_VypZapasySouteze, _
+                                                frmZalteVikDownSuBe.enBODSB_RezimZapSoutTyp.enBODSB_DownVypZapasySouteze)
+                    .stBODSB_Spo3Sta3Sou5Wom3 = stSpo3Sta3Sou5Wom3y
+                    enEXCH01nA_nabidky_BLfrm = enEXCH01nA_Nabidky_BLtyp.enEXCH1_pouzNabidka_BL
+                    .boBODSB_ZobrFrmEviSureBets = True
+                    .Show()
+                End With
+
+            Case enTypCinnSZ.enTypCinnZrusKurzZapa10
+                SubZrusKurzy(False)
+
+            Case enTypCinnSZ.enTypCinnZrusKurzSout11
+                SubZrusKurzy(True)
+
+            Case Else
+                If boVyvojProstr Then Stop
+
+        End Select
+
+    End Sub
+
+    ''' <summary>
+    ''' Download kurzů (frmZalteVikDown, modální) pro soutěž nebo jen pro zápas aktuálního řádku.
+    ''' </summary>
+    Private Sub SubDownKurzy(ByVal boJEN_ZAPAS As Boolean)
+
+        If Not frmLogin.FceLoginOK() Then Exit Sub
+
+        With frmZalteVikDown
+            .enBOD_RezimZapSout = IIf(boJEN_ZAPAS, frmZalteVikDown.enBOD_RezimZapSoutTyp.enBOD_DownJedinyZapas, frmZalteVikDown.enBOD_RezimZapSoutTyp.enBOD_DownZapasySouteze)
+            .stBOD_Spo3Sta3Sou5Wom3 = stSpo3Sta3Sou5Wom3y
+            .stBOD_Event_ID = IIf(boJEN_ZAPAS, stEvent_IDy, "")
+            .loBOD_idAut = IIf(boJEN_ZAPAS, loIdAutListMatchY, -1)
+            .stBOD_PopisSouteze = stLeague50y
+            .stBOD_PopisZapasu = IIf(boJEN_ZAPAS, stMatch50y, "")
+            .ShowDialog()
+        End With
+
+        SubFillSortedTable()
+
+    End Sub
+
+    ''' <summary>
+    ''' Odstraní kurzy sázkových kanceláří (ListOdds) a burz (OddsExch) pro zápas aktuálního řádku,
+    ''' nebo pro všechny zápasy jeho soutěže v seznamu.
+    ''' </summary>
+    Private Sub SubZrusKurzy(ByVal boCELA_SOUTEZ As Boolean)
+
+        For Each drREK As ZalteVikSQLiDataSet.ListMatchRow In ZalteVikSQLiDataSet.ListMatch
+            If drREK.idAut = loIdAutListMatchY Or (boCELA_SOUTEZ AndAlso drREK.stSpo3Sta3Sou5Wom3 = stSpo3Sta3Sou5Wom3y) Then
+                Try
+                    taListOdds.DeleteQueryWhere_stEventIdEQ(drREK.stEvent_ID)
+                    taOddsExch.DeleteQuery_idAutListMatchEQ(drREK.idAut)
+                Catch ex As Exception
+                    If boVyvojProstr Then Stop
+                End Try
+            End If
+        Next
+
+        SubFillSortedTable()
+
+    End Sub
+
+    ''' <summary>
+    ''' Jisté sázky pro zápas aktuálního řádku: kurzy zápasu do arKurBookma a polí burz, pak
+    ''' frmMDIvstuKoKu (volba kombinace kurzů) se zápasem. boUSE_ArBOOKMA je False v TURBO, kde
+    ''' kurzy v databázi nejsou.
+    ''' </summary>
+    Private Sub SubCinnSureBets(ByVal boUSE_ArBOOKMA As Boolean)
+        Dim loPocKurz As Long
+        Dim loRemoteIdItem As Long
+
+        Call SubSetHodnotyProRadek()
+        stSpo3Sta3Sou5Wom3y = FceDejUdajSeznIdAut_SpoStaSouWom(loIdAutListMatchY)
+
+        Call SubFillArKurBookma(False, stEvent_IDy, -1, False, False, loPocKurz)
+        Call SubFillArBacLayExchan(False, loIdAutListMatchY, -1, False, enEXCH01nA_Nabidky_BLtyp.enEXCH1_pouzNabidka_BL, loRemoteIdItem)
+        Call frmMDIparent.SubFrmMDIvstuKoKuClick(True, stMatch50y, FceAddZlevaSpo3_ToStLeague50(stSpo3Sta3Sou5Wom3y, stLeague50y), daDateTimeMatchUserY, _
+                                                 stEvent_IDy, loIdAutListMatchY, stSpo3Sta3Sou5Wom3y, boUSE_ArBOOKMA, True)
+    End Sub
+
+    ''' <summary>
+    ''' Výhodné sázky pro zápas aktuálního řádku: kurzy sázkových kanceláří do arKurBookma, pak
+    ''' okno VALU se zápasem.
+    ''' </summary>
+    Private Sub SubCinnValuBets(ByVal boSHOW_DIALOG As Boolean)
+        Dim loPocKurz As Long
+
+        Call SubSetHodnotyProRadek()
+        stSpo3Sta3Sou5Wom3y = FceDejUdajSeznIdAut_SpoStaSouWom(loIdAutListMatchY)
+
+        Call SubFillArKurBookma(False, stEvent_IDy, -1, False, False, loPocKurz)
+        frmMDIparent.SubMenuValuBetsClickPom(boSHOW_DIALOG, True, stMatch50y, FceAddZlevaSpo3_ToStLeague50(stSpo3Sta3Sou5Wom3y, stLeague50y), _
+                                             daDateTimeMatchUserY, loIdAutListMatchY)
+    End Sub
+
+    ''' <summary>
+    ''' Klávesa Delete maže řádek jen přes "Odstranit 1 řádek" (dotaz, pak i kurzy a evidence
+    ''' jistých sázek), a jen když je to tlačítko povoleno.
+    ''' </summary>
+    Private Sub DataGridViewSEZA_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles DataGridViewSEZA.KeyDown
+        If e.KeyCode = Keys.Delete Then
+            e.SuppressKeyPress = True
+            If butDelete1row.Enabled Then butDelete1row_Click(sender, e)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Download seznamu zápasů ze serveru: Fotbal (ostatní sporty) nebo Hokej.
+    ''' </summary>
+    Private Sub butDownload_ZalteVikLIMA_Click(sender As Object, e As EventArgs) Handles butDownload_ZalteVikLIMAfoo.Click, butDownload_ZalteVikLIMAhoc.Click
+        Dim boErrDownLoad As Boolean
+
+        Call SubDownload_ZalteVikLIMA_Click(sender Is butDownload_ZalteVikLIMAhoc, ProgressBar1, Me, boErrDownLoad, _
+                                            ZalteVikSQLiDataSet, ListMatchTableAdapter, taOddsExch, taListOdds)
     End Sub
 
 

@@ -72,6 +72,26 @@ Partial Public Class frmMDIseznZapa
     ''' </summary>
     Public enRezimSeznZapa_SEZA As enRezimSeznZapa          'rezimy seznamu Zapasu
 
+    Public Enum enRezimSeznZapa                             'rezimy seznamu Zapasu - nastavuje frmMDIparent
+        enRezimSeznZapa_SeznZapa
+        enRezimSeznZapa_KurzyProZapa
+        enRezimSeznZapa_VyhSazProZapa
+        enRezimSeznZapa_JisSazProZapa
+    End Enum
+
+    Private Enum enTypCinnSZ                                'typ cinnosti v dgSubMenu - skryty 2. sloupec
+        enTypCinnZrusRad00 = 0
+        enTypCinnDownKurzSout02 = 2
+        enTypCinnDownKurzZapa03 = 3
+        enTypCinnOddsZobrAll05 = 5
+        enTypCinnValuBetsZap06 = 6
+        enTypCinnValuBetsLea07 = 7
+        enTypCinnSureBetsZap08 = 8
+        enTypCinnSureBetsLea09 = 9
+        enTypCinnZrusKurzZapa10 = 10
+        enTypCinnZrusKurzSout11 = 11
+    End Enum
+
     Public loPocOddsMin_SEZA As Long        'Je treba na jedno misto zmenit pro SESAZ i SesaHan   NEAKTUALNI
 
     'gridSort

@@ -162,6 +162,75 @@ Partial Public Class frmMDIsureBets
     End Sub
 
     ''' <summary>
+    ''' Loads a 'SURE' text into the header and the bet rows: stOBSAH itself, else the file stFILE,
+    ''' else with boDIALOG the file picked in the open dialog. Both header layouts are read: the one
+    ''' SubUloz_JakoT1X2 saves (IN1 with the tip setting before the match ID, IN2 third field blank)
+    ''' and the one of FceGenerujHlavickuVstupSouboruSURE (IN1 with the match ID, IN2 with the tip
+    ''' setting). Line GBn fills row n of arImpTexty in the order of its fields, which
+    ''' SubFillGrBoFrmSureBets turns into a row of the tip table. Returns True once a text is loaded.
+    ''' </summary>
+    Private Function FceNacti_Click(ByVal stFILE As String, ByVal stOBSAH As String, ByVal boDIALOG As Boolean) As Boolean
+        Dim stTAG As String, inIND As Integer
+        Dim stDD As String = "", stMES As String = "", stYYYY As String = "", stHH As String = "", stMM As String = "", stIN1a As String = "", stIN1b As String = ""
+        Dim stDESCR3 As String = "", stDESCR As String = "", stTIP As String = "", stLEAGUE As String = ""
+
+        If boDIALOG Then
+            If Not FceFileToStrOpenDial(stOBSAH, stAdr_Sure, stFILE, FceTextJA("NAČTENÍ OBSAHU FORMULÁŘE") & " " & FceTextJA("z textového souboru"), enFileTyp.enFile1X2) Then Return False
+        ElseIf stFILE <> "" AndAlso Not FceFileToStr(stFILE, stOBSAH) Then
+            MsgBox(FceTextJA("NAČTENÍ OBSAHU FORMULÁŘE") & " " & FceTextJA("z textového souboru") & " " & FceTextJA("BYLO NEÚSPĚŠNÉ !!!") & vbNewLine & stFILE, vbCritical + vbOKOnly, stTitleSureBets)
+            Return False
+        End If
+        If FceTestSoub1X2(stOBSAH) <> en1X2soub.en1X2sureOK Then
+            MsgBox(FceTextJA("NEJDE O VSTUPNÍ SOUBOR") & " " & FceTextJA("pro") & " " & stTitleSureBets.ToUpper & " !!!" & vbNewLine & stFILE, vbCritical + vbOKOnly, stTitleSureBets)
+            Return False
+        End If
+
+        boFormNaplnen = False
+        ReDim arImpTexty(3, 8)
+        For Each stRAD As String In Split(Replace(stOBSAH, vbCr, ""), vbLf)
+            stTAG = UCase(Mid(stRAD, 1, 3))
+            If stTAG = "IN1" Then
+                SubImportUdaju(Mid(stRAD, 5), 7, stDD, stMES, stYYYY, stHH, stMM, stIN1a, stIN1b)
+            ElseIf stTAG = "IN2" Then
+                SubImportUdaju(Mid(stRAD, 5), 4, stDESCR3, stDESCR, stTIP, stLEAGUE)
+            ElseIf stTAG Like "GB[0-3]" Then
+                inIND = CInt(Mid(stTAG, 3))
+                SubImportUdaju(Mid(stRAD, 5), 9, arImpTexty(inIND, 0), arImpTexty(inIND, 1), arImpTexty(inIND, 2), arImpTexty(inIND, 3), arImpTexty(inIND, 4),
+                               arImpTexty(inIND, 5), arImpTexty(inIND, 6), arImpTexty(inIND, 7), arImpTexty(inIND, 8))
+            End If
+        Next
+        If stTIP = "" Then stTIP = stIN1a : stIN1a = stIN1b
+        Call SubFillHlavFrmSureBets(stDD, stMES, stYYYY, stHH, stMM, stLEAGUE, stDESCR, stDESCR3, stIN1a, stTIP)
+        FceIntegerTryParseOK(stTIP, inTipVyhratJenVklad_03, -1)
+
+        Call SubTabTipZRUS()
+        Call SubTabTipINIT("")
+        shTabTipPocRad = 0
+        For inIND = 0 To 3
+            Call SubFillGrBoFrmSureBets(Choose(inIND + 1, grbSazka0, grbSazka1, grbSazka2, grbSazka3), inIND)
+            If inIND < shTabTipPocRad Then
+                ' The slot's parameters as its combo would set them: bookmaker, odds type, BAC/LAY
+                ' text, short name and base type; the fixed flag goes to the slot's check box.
+                Choose(inIND + 1, chkMeUpDo0, chkMeUpDo1, chkMeUpDo2, chkMeUpDo3).Checked = (UCase(arImpTexty(inIND, 4)) = "Y")
+                wcTabCmbSaKaPar(0, inIND) = wcTabTip(0, inIND) : wcTabCmbSaKaPar(1, inIND) = CInt(FceTextToTypKur(wcTabTip(1, inIND)))
+                wcTabCmbSaKaPar(2, inIND) = wcTabTip(2, inIND) : wcTabCmbSaKaPar(4, inIND) = FceSazKanNazZkr5(CShort(wcTabTip(0, inIND)))
+                wcTabCmbSaKaPar(5, inIND) = wcTabTip(9, inIND)
+            End If
+        Next
+        Call SubRefreshFrmSureBets(-1, wcTabCmbSaKaPar)
+        boFormNaplnen = True
+
+        If boDIALOG Then
+            stVstupniSouborSUREsav = stFILE
+            txtVstup.Text = stFILE
+            SubKorigVsazKOEF(1, 0, 0)
+            SubKorigujVsazMeToEur(True)
+            SubZobAktSta()
+        End If
+        Return True
+    End Function
+
+    ''' <summary>
     ''' Splits stRADEK on ";" into inPOC trimmed fields and writes them in order to the ByRef
     ''' outputs. Only the first nine positions (0–8) are assigned; further passes consume text and
     ''' discard it. Example: "A; b ;c" with inPOC = 4 gives "A", "b", "c", "", because the last

@@ -533,5 +533,21 @@ LB2:
         Return stSEARCH_2_6Code
     End Function
 
+    ''' <summary>
+    ''' Moves the negative entries of a "|n|m|" list behind the others, each part keeping its order:
+    ''' "|7|-9|5|" gives "|7|5|-9|".
+    ''' </summary>
+    Private Function FceSortZaporneNaKonec(ByVal stTypyKur As String) As String
+        Dim stKladne As String = "|", stZaporne As String = ""
+        For Each stTyp As String In Split(Mid(stTypyKur, 2), "|")
+            If Mid(stTyp, 1, 1) = "-" Then
+                stZaporne &= stTyp & "|"
+            ElseIf stTyp <> "" Then
+                stKladne &= stTyp & "|"
+            End If
+        Next
+        Return stKladne & stZaporne
+    End Function
+
 
 End Class

@@ -249,6 +249,32 @@ Partial Public Class frmMDIvaluBets
     End Sub
 
     ''' <summary>
+    ''' The inverse of SubVymazGroupBoxu for one matching table row: the group's controls are shown
+    ''' again, each column's labels name the related types of its odds type (SubOdpovidajiciTypyKurzu)
+    ''' and its odds box gets the starting odds SubDejPocKurz finds for them in mode enREZIM.
+    ''' </summary>
+    Private Sub SubNaplnGroupBox(GROUP_BOX As GroupBox, inIND As Integer, enREZIM As enRezimPocKurzy, inTypA As Integer, inTypB As Integer, inTypC As Integer)
+        Dim arTyp() As Integer = {inTypA, inTypB, inTypC}
+        Dim arTypOdp(2) As Integer
+        Dim stSlo, stKurz As String
+
+        For Each ctl As System.Windows.Forms.Control In GROUP_BOX.Controls
+            ctl.Visible = True
+        Next
+        For inSl As Integer = 0 To 2
+            ' Controls are named by group and column letter, e.g. txtKurz2b and labTyKu2b0..2.
+            stSlo = CStr(inIND) & Chr(97 + inSl)
+            Call SubOdpovidajiciTypyKurzu(arTyp(inSl), arTypOdp(0), arTypOdp(1), arTypOdp(2))
+            For inPoz As Integer = 0 To 2
+                GROUP_BOX.Controls("labTyKu" & stSlo & inPoz).Text = IIf(arTypOdp(inPoz) > -1, FceTypKurText(arTypOdp(inPoz)), "")
+            Next
+            stKurz = GROUP_BOX.Controls("txtKurz" & stSlo).Text
+            Call SubDejPocKurz(stKurz, enREZIM, arTypOdp(0), arTypOdp(1), arTypOdp(2))
+            GROUP_BOX.Controls("txtKurz" & stSlo).Text = stKurz
+        Next
+    End Sub
+
+    ''' <summary>
     ''' All three outputs start at -1, so an input of zero or below returns three unused slots.
     ''' </summary>
     Private Sub SubOdpovidajiciTypyKurzu(inTypKur_KOMB As Integer, ByRef inTypKur_BACK0 As Integer, ByRef inTypKur_BACK1 As Integer, ByRef inTypKur_BACK2 As Integer)

@@ -37,6 +37,63 @@ Partial Public Class frmMDIvaluBets
 
 
     ''' <summary>
+    ''' Loads a 'VALU' file, the path stFILE or with boDIALOG the file picked in the open dialog.
+    ''' The form is rebuilt for the file's base type in the imported-text mode, the IN, BAC and LAY
+    ''' lines fill the header, and each GBn line, its odds-type texts turned back into numbers, goes
+    ''' as row 0 of arImpTexty through SubFillGrBoFrmValuBets into group box n. Without a file the
+    ''' form shows the odds of the chosen base type, as after picking it in the combo.
+    ''' </summary>
+    Private Sub SubNacti_Click(ByVal stFILE As String, ByVal boDIALOG As Boolean)
+        Dim stOBSAH As String = "", stTAG As String = ""
+        Dim stTYP As String = "", stZAKL As String = "", stBAC As String = "", stKomBAC As String = "", stLAY As String = "", stKomLAY As String = ""
+
+        If boDIALOG Then
+            If Not FceFileToStrOpenDial(stOBSAH, stAdr_Valu, stFILE, FceTextJA("NAČTENÍ OBSAHU FORMULÁŘE") & " " & FceTextJA("z textového souboru"), enFileTyp.enFile1X2) Then Exit Sub
+        ElseIf stFILE <> "" AndAlso Not FceFileToStr(stFILE, stOBSAH) Then
+            MsgBox(FceTextJA("NAČTENÍ OBSAHU FORMULÁŘE") & " " & FceTextJA("z textového souboru") & " " & FceTextJA("BYLO NEÚSPĚŠNÉ !!!") & vbNewLine & stFILE, vbCritical + vbOKOnly, stTitleValuBets)
+            Exit Sub
+        End If
+        If stOBSAH <> "" AndAlso FceTestSoub1X2(stOBSAH) <> en1X2soub.en1X2valuOK Then
+            MsgBox(FceTextJA("NEJDE O VSTUPNÍ SOUBOR") & " " & FceTextJA("pro") & " " & FceTextJA("Výhodné sázky").ToUpper & " !!!" & vbNewLine & stFILE, vbCritical + vbOKOnly, stTitleValuBets)
+            Exit Sub
+        End If
+
+        ReDim arSaveTypKurzu(7, 2)
+        If stOBSAH = "" Then
+            Call cmbZaklTypKurzu_DropDownClosed(cmbZaklTypKurzu, EventArgs.Empty)
+            Exit Sub
+        End If
+
+        Dim arRADKY() As String = Split(Replace(stOBSAH, vbCr, ""), vbLf)
+        For Each stRAD As String In arRADKY
+            Select Case UCase(Mid(stRAD, 1, InStr(stRAD & ";", ";") - 1))
+                Case "IN" : SubImportUdaju(stRAD, 3, stTAG, stTYP, stZAKL)
+                Case "BAC" : SubImportUdaju(stRAD, 3, stTAG, stBAC, stKomBAC)
+                Case "LAY" : SubImportUdaju(stRAD, 3, stTAG, stLAY, stKomLAY)
+            End Select
+        Next
+        Me.enRezPocKurzyAkt = enRezimPocKurzy.enRezPocKurzy_ImpTex1X2
+        Call SubRefreshFrmValuBets(stTYP, stZaklTypKurzuOld, Me.enRezPocKurzyAkt)
+        Call SubFillHlavFrmValuBets(stTYP, stZAKL, stBAC, stKomBAC, stLAY, stKomLAY)
+
+        For Each stRAD As String In arRADKY
+            stTAG = UCase(Mid(stRAD, 1, 3))
+            If stTAG Like "GB[0-7]" Then
+                ReDim arImpTexty(7, 8)
+                SubImportUdaju(Mid(stRAD, 5), 9, arImpTexty(0, 0), arImpTexty(0, 1), arImpTexty(0, 2), arImpTexty(0, 3), arImpTexty(0, 4),
+                               arImpTexty(0, 5), arImpTexty(0, 6), arImpTexty(0, 7), arImpTexty(0, 8))
+                For inSl As Integer = 0 To 6 Step 3
+                    arImpTexty(0, inSl) = CStr(CInt(modKurzyRutiny.FceTextToTypKur(arImpTexty(0, inSl))))
+                Next
+                Call SubFillGrBoFrmValuBets(Me.Controls.Find("GroupBox" & Mid(stTAG, 3), True)(0), CInt(Mid(stTAG, 3)))
+            End If
+        Next
+        Call SubVypZobFrmValuBetsBacLay()
+        Call SubVypZobFrmValuBetsKOMB(9, -1, 0)
+    End Sub
+
+
+    ''' <summary>
     ''' Splits a ";"-separated line into its first inPOC trimmed fields and writes field k into
     ''' stUDAJk. stRADEK is ByVal, so the consuming below never changes the caller's string. Only
     ''' stUDAJ0 is required; unused optional slots just receive their defaults.

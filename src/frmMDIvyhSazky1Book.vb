@@ -206,6 +206,7 @@ Public Class frmMDIvyhSazky1Book
     '
     Private Sub frmMDIoddsZobZal_Load(sender As Object, e As EventArgs) Handles Me.Load
         '
+        Me.ValuBets1BookTableAdapter.Connection.ConnectionString = stConnectionString_ZalteVikSQLiAktualni
         Me.ValuBets1BookTableAdapter.Fill(Me.ZalteVikSQLiDataSet.ValuBets1Book)
         ' Leaving the flag False on every early exit below makes the Shown handler close the form.
         boFormLoaded = False

@@ -310,31 +310,6 @@ Public Class frmZalteVikDown
     End Function
 
     ''' <summary>
-    ''' Adds shPosun to each ASCII digit and wraps inside '0' to '9', so 9 + 1 gives 0 and 0 - 1
-    ''' gives 9. Any other character aborts and returns "", and an empty input also returns "". A
-    ''' step that leaves the range maps to the opposite end, so only shifts of plus or minus one
-    ''' wrap to the right digit.
-    ''' </summary>
-    Private Function FceZvysCyklNum(ByVal stRET As String, ByVal shPosun As Short) As String
-        Dim byNumASC As Byte, chNumCHAR As Char, staRET As String, shI As Short
-        staRET = ""
-        For shI = 1 To Len(stRET)
-            chNumCHAR = Mid(stRET, shI, 1)
-            byNumASC = Asc(chNumCHAR)
-            If byNumASC < 48 Or byNumASC > 57 Then
-                If boVyvojProstr Then Stop
-                Return ""
-            Else
-                byNumASC += shPosun
-                If byNumASC < 48 Then byNumASC = 57
-                If byNumASC > 57 Then byNumASC = 48
-                staRET &= Chr(byNumASC)
-            End If
-        Next shI
-        Return staRET
-    End Function
-
-    ''' <summary>
     ''' Checks the unregistered-user limit first, then downloads. Next-matches mode walks the
     ''' matches in the chosen time window and fetches each competition file once; the other modes
     ''' fetch the single competition picked in the combo. Afterwards an unregistered user's time is

@@ -202,7 +202,7 @@ Partial Public Class frmZalteVikDownSuBe
                     , wcTabIndeDown, "|", dtCasGMTod, dtCasGMTdo, boBODSB_ZobrFrmEviSureBets, Me, True, shPocitadloZBbTabIndeX, shPocitadloZAPASy)
             ' Competition mode reads the same time window as next-matches mode and then filters in
             ' memory by competition code.
-            Case enBODSB_RezimZapSoutTyp.enBODSB_VypSoutez
+            Case enBODSB_RezimZapSoutTyp.enBODSB_VypZapasySouteze
                 '...................................................================================================
                 Dim tsXDencDelkaIntVyp2 As TimeSpan = FceCmbIndToTimeSpan(cmbPristiZapasy)                     'převedení výběru na časový INTERVAL - délka času
                 frmZalteVikDown.SubDatCasGMT_OdDo_FromHHMM_DelkaInt(enBODSB_RezimZapSout = enBODSB_RezimZapSoutTyp.enBODSB_VypJedinyZapas, txtDownZapasyOdHH.Text, txtDownZapasyOdMM.Text, tsXDencDelkaIntVyp2, dtCasGMTod, dtCasGMTdo) 'propočtení DateTime OD a DO

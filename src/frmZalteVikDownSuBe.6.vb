@@ -6,12 +6,12 @@ Partial Public Class frmZalteVikDownSuBe
                                                      ByVal enKurzyDow_SlowTURBO As frmZalteVikDown.enKurzyDowSlowTurboTyp,
                                                      ByRef wcTAB_IndeDown As wc_PoleSR,
                                                      ByVal loRadAkt_wcTAB_IndeDown As Long,
-                                                     ByVal daDatCasGMT_OD As Date, ByVal daDatCasGMT_DO As Date,
-                                                     ByVal boSKUP_KurKON As Boolean, ByVal boSKUP_KurSCO As Boolean, ByVal boSKUP_KurGOL As Boolean,
-                                                     ByVal boJenAKT_SaKa As Boolean,
-                                                     ByRef lab_PROBIHA As System.Windows.Forms.Label,
-                                                     ByVal stSpo3STA3_Sou5WOM3hledSOUT As String, ByVal st_EventId_OR_ZkrDomHosGMT_hledZAP As String,
-                                                     ByRef loNALEZ_RadSeZaZAPAS As Long) As Boolean
+                                                     Optional ByVal daDatCasGMT_OD As Date = #1/1/0001#, Optional ByVal daDatCasGMT_DO As Date = #12/31/9999 11:59:59 PM#,
+                                                     Optional ByVal boSKUP_KurKON As Boolean = True, Optional ByVal boSKUP_KurSCO As Boolean = True, Optional ByVal boSKUP_KurGOL As Boolean = True,
+                                                     Optional ByVal boJenAKT_SaKa As Boolean = False,
+                                                     Optional ByRef lab_PROBIHA As System.Windows.Forms.Label = Nothing,
+                                                     Optional ByVal stSpo3STA3_Sou5WOM3hledSOUT As String = "", Optional ByVal st_EventId_OR_ZkrDomHosGMT_hledZAP As String = "",
+                                                     Optional ByRef loNALEZ_RadSeZaZAPAS As Long = -1) As Boolean
 
 
         Dim stLeagURL As String
@@ -267,7 +267,7 @@ L_End:
                         ' Column 3 is normalised by FceUCaseNahradDiakritOdd and turned into a
                         ' country. The home-side result is used only when the lookup reports
                         ' success; otherwise the country stays empty.
-                        stDomHosAwaLeag_norm = FceUCaseNahradDiakritOdd(.s(3, loIDX))
+                        stDomHosAwaLeag_norm = modSearchCom.FceUCaseNahradDiakritOdd(.s(3, loIDX))
                         stCountrySTATUS_LongEn = ""
 
 
@@ -283,7 +283,7 @@ L_End:
                         boHOSL = .s(1, loIDX) = "HOC"
                         dtGMT_DATCAS = .s(2, loIDX)
 
-                        stDomHosAwaLeag_norm = FceUCaseNahradDiakritOdd(.s(4, loIDX))
+                        stDomHosAwaLeag_norm = modSearchCom.FceUCaseNahradDiakritOdd(.s(4, loIDX))
 
 
                         ' Column 4 is resolved into a competition code, which may also fill
@@ -316,9 +316,9 @@ L_End:
                         ' Columns 7 and 8 are the home and away names. Each is normalised and
                         ' converted into the code form that is compared with the key's home and
                         ' away parts.
-                        stDomHosAwaLeag_norm = FceUCaseNahradDiakritOdd(.s(7, loIDX))
+                        stDomHosAwaLeag_norm = modSearchCom.FceUCaseNahradDiakritOdd(.s(7, loIDX))
                         stDomHosGMT_SR_DOM = FceSpoStaSouTeamTo_Zkr5(boHOSL, stCountrySTATUS_LongEn, stAway, stDomHosAwaLeag_normALT, stDomHosAwaLeag_norm, stWom_SR, stSou_SR)
-                        stDomHosAwaLeag_norm = FceUCaseNahradDiakritOdd(.s(8, loIDX))
+                        stDomHosAwaLeag_norm = modSearchCom.FceUCaseNahradDiakritOdd(.s(8, loIDX))
                         stDomHosGMT_SR_HOS = FceSpoStaSouTeamTo_Zkr5(boHOSL, stCountrySTATUS_LongEn, stAway, stDomHosAwaLeag_normALT, stDomHosAwaLeag_norm, stWom_SR, stSou_SR)
 
 

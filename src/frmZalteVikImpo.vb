@@ -931,7 +931,7 @@ Public Class frmZalteVikImpo
                 ' stay empty.
                 stTextSoutez = ""
                 If shPocCasti >= 1 Then
-                    stTextSoutez = FceUCaseNahradDiakritOdd(Replace(Trim(arCasti(1)), stZastupStrednik, ";"))
+                    stTextSoutez = modSearchCom.FceUCaseNahradDiakritOdd(Replace(Trim(arCasti(1)), stZastupStrednik, ";"))
                 End If
                 stKodSta3 = ""
                 If shPocCasti >= 2 Then
@@ -1151,8 +1151,8 @@ Public Class frmZalteVikImpo
                         ' The names are upper-cased through FceUCaseNahradDiakritOdd.
                         ' FceSpoStaSouZapasToIdAut then tries its steps with the codes of the last
                         ' type 0 line.
-                        stTextDomUC = FceUCaseNahradDiakritOdd(stTextDom)
-                        stTextHosUC = FceUCaseNahradDiakritOdd(stTextHos)
+                        stTextDomUC = modSearchCom.FceUCaseNahradDiakritOdd(stTextDom)
+                        stTextHosUC = modSearchCom.FceUCaseNahradDiakritOdd(stTextHos)
                         loIdAutZapas = FceSpoStaSouZapasToIdAut(stKodSpo3veta0, stKodSta3veta0, stKodSou5veta0, stKodWom3veta0, stTextDomUC, stTextHosUC, daDatCasVety1, daDatCasZapasu, stZkrDom5, stZkrHos5, stPopDom, stPopHos, stPopMatch, shUrovShody)
                     End If
 

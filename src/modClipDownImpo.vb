@@ -155,6 +155,33 @@ Module modClipDownImpo
     Public Const byTabZapSuBeSlo20chTypDos1BOOK As Integer = 20
     Public Const byTabZapSuBeSlo21stRetKomb1BOOK As Integer = 21
     Public Const byTabZapSuBeSloPoc As Integer = 22
+    ''' <summary>
+    ''' The same 22 columns of wcTabZapSuBe by the names SubRadSuBe writes them under.
+    ''' </summary>
+    Public Enum EnumRadZapSuB
+        stKoefZlodRozd_znacenEN = byTabZapSuBeSlo00stKoefZlod3_3
+        stKoefZlodyxIntu = byTabZapSuBeSlo01stKoefZlod0
+        stBooRozd_TypKurID_A = byTabZapSuBeSlo02shTypKurNumA
+        stBooRozd_StavCasBookKey_A = byTabZapSuBeSlo03stTypKurTexA
+        stBooRozd_KurzDou2 = byTabZapSuBeSlo04sgCisKurPouA
+        stBooRozd_KurzDou2puv = byTabZapSuBeSlo05sgCisKurAbez_BL
+        stBooRozd_TypKurID_B = byTabZapSuBeSlo06shTypKurNumB
+        stBooRozd_StavCasBookKey_B = byTabZapSuBeSlo07stTypKurTexB
+        stBooRozd_KurzDou2_B = byTabZapSuBeSlo08sgCisKurPouB
+        stBooRozd_KurzDou2puv_B = byTabZapSuBeSlo09sgCisKurBbez_BL
+        stBooRozd_TypKurID_C = byTabZapSuBeSlo10shTypKurNumC
+        stBooRozd_StavCasBookKey_C = byTabZapSuBeSlo11stTypKurTexC
+        stBooRozd_KurzDou2_C = byTabZapSuBeSlo12sgCisKurPouC
+        stBooRozd_KurzDou2puv_C = byTabZapSuBeSlo13sgCisKurCbez_BL
+        stBooRozd_TypKurID_D = byTabZapSuBeSlo14shTypKurNumD
+        stBooRozd_StavCasBookKey_D = byTabZapSuBeSlo15stTypKurTexD
+        stBooRozd_KurzDou2_D = byTabZapSuBeSlo16sgCisKurPouD
+        stBooRozd_KurzDou2puv_D = byTabZapSuBeSlo17sgCisKurDbez_BL
+        stBooRozd_Tenk01S = byTabZapSuBeSlo18st_BL_abcd
+        stBooRozd_Tenk02S = byTabZapSuBeSlo19st_BOOK_abcd
+        stBooRozd_Tenk03S = byTabZapSuBeSlo20chTypDos1BOOK
+        stBooRozd_Tenk04S = byTabZapSuBeSlo21stRetKomb1BOOK
+    End Enum
     Public wcTabZapSuBe As wc_PoleSR
 
     Public stSeznKombOrigVaBe As String

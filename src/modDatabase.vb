@@ -44,10 +44,10 @@ Module modDatabase
     ''' Used on both OleDb paths of FceMdbInit_Ver; when boNEW is False, only its connection string
     ''' is set and no query runs.
     ''' </summary>
-    Public con_newOleDb As Common.DbConnection = New OleDb.OleDbConnection
+    Public con_newOleDb As Common.DbConnection
 
     Public con_SQLite As New SQLiteConnection
-    Public con_OleDb As Common.DbConnection = New OleDb.OleDbConnection
+    Public con_OleDb As Common.DbConnection
 
     ''' <summary>
     ''' Written only on the OleDb path of FceMdbInit_Ver when boNEW is False; it then holds the same
@@ -288,6 +288,7 @@ Module modDatabase
             Else
 
                 a_cmdOleDbSel = New OleDb.OleDbCommand
+                con_newOleDb = New OleDb.OleDbConnection
                 a_cmdOleDbSel.CommandText = "SELECT stVer FROM _Ver"
 
                 stMDB_KLIC = "325149"
@@ -945,9 +946,9 @@ dalsicilus:
                                 boChyba = True
                             Else
 
-                                stText_ZkrDOMACI = FceUCaseNahradDiakritOdd(Trim(Mid(stMatch50, 1, shPos_Vs - 1)))
+                                stText_ZkrDOMACI = modSearchCom.FceUCaseNahradDiakritOdd(Trim(Mid(stMatch50, 1, shPos_Vs - 1)))
                                 stHoste = Trim(Mid(stMatch50, shPos_Vs + 3))
-                                stText_ZkrHOSTE = FceUCaseNahradDiakritOdd(stHoste)
+                                stText_ZkrHOSTE = modSearchCom.FceUCaseNahradDiakritOdd(stHoste)
 
                                 If stText_ZkrDOMACI = "" Or stText_ZkrHOSTE = "" Then
                                     boChyba = True

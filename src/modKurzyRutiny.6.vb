@@ -12,6 +12,7 @@ Partial Module modKurzyRutiny
     ''' SubNaplnArTypKurShowBaseOsta_Bac_Lay scans when choosing a preferred show type.
     ''' </summary>
     Public Const shTypKursu1X2_do As Integer = 43
+    Public Const shTypKursu_do As Integer = shTypKursuMaxDef ' posledni ze vsech typu kurzu
 
 #End Region
 
@@ -231,6 +232,15 @@ Partial Module modKurzyRutiny
                                    (enTYP_KUR >= ENtk.enHanOS1_1 And enTYP_KUR <= ENtk.enHanOS1_4) Or (enTYP_KUR >= ENtk.enHanOS2_1 And enTYP_KUR <= ENtk.enHanOD0_2H15))
 
     End Function
+
+    Public Enum enFormKurzu As Integer ' formaty kurzu, poradi jako v cmb/radcich frmMDIruznForm
+        enFormKurzuEU = 0
+        enFormKurzuGB = 1
+        enFormKurzuUS = 2
+        enFormKurzuMA = 3
+        enFormKurzuHK = 4
+        enFormKurzuIN = 5
+    End Enum
 
     ''' <summary>
     ''' Localised display name of the odds format via FceTextJA; unknown values give " ??? ".

@@ -1299,6 +1299,48 @@ Partial Module modKurzyRutiny
     End Function
 
     ''' <summary>
+    ''' Adds shPosun to each ASCII digit and wraps inside '0' to '9', so 9 + 1 gives 0 and 0 - 1
+    ''' gives 9. Any other character aborts and returns "", and an empty input also returns "". A
+    ''' step that leaves the range maps to the opposite end, so only shifts of plus or minus one
+    ''' wrap to the right digit.
+    ''' </summary>
+    Public Function FceZvysCyklNum(ByVal stRET As String, ByVal shPosun As Short) As String
+        Dim byNumASC As Byte, chNumCHAR As Char, staRET As String, shI As Short
+        staRET = ""
+        For shI = 1 To Len(stRET)
+            chNumCHAR = Mid(stRET, shI, 1)
+            byNumASC = Asc(chNumCHAR)
+            If byNumASC < 48 Or byNumASC > 57 Then
+                If boVyvojProstr Then Stop
+                Return ""
+            Else
+                byNumASC += shPosun
+                If byNumASC < 48 Then byNumASC = 57
+                If byNumASC > 57 Then byNumASC = 48
+                staRET &= Chr(byNumASC)
+            End If
+        Next shI
+        Return staRET
+    End Function
+
+    ''' <summary>
+    ''' Encodes odds for FceDekodKurz: "0" for no odds, otherwise four digits (decimal part first,
+    ''' then the whole part) with the marker "K" after as many digits as the whole part has, e.g.
+    ''' 1.85 gives "8K501" and 12.5 gives "50K12". Four significant digits are kept.
+    ''' </summary>
+    Public Function FKK(ByVal sgKURZ As Single) As String
+        Dim dbKURZ As Double, inCEL As Integer, stTMP As String
+        If Not sgKURZ > 0 Then Return "0"
+        For inCEL = 1 To 4
+            dbKURZ = Math.Round(Math.Min(CDbl(sgKURZ), 9999.0), 4 - inCEL, MidpointRounding.AwayFromZero)
+            If dbKURZ < 10 ^ inCEL Then Exit For
+        Next
+        stTMP = Replace(dbKURZ.ToString("F" & (4 - inCEL), Globalization.CultureInfo.InvariantCulture), ".", "")
+        stTMP = Mid(stTMP, inCEL + 1) & Mid(stTMP, 1, inCEL)
+        Return Mid(stTMP, 1, inCEL) & "K" & Mid(stTMP, inCEL + 1)
+    End Function
+
+    ''' <summary>
     ''' Decodes a five-character odds text. Exactly one character with a code above '9' may appear,
     ''' and it must not be in the first position. Its position k sets where the decimal separator
     ''' goes in the four remaining characters after FceZvysCyklNum processes them. Any other pattern

@@ -25,6 +25,13 @@ Partial Module modKurzyRutiny
     Public inTypKurzuAkt As Integer
 
     Public arSkupKursuNaz(5) As String
+    Public Enum enSkupKursu As Integer ' skupiny kurzu, poradi jako arSkupKursuNaz
+        enSkupKursuSco = 0
+        enSkupKursu1X2 = 1
+        enSkupKursuAsi2 = 2
+        enSkupKursuHan3 = 3
+        enSkupKursuGol = 4
+    End Enum
     Private wcKurzyGB As wc_PoleSR
     Private Const byKurzyGBSlo0stKurzGBdeci = 0 ' SLOUPEC 0= DESETINNA CAST GB BEZ STRIPU
     Private Const byKurzyGBSlo1stKurzGBzlom = 1 ' SLOUPEC 1= "ZLOMKOVÁ ČÁST" "GRAFICKY GB BEZ STRIPU"

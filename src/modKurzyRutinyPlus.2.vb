@@ -3,6 +3,127 @@ Imports System.Data.SQLite
 Partial Module modKurzyRutinyPlus
 
     ''' <summary>
+    ''' The bookmaker twin of SubFillArBacLayExchan. Reads the match's bookmaker odds (the event's
+    ''' ListOdds rows, or when boSPO_PUNT is True the rows of wcTabKurBo whose column 2 equals
+    ''' loWcTAB_SeZa) and keeps per type the up to ten best net odds, highest first, in arKurBookma
+    ''' and its sister arrays. A slot whose net odds are more than reKoefDif times above the next
+    ''' slot (compared on the part above 1) has run away from the market: unless boNekontUjeti is
+    ''' set, arKurBookmaMAXprvNEujetyByInd points past such slots and the NEuje maximum leaves them
+    ''' out, while the ALLku maximum keeps them. loPocKURZU_BACK receives the number of odds read.
+    ''' </summary>
+    Public Sub SubFillArKurBookma(ByVal boSPO_PUNT As Boolean, ByVal stEVENT_ID As String,
+                                  ByVal loWcTAB_SeZa As Int64,
+                                  ByVal boJenAKT_SaKa As Boolean,
+                                  ByVal boNekontUjeti As Boolean,
+                                  ByRef loPocKURZU_BACK As Int64)
+
+        Dim wcTAB As wc_PoleSR = wcTabKurBo
+        Dim wcTabFilBook As New wc_PoleSR
+        Dim loWcTAB, loRad As Int64
+        Dim shIND_TYP_Kurzu, shIND_TYP_Kurzu_BASE, shIND_IN_Book As Short
+        Dim byIND_Slo, byFIL_BOOK As Byte
+        Dim sgKurzHRU As Single
+        Dim stIND_BOOK_Stake4 As String, stPRED_Typ As String = ""
+
+        Call SubNulujArKurBookma()
+        wcTabFilBook.InitSR(5, 5, 5)
+
+        If Not boSPO_PUNT Then
+            ' The event's ListOdds rows become a table in the wcTabKurBo layout (0 bookmaker, 1 type,
+            ' 2 group key 0, 3 odds); ar918 gives the type of each of the 18 odds columns.
+            loWcTAB_SeZa = 0
+            wcTAB = New wc_PoleSR
+            wcTAB.InitSR(byTabKurBoSloPoc, 5, 5)
+            Dim tabListOdds As New ZalteVikSQLiDataSet.ListOddsDataTable
+            taListOdds.FillBy_stEventID_OrderBY_stBook4(tabListOdds, stEVENT_ID)
+            For Each drw_ListOdds As ZalteVikSQLiDataSet.ListOddsRow In tabListOdds
+                For byIND_Slo = 1 To 18
+                    sgKurzHRU = FceDekodKurz(drw_ListOdds("stKurz" & Format(byIND_Slo, "00")).ToString, True)
+                    If sgKurzHRU > 1 Then
+                        wcTAB.AddSR() : loRad = wcTAB.CountSR - 1
+                        wcTAB(0, loRad) = drw_ListOdds.stSaKa4 : wcTAB(1, loRad) = ar918(drw_ListOdds.byIdent, byIND_Slo)
+                        wcTAB(2, loRad) = 0 : wcTAB(3, loRad) = sgKurzHRU
+                    End If
+                Next
+            Next
+        End If
+
+        ' The match's rows run from the first one whose column 2 equals loWcTAB_SeZa while it still
+        ' does; each usable odds becomes a row: 0 type "000", 1 bookmaker, 2 its index, 3 odds, 4 net
+        ' odds "000.000".
+        loWcTAB = wcTAB.FindSR(2, loWcTAB_SeZa)
+        Do While loWcTAB >= 0 AndAlso loWcTAB < wcTAB.CountSR AndAlso CLng(wcTAB(2, loWcTAB)) = loWcTAB_SeZa
+            stIND_BOOK_Stake4 = Mid(wcTAB(0, loWcTAB), 1, 4)
+            shIND_TYP_Kurzu = CShort(wcTAB(1, loWcTAB))
+            FceSingleTryParseOK(wcTAB(3, loWcTAB), sgKurzHRU, 0)
+            If shIND_TYP_Kurzu >= 3 AndAlso shIND_TYP_Kurzu <= shTypKursuMaxAkt AndAlso sgKurzHRU > 1 _
+              AndAlso (Not boJenAKT_SaKa OrElse InStr(stSeznBookAktMain, "|" & stIND_BOOK_Stake4 & "|", CompareMethod.Text) > 0) Then
+                shIND_IN_Book = FceIndBookma(stIND_BOOK_Stake4, "")
+                With wcTabFilBook
+                    .AddSR() : loRad = .CountSR - 1
+                    .Arr(0, loRad) = Format(shIND_TYP_Kurzu, "000") : .Arr(1, loRad) = stIND_BOOK_Stake4 : .Arr(2, loRad) = shIND_IN_Book
+                    .Arr(3, loRad) = sgKurzHRU : .Arr(4, loRad) = Format(FceHrKURZtoCiKURZbook(sgKurzHRU, shIND_IN_Book), "000.000")
+                End With
+            End If
+            loWcTAB += 1
+        Loop
+        loPocKURZU_BACK = wcTabFilBook.CountSR
+
+        If wcTabFilBook.CountSR > 1 Then wcTabFilBook.SortVicSlSR(0, -4)
+        With wcTabFilBook
+            For loWcTAB = 0 To .CountSR - 1
+                shIND_TYP_Kurzu = CShort(.Arr(0, loWcTAB))
+                If .Arr(0, loWcTAB) <> stPRED_Typ Then
+                    byFIL_BOOK = 0 : stPRED_Typ = .Arr(0, loWcTAB)
+                ElseIf byFIL_BOOK >= byIndKurBookMax Then
+                    Continue For
+                Else
+                    byFIL_BOOK += CByte(1)
+                End If
+                FceSingleTryParseOK(.Arr(3, loWcTAB), arKurBookma(shIND_TYP_Kurzu, byFIL_BOOK), 0)
+                FceSingleTryParseOK(.Arr(4, loWcTAB), arKurBookmaSgCis(shIND_TYP_Kurzu, byFIL_BOOK), 0)
+                arKurBookmaStBook4(shIND_TYP_Kurzu, byFIL_BOOK) = .Arr(1, loWcTAB)
+                arKurBookmaShInBook(shIND_TYP_Kurzu, byFIL_BOOK) = CShort(.Arr(2, loWcTAB))
+            Next
+        End With
+
+        For shIND_TYP_Kurzu = 3 To shTypKursuMaxAkt
+            If arKurBookma(shIND_TYP_Kurzu, 0) > 1 Then
+                byFIL_BOOK = 0
+                Do While Not boNekontUjeti AndAlso byFIL_BOOK < byIndKurBookMax AndAlso arKurBookma(shIND_TYP_Kurzu, byFIL_BOOK + 1) > 1 _
+                  AndAlso arKurBookmaSgCis(shIND_TYP_Kurzu, byFIL_BOOK) - 1 > reKoefDif * (arKurBookmaSgCis(shIND_TYP_Kurzu, byFIL_BOOK + 1) - 1)
+                    SubProt0ujeteKurzy(enCIN_0to9typ.enCIN_1ana, arKurBookmaStBook4(shIND_TYP_Kurzu, byFIL_BOOK), stEVENT_ID & " " & FceTypKurText(shIND_TYP_Kurzu) & " " & arKurBookma(shIND_TYP_Kurzu, byFIL_BOOK))
+                    byFIL_BOOK += CByte(1)
+                Loop
+                arKurBookmaMAXprvNEujetyByInd(shIND_TYP_Kurzu) = byFIL_BOOK
+                arKurBookmaMAXbaseKurzCiALLku(shIND_TYP_Kurzu) = arKurBookmaSgCis(shIND_TYP_Kurzu, 0)
+                arKurBookmaMAXbaseKurzCiNEuje(shIND_TYP_Kurzu) = arKurBookmaSgCis(shIND_TYP_Kurzu, byFIL_BOOK)
+                arKurBookmaMAXbaseStBook4(shIND_TYP_Kurzu) = arKurBookmaStBook4(shIND_TYP_Kurzu, byFIL_BOOK)
+                arKurBookmaMAXbaseShInBook(shIND_TYP_Kurzu) = arKurBookmaShInBook(shIND_TYP_Kurzu, byFIL_BOOK)
+                arKurBookmaMAXbaseShTyKu(shIND_TYP_Kurzu) = shIND_TYP_Kurzu
+            End If
+        Next
+
+        ' Roll-up as on the exchange side: a type beating its base type's maxima passes them on.
+        For shIND_TYP_Kurzu = 0 To shTypKursuMaxAkt
+            shIND_TYP_Kurzu_BASE = arTypKurBase(shIND_TYP_Kurzu)
+            If shIND_TYP_Kurzu_BASE >= 3 AndAlso shIND_TYP_Kurzu_BASE <= shTypKursuMaxAkt Then
+                If arKurBookmaMAXbaseKurzCiALLku(shIND_TYP_Kurzu) > arKurBookmaMAXbaseKurzCiALLku(shIND_TYP_Kurzu_BASE) Then
+                    arKurBookmaMAXbaseKurzCiALLku(shIND_TYP_Kurzu_BASE) = arKurBookmaMAXbaseKurzCiALLku(shIND_TYP_Kurzu)
+                End If
+                If arKurBookmaMAXbaseKurzCiNEuje(shIND_TYP_Kurzu) > arKurBookmaMAXbaseKurzCiNEuje(shIND_TYP_Kurzu_BASE) Then
+                    arKurBookmaMAXbaseKurzCiNEuje(shIND_TYP_Kurzu_BASE) = arKurBookmaMAXbaseKurzCiNEuje(shIND_TYP_Kurzu)
+                    arKurBookmaMAXbaseStBook4(shIND_TYP_Kurzu_BASE) = arKurBookmaMAXbaseStBook4(shIND_TYP_Kurzu)
+                    arKurBookmaMAXbaseShInBook(shIND_TYP_Kurzu_BASE) = arKurBookmaMAXbaseShInBook(shIND_TYP_Kurzu)
+                    arKurBookmaMAXbaseShTyKu(shIND_TYP_Kurzu_BASE) = shIND_TYP_Kurzu
+                End If
+            End If
+        Next
+
+        wcTabFilBook.EraseSR()
+    End Sub
+
+    ''' <summary>
     ''' Reads the match's exchange offers into the wcTabKurEx work table, turns every offer into
     ''' rows of two temporary tables, and copies up to five rows per type into the module arrays.
     ''' When boSPO_PUNT is True, the existing wcTabKurEx is scanned for the rows whose column 2

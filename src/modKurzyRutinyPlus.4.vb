@@ -17,8 +17,8 @@ Partial Module modKurzyRutinyPlus
   Private Sub SubRadSuBe(ByVal stREM_VYR As String, _
                          ByVal enTK0 As ENtk, _
                          ByVal enTK1 As ENtk, _
-                         ByVal enTK2 As ENtk, _
-                         ByVal enTK3 As ENtk)
+                         Optional ByVal enTK2 As ENtk = CType(-1, ENtk), _
+                         Optional ByVal enTK3 As ENtk = CType(-1, ENtk))
 
     ' The first path runs for mode 2 and above. Everything from here to the matching Else works
     ' on base types and writes results. Because the parameters are ByVal, remapping enTK0–enTK3

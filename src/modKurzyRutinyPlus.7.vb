@@ -67,7 +67,7 @@ Partial Module modKurzyRutinyPlus
     Public Sub SubNaplnComboboxZaklTypKurzu(ByVal cmbZAKL_TypKurzu As System.Windows.Forms.ComboBox _
         , ByVal boPOCTY_GOLU As Boolean _
         , ByVal boVCETNE_REM As Boolean _
-        , ByVal boItem0_JEN_VYZNAMNE As Boolean _
+        , Optional ByVal boItem0_JEN_VYZNAMNE As Boolean = True _
         )
         Dim lgRad As Long
         Dim stTypKu As String '  pro propojovací funkci na stNazKur
@@ -264,6 +264,7 @@ Partial Module modKurzyRutinyPlus
         enEXCH1_pouzNabidka_BL = 1
         enEXCHn_pouzNabidek_BL = 2
         enEXCHa_vcetNabidek_BL = 3
+        obojí = 3
     End Enum
 
     ''' <summary>
@@ -274,5 +275,11 @@ Partial Module modKurzyRutinyPlus
         enSKTS_PRVNI_TypKurzu
         enSKTS_PRVNI_TypKurzuVcetKoefZlod
         enSKTS_PRVNI_TypKurzuVcetZapSureBets
+        LOAD_of_IniFile = enSKTS_BEZzapisuJenKomb
+        enDY_ZERO_puvKury_s_SubZAC_1x2komb = enSKTS_PRVNI_TypKurzu
+        enskts_prva_NNekoliko = enSKTS_PRVNI_TypKurzu
+        enSubKombTypSaz_Rezim_Filtr = enSKTS_PRVNI_TypKurzu
+        enDY_ZERO_puvKURY_nepriprav = enSKTS_PRVNI_TypKurzuVcetKoefZlod
+        SUB_KTS = enSKTS_PRVNI_TypKurzuVcetZapSureBets
     End Enum
 End Module

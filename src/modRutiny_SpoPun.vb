@@ -136,7 +136,7 @@ Module modRutiny_SpoPun
                                     End If
 
                                 Case "MATCHES"
-                                    stNorm = FceUCaseNahradDiakritOdd(stCOUN)
+                                    stNorm = modSearchCom.FceUCaseNahradDiakritOdd(stCOUN)
                                     stMatch_NAME = ""
 
                                     'Pokud neni stCOUN, tak kom. 
@@ -145,7 +145,7 @@ Module modRutiny_SpoPun
                                         stMatch_NAME = stStatZKR3
                                     End If
 
-                                    stNorm = FceUCaseNahradDiakritOdd(stLEAG)
+                                    stNorm = modSearchCom.FceUCaseNahradDiakritOdd(stLEAG)
 
                                     stAwayTeam_CLEAR = FceSpoStaSouLeagToZkr35(stSportZKR = "HOC", _
                                                                             stMatch_NAME, _

@@ -2257,6 +2257,16 @@ lbl_VYSLEDEK:
     'END----------------------------------------------------------------------------
 
     'BEGIN----------------------------------------------------------------------------
+    ''' <summary>
+    ''' Puts the sport code (the first three characters of stSpo3, e.g. "FOO" from "FOO|ENG|1.L  |M")
+    ''' in front of the league name: "FOO Premier League".
+    ''' </summary>
+    Public Function FceAddZlevaSpo3_ToStLeague50(ByVal stSpo3 As String, ByVal stLeague50 As String) As String
+        Return Trim(Mid(stSpo3, 1, 3) & " " & stLeague50)
+    End Function
+    'END----------------------------------------------------------------------------
+
+    'BEGIN----------------------------------------------------------------------------
     Public Sub SubWcTabIndeDownINIT()
         wcTabIndeDown = New wc_PoleSR
         ' Creates a fresh table with byTabIndeDownSloPoc columns, replacing any previous one.

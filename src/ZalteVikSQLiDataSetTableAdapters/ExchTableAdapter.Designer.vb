@@ -5,7 +5,7 @@ Namespace ZalteVikSQLiDataSetTableAdapters
      System.ComponentModel.DataObjectAttribute(true),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
-     System.ComponentModel.Design.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
+     System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
         ", Version=8.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")>  _
     Public Class ExchTableAdapter
         Inherits System.ComponentModel.Component

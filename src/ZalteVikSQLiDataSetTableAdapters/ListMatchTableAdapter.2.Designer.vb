@@ -18,7 +18,7 @@ Namespace ZalteVikSQLiDataSetTableAdapters
             tableMapping.ColumnMappings.Add("shPrio", "shPrio")
             tableMapping.ColumnMappings.Add("stStates19", "stStates19")
             tableMapping.ColumnMappings.Add("stLeague50", "stLeague50")
-            tableMapping.ColumnMappings.Add("stLsu2Nut6Tkz4Nxx4", "stLsu2Nut6Tkz4Nxx4")
+            tableMapping.ColumnMappings.Add("stSpo3Sta3Sou5Wom3", "stSpo3Sta3Sou5Wom3")
             tableMapping.ColumnMappings.Add("daDateTimeMatchGMT", "daDateTimeMatchGMT")
             tableMapping.ColumnMappings.Add("daDateTimeMatchUser", "daDateTimeMatchUser")
             tableMapping.ColumnMappings.Add("stMatch50", "stMatch50")
@@ -46,8 +46,8 @@ Namespace ZalteVikSQLiDataSetTableAdapters
                 " NULL) OR ([shPrio] = @Original_shPrio)) AND ((@IsNull_stStates19 = 1 AND [stSta" & _
                 "tes19] IS NULL) OR ([stStates19] = @Original_stStates19)) AND ((@IsNull_stLeague" & _
                 "50 = 1 AND [stLeague50] IS NULL) OR ([stLeague50] = @Original_stLeague50)) AND (" & _
-                "(@IsNull_stLsu2Nut6Tkz4Nxx4 = 1 AND [stLsu2Nut6Tkz4Nxx4] IS NULL) OR ([stSpo3Sta" & _
-                "3Sou5Wom3] = @Original_stLsu2Nut6Tkz4Nxx4)) AND ((@IsNull_daDateTimeMatchGMT = " & _
+                "(@IsNull_stSpo3Sta3Sou5Wom3 = 1 AND [stSpo3Sta3Sou5Wom3] IS NULL) OR ([stSpo3Sta" & _
+                "3Sou5Wom3] = @Original_stSpo3Sta3Sou5Wom3)) AND ((@IsNull_daDateTimeMatchGMT = " & _
                 "1 AND [daDateTimeMatchGMT] IS NULL) OR ([daDateTimeMatchGMT] = @Original_daDateT" & _
                 "imeMatchGMT)) AND ((@IsNull_daDateTimeMatchUser = 1 AND [daDateTimeMatchUser] IS" & _
                 " NULL) OR ([daDateTimeMatchUser] = @Original_daDateTimeMatchUser)) AND ((@IsNull" & _
@@ -202,17 +202,17 @@ Namespace ZalteVikSQLiDataSetTableAdapters
             param.SourceVersion = System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New System.Data.SQLite.SQLiteParameter()
-            param.ParameterName = "@IsNull_stLsu2Nut6Tkz4Nxx4"
+            param.ParameterName = "@IsNull_stSpo3Sta3Sou5Wom3"
             param.DbType = System.Data.DbType.Int32
             param.DbType = System.Data.DbType.Int32
-            param.SourceColumn = "stLsu2Nut6Tkz4Nxx4"
+            param.SourceColumn = "stSpo3Sta3Sou5Wom3"
             param.SourceVersion = System.Data.DataRowVersion.Original
             param.SourceColumnNullMapping = true
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New System.Data.SQLite.SQLiteParameter()
-            param.ParameterName = "@Original_stLsu2Nut6Tkz4Nxx4"
+            param.ParameterName = "@Original_stSpo3Sta3Sou5Wom3"
             param.DbType = System.Data.DbType.String
-            param.SourceColumn = "stLsu2Nut6Tkz4Nxx4"
+            param.SourceColumn = "stSpo3Sta3Sou5Wom3"
             param.SourceVersion = System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New System.Data.SQLite.SQLiteParameter()
@@ -407,7 +407,7 @@ Namespace ZalteVikSQLiDataSetTableAdapters
             Me._adapter.InsertCommand = New System.Data.SQLite.SQLiteCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
             Me._adapter.InsertCommand.CommandText = "INSERT INTO [ListMatch] ([stEvent_ID], [stSport3], [stKodSta3], [stKodSou5], [stK" & _
-                "odWom3], [stCSN], [shPrio], [stStates19], [stLeague50], [stLsu2Nut6Tkz4Nxx4], [d" & _
+                "odWom3], [stCSN], [shPrio], [stStates19], [stLeague50], [stSpo3Sta3Sou5Wom3], [d" & _
                 "aDateTimeMatchGMT], [daDateTimeMatchUser], [stMatch50], [reKoefReturn], [stOrder" & _
                 "50], [stZkrDom5], [stZkrHos5], [inUrovSho], [stSour2], [boDownCyk], [stHosteSort" & _
                 "20], [boAmeInv], [loPocOddsBookOrExch]) VALUES (@stEvent_ID, @stSport3, @stKodSt" & _
@@ -463,9 +463,9 @@ Namespace ZalteVikSQLiDataSetTableAdapters
             param.SourceColumn = "stLeague50"
             Me._adapter.InsertCommand.Parameters.Add(param)
             param = New System.Data.SQLite.SQLiteParameter()
-            param.ParameterName = "@stLsu2Nut6Tkz4Nxx4"
+            param.ParameterName = "@stSpo3Sta3Sou5Wom3"
             param.DbType = System.Data.DbType.String
-            param.SourceColumn = "stLsu2Nut6Tkz4Nxx4"
+            param.SourceColumn = "stSpo3Sta3Sou5Wom3"
             Me._adapter.InsertCommand.Parameters.Add(param)
             param = New System.Data.SQLite.SQLiteParameter()
             param.ParameterName = "@daDateTimeMatchGMT"
@@ -544,7 +544,7 @@ Namespace ZalteVikSQLiDataSetTableAdapters
             Me._adapter.UpdateCommand.CommandText = "UPDATE [ListMatch] SET [stEvent_ID] = @stEvent_ID, [stSport3] = @stSport3, [stKod" & _
                 "Sta3] = @stKodSta3, [stKodSou5] = @stKodSou5, [stKodWom3] = @stKodWom3, [stCSN] " & _
                 "= @stCSN, [shPrio] = @shPrio, [stStates19] = @stStates19, [stLeague50] = @stLeag" & _
-                "ue50, [stLsu2Nut6Tkz4Nxx4] = @stLsu2Nut6Tkz4Nxx4, [daDateTimeMatchGMT] = @daDate" & _
+                "ue50, [stSpo3Sta3Sou5Wom3] = @stSpo3Sta3Sou5Wom3, [daDateTimeMatchGMT] = @daDate" & _
                 "TimeMatchGMT, [daDateTimeMatchUser] = @daDateTimeMatchUser, [stMatch50] = @stMat" & _
                 "ch50, [reKoefReturn] = @reKoefReturn, [stOrder50] = @stOrder50, [stZkrDom5] = @st" & _
                 "ZkrDom5, [stZkrHos5] = @stZkrHos5, [inUrovSho] = @inUrovSho, [stSour2] = @stSour" & _
@@ -560,8 +560,8 @@ Namespace ZalteVikSQLiDataSetTableAdapters
                 "ll_shPrio = 1 AND [shPrio] IS NULL) OR ([shPrio] = @Original_shPrio)) AND ((@IsN" & _
                 "ull_stStates19 = 1 AND [stStates19] IS NULL) OR ([stStates19] = @Original_stStat" & _
                 "es19)) AND ((@IsNull_stLeague50 = 1 AND [stLeague50] IS NULL) OR ([stLeague50] =" & _
-                " @Original_stLeague50)) AND ((@IsNull_stLsu2Nut6Tkz4Nxx4 = 1 AND [stSpo3Sta3Sou" & _
-                "5Wom3] IS NULL) OR ([stLsu2Nut6Tkz4Nxx4] = @Original_stLsu2Nut6Tkz4Nxx4)) AND (" & _
+                " @Original_stLeague50)) AND ((@IsNull_stSpo3Sta3Sou5Wom3 = 1 AND [stSpo3Sta3Sou" & _
+                "5Wom3] IS NULL) OR ([stSpo3Sta3Sou5Wom3] = @Original_stSpo3Sta3Sou5Wom3)) AND (" & _
                 "(@IsNull_daDateTimeMatchGMT = 1 AND [daDateTimeMatchGMT] IS NULL) OR ([daDateTim" & _
                 "eMatchGMT] = @Original_daDateTimeMatchGMT)) AND ((@IsNull_daDateTimeMatchUser = " & _
                 "1 AND [daDateTimeMatchUser] IS NULL) OR ([daDateTimeMatchUser] = @Original_daDat" & _
@@ -627,9 +627,9 @@ Namespace ZalteVikSQLiDataSetTableAdapters
             param.SourceColumn = "stLeague50"
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New System.Data.SQLite.SQLiteParameter()
-            param.ParameterName = "@stLsu2Nut6Tkz4Nxx4"
+            param.ParameterName = "@stSpo3Sta3Sou5Wom3"
             param.DbType = System.Data.DbType.String
-            param.SourceColumn = "stLsu2Nut6Tkz4Nxx4"
+            param.SourceColumn = "stSpo3Sta3Sou5Wom3"
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New System.Data.SQLite.SQLiteParameter()
             param.ParameterName = "@daDateTimeMatchGMT"
@@ -838,17 +838,17 @@ Namespace ZalteVikSQLiDataSetTableAdapters
             param.SourceVersion = System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New System.Data.SQLite.SQLiteParameter()
-            param.ParameterName = "@IsNull_stLsu2Nut6Tkz4Nxx4"
+            param.ParameterName = "@IsNull_stSpo3Sta3Sou5Wom3"
             param.DbType = System.Data.DbType.Int32
             param.DbType = System.Data.DbType.Int32
-            param.SourceColumn = "stLsu2Nut6Tkz4Nxx4"
+            param.SourceColumn = "stSpo3Sta3Sou5Wom3"
             param.SourceVersion = System.Data.DataRowVersion.Original
             param.SourceColumnNullMapping = true
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New System.Data.SQLite.SQLiteParameter()
-            param.ParameterName = "@Original_stLsu2Nut6Tkz4Nxx4"
+            param.ParameterName = "@Original_stSpo3Sta3Sou5Wom3"
             param.DbType = System.Data.DbType.String
-            param.SourceColumn = "stLsu2Nut6Tkz4Nxx4"
+            param.SourceColumn = "stSpo3Sta3Sou5Wom3"
             param.SourceVersion = System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New System.Data.SQLite.SQLiteParameter()

@@ -124,7 +124,7 @@ Namespace ZalteVikSQLiDataSetTableAdapters
             tableMapping.ColumnMappings.Add("idAut", "idAut")
             tableMapping.ColumnMappings.Add("stEvent_ID", "stEvent_ID")
             tableMapping.ColumnMappings.Add("idAut_ListMatch", "idAut_ListMatch")
-            tableMapping.ColumnMappings.Add("stLsu2Nut6Tkz4Nxx4", "stLsu2Nut6Tkz4Nxx4")
+            tableMapping.ColumnMappings.Add("stSpo3Sta3Sou5Wom3", "stSpo3Sta3Sou5Wom3")
             tableMapping.ColumnMappings.Add("stLeague50", "stLeague50")
             tableMapping.ColumnMappings.Add("stMatch50", "stMatch50")
             tableMapping.ColumnMappings.Add("daDateTimeMatchGMT", "daDateTimeMatchGMT")
@@ -153,7 +153,7 @@ Namespace ZalteVikSQLiDataSetTableAdapters
             Me._commandCollection = New System.Data.SQLite.SQLiteCommand(23) {}
             Me._commandCollection(0) = New System.Data.SQLite.SQLiteCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT idAut, stEvent_ID, idAut_ListMatch, stLsu2Nut6Tkz4Nxx4, stLeague50, stMatch"& _ 
+            Me._commandCollection(0).CommandText = "SELECT idAut, stEvent_ID, idAut_ListMatch, stSpo3Sta3Sou5Wom3, stLeague50, stMatch"& _ 
                 "50, daDateTimeMatchGMT, stTypKomb, inDavkaKomb, daDateTimeMatchUser, sgKoefRetur"& _ 
                 "nMAX, daDateTimeMatchVyp, stParVyp, shTypKurNumZakl, stTypKurTexZakl, sgKoefRetu"& _ 
                 "rnMax0, sgKoefReturnMax1, sgKoefReturnMaxN FROM SureBetsA WHERE inDavkaKomb >="& _ 
@@ -370,7 +370,7 @@ Namespace ZalteVikSQLiDataSetTableAdapters
             Me._commandCollection(14).Parameters.Add(param)
             Me._commandCollection(15) = New System.Data.SQLite.SQLiteCommand()
             Me._commandCollection(15).Connection = Me.Connection
-            Me._commandCollection(15).CommandText = "SELECT idAut, stEvent_ID, idAut_ListMatch, stLsu2Nut6Tkz4Nxx4, stLeague50, stMatch"& _ 
+            Me._commandCollection(15).CommandText = "SELECT idAut, stEvent_ID, idAut_ListMatch, stSpo3Sta3Sou5Wom3, stLeague50, stMatch"& _ 
                 "50, daDateTimeMatchGMT, stTypKomb, inDavkaKomb, daDateTimeMatchUser, sgKoefRetur"& _ 
                 "nMAX, daDateTimeMatchVyp, stParVyp, shTypKurNumZakl, stTypKurTexZakl, sgKoefRetu"& _ 
                 "rnMax0, sgKoefReturnMax1, sgKoefReturnMaxN FROM SureBetsAbook WHERE (daDateTimeM"& _ 
@@ -408,10 +408,10 @@ Namespace ZalteVikSQLiDataSetTableAdapters
             Me._commandCollection(16).Parameters.Add(param)
             Me._commandCollection(17) = New System.Data.SQLite.SQLiteCommand()
             Me._commandCollection(17).Connection = Me.Connection
-            Me._commandCollection(17).CommandText = "INSERT INTO  SureBetsA  (stEvent_ID,  idAut_ListMatch, stLsu2Nut6Tkz4Nxx4, stLeagu"& _ 
+            Me._commandCollection(17).CommandText = "INSERT INTO  SureBetsA  (stEvent_ID,  idAut_ListMatch, stSpo3Sta3Sou5Wom3, stLeagu"& _ 
                 "e50, stMatch50, daDateTimeMatchGMT, daDateTimeMatchUser, stTypKomb, stParVyp, in"& _ 
                 "DavkaKomb, sgKoefReturnMAX, sgKoefReturnMaxN, sgKoefReturnMax1,sgKoefReturnMax0,"& _ 
-                "daDateTimeMatchVyp) VALUES (@stEvent_ID, @idAut_ListMatch, @stLsu2Nut6Tkz4Nxx4,"& _ 
+                "daDateTimeMatchVyp) VALUES (@stEvent_ID, @idAut_ListMatch, @stSpo3Sta3Sou5Wom3,"& _ 
                 " @stLeague50, @stMatch50, @daDateTimeMatchGMT, @daDateTimeMatchUser, @stTypKomb,"& _ 
                 " @stParVyp, @inDavkaKomb, @sgKoefReturnMAX, @sgKoefReturnMaxN, @sgKoefReturnMax1"& _ 
                 ", @sgKoefReturnMax0, @daDateTimeMatchVyp)"
@@ -430,10 +430,10 @@ Namespace ZalteVikSQLiDataSetTableAdapters
             param.SourceColumn = "idAut_ListMatch"
             Me._commandCollection(17).Parameters.Add(param)
             param = New System.Data.SQLite.SQLiteParameter()
-            param.ParameterName = "@stLsu2Nut6Tkz4Nxx4"
+            param.ParameterName = "@stSpo3Sta3Sou5Wom3"
             param.DbType = System.Data.DbType.String
             param.Size = 2147483647
-            param.SourceColumn = "stLsu2Nut6Tkz4Nxx4"
+            param.SourceColumn = "stSpo3Sta3Sou5Wom3"
             Me._commandCollection(17).Parameters.Add(param)
             param = New System.Data.SQLite.SQLiteParameter()
             param.ParameterName = "@stLeague50"

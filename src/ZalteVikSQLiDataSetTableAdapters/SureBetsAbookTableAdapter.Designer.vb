@@ -420,7 +420,7 @@ Namespace ZalteVikSQLiDataSetTableAdapters
             tableMapping.ColumnMappings.Add("idAut", "idAut")
             tableMapping.ColumnMappings.Add("stEvent_ID", "stEvent_ID")
             tableMapping.ColumnMappings.Add("idAut_ListMatch", "idAut_ListMatch")
-            tableMapping.ColumnMappings.Add("stLsu2Nut6Tkz4Nxx4", "stLsu2Nut6Tkz4Nxx4")
+            tableMapping.ColumnMappings.Add("stSpo3Sta3Sou5Wom3", "stSpo3Sta3Sou5Wom3")
             tableMapping.ColumnMappings.Add("stLeague50", "stLeague50")
             tableMapping.ColumnMappings.Add("stMatch50", "stMatch50")
             tableMapping.ColumnMappings.Add("daDateTimeMatchGMT", "daDateTimeMatchGMT")
@@ -442,8 +442,8 @@ Namespace ZalteVikSQLiDataSetTableAdapters
             Me._adapter.DeleteCommand.CommandText = "DELETE FROM [SureBetsAbook] WHERE (([idAut] = @Original_idAut) AND ((@IsNull_stE"& _ 
                 "vent_ID = 1 AND [stEvent_ID] IS NULL) OR ([stEvent_ID] = @Original_stEvent_ID)) "& _ 
                 "AND ((@IsNull_idAut_ListMatch = 1 AND [idAut_ListMatch] IS NULL) OR ([idAut_List"& _ 
-                "Match] = @Original_idAut_ListMatch)) AND ((@IsNull_stLsu2Nut6Tkz4Nxx4 = 1 AND [s"& _ 
-                "tSpo3Sta3Sou5Wom3] IS NULL) OR ([stLsu2Nut6Tkz4Nxx4] = @Original_stSpo3Sta3Sou5W"& _ 
+                "Match] = @Original_idAut_ListMatch)) AND ((@IsNull_stSpo3Sta3Sou5Wom3 = 1 AND [s"& _ 
+                "tSpo3Sta3Sou5Wom3] IS NULL) OR ([stSpo3Sta3Sou5Wom3] = @Original_stSpo3Sta3Sou5W"& _ 
                 "om3)) AND ((@IsNull_stLeague50 = 1 AND [stLeague50] IS NULL) OR ([stLeague50] = @"& _ 
                 "Original_stLeague50)) AND ((@IsNull_stMatch50 = 1 AND [stMatch50] IS NULL) OR (["& _ 
                 "stMatch50] = @Original_stMatch50)) AND ((@IsNull_daDateTimeMatchGMT = 1 AND [daDa"& _ 
@@ -504,17 +504,17 @@ Namespace ZalteVikSQLiDataSetTableAdapters
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
-            param.ParameterName = "@IsNull_stLsu2Nut6Tkz4Nxx4"
+            param.ParameterName = "@IsNull_stSpo3Sta3Sou5Wom3"
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
-            param.SourceColumn = "stLsu2Nut6Tkz4Nxx4"
+            param.SourceColumn = "stSpo3Sta3Sou5Wom3"
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             param.SourceColumnNullMapping = true
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
-            param.ParameterName = "@Original_stLsu2Nut6Tkz4Nxx4"
+            param.ParameterName = "@Original_stSpo3Sta3Sou5Wom3"
             param.DbType = Global.System.Data.DbType.[String]
-            param.SourceColumn = "stLsu2Nut6Tkz4Nxx4"
+            param.SourceColumn = "stSpo3Sta3Sou5Wom3"
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -738,7 +738,7 @@ Namespace ZalteVikSQLiDataSetTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(param)
             Me._adapter.InsertCommand = New Global.System.Data.SQLite.SQLiteCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [SureBetsAbook] ([stEvent_ID], [idAut_ListMatch], [stLsu2Nut6Tkz4Nxx4"& _ 
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [SureBetsAbook] ([stEvent_ID], [idAut_ListMatch], [stSpo3Sta3Sou5Wom3"& _ 
                 "], [stLeague50], [stMatch50], [daDateTimeMatchGMT], [daDateTimeMatchUser], [stTyp"& _ 
                 "Komb], [stParVyp], [inDavkaKomb], [shTypKurNumZakl], [stTypKurTexZakl], [sgKoefR"& _ 
                 "eturnMAX], [sgKoefReturnMaxN], [sgKoefReturnMax1], [sgKoefReturnMax0], [daDateTi"& _ 
@@ -760,9 +760,9 @@ Namespace ZalteVikSQLiDataSetTableAdapters
             param.SourceColumn = "idAut_ListMatch"
             Me._adapter.InsertCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
-            param.ParameterName = "@stLsu2Nut6Tkz4Nxx4"
+            param.ParameterName = "@stSpo3Sta3Sou5Wom3"
             param.DbType = Global.System.Data.DbType.[String]
-            param.SourceColumn = "stLsu2Nut6Tkz4Nxx4"
+            param.SourceColumn = "stSpo3Sta3Sou5Wom3"
             Me._adapter.InsertCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
             param.ParameterName = "@stLeague50"
@@ -851,7 +851,7 @@ Namespace ZalteVikSQLiDataSetTableAdapters
             Me._adapter.UpdateCommand = New Global.System.Data.SQLite.SQLiteCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
             Me._adapter.UpdateCommand.CommandText = "UPDATE [SureBetsAbook] SET [stEvent_ID] = @stEvent_ID, [idAut_ListMatch] = @idAut"& _ 
-                "_ListMatch, [stLsu2Nut6Tkz4Nxx4] = @stLsu2Nut6Tkz4Nxx4, [stLeague50] = @stLeague"& _ 
+                "_ListMatch, [stSpo3Sta3Sou5Wom3] = @stSpo3Sta3Sou5Wom3, [stLeague50] = @stLeague"& _ 
                 "50, [stMatch50] = @stMatch50, [daDateTimeMatchGMT] = @daDateTimeMatchGMT, [daDate"& _ 
                 "TimeMatchUser] = @daDateTimeMatchUser, [stTypKomb] = @stTypKomb, [stParVyp] = @st"& _ 
                 "ParVyp, [inDavkaKomb] = @inDavkaKomb, [shTypKurNumZakl] = @shTypKurNumZakl, [stTy"& _ 
@@ -861,8 +861,8 @@ Namespace ZalteVikSQLiDataSetTableAdapters
                 "SureBetsA] = @idAut_SureBetsA WHERE (([idAut] = @Original_idAut) AND ((@IsNull_s"& _ 
                 "tEvent_ID = 1 AND [stEvent_ID] IS NULL) OR ([stEvent_ID] = @Original_stEvent_ID)"& _ 
                 ") AND ((@IsNull_idAut_ListMatch = 1 AND [idAut_ListMatch] IS NULL) OR ([idAut_Li"& _ 
-                "stMatch] = @Original_idAut_ListMatch)) AND ((@IsNull_stLsu2Nut6Tkz4Nxx4 = 1 AND "& _ 
-                "[stLsu2Nut6Tkz4Nxx4] IS NULL) OR ([stLsu2Nut6Tkz4Nxx4] = @Original_stSpo3Sta3Sou"& _ 
+                "stMatch] = @Original_idAut_ListMatch)) AND ((@IsNull_stSpo3Sta3Sou5Wom3 = 1 AND "& _ 
+                "[stSpo3Sta3Sou5Wom3] IS NULL) OR ([stSpo3Sta3Sou5Wom3] = @Original_stSpo3Sta3Sou"& _ 
                 "5Wom3)) AND ((@IsNull_stLeague50 = 1 AND [stLeague50] IS NULL) OR ([stLeague50] "& _ 
                 "= @Original_stLeague50)) AND ((@IsNull_stMatch50 = 1 AND [stMatch50] IS NULL) OR"& _ 
                 " ([stMatch50] = @Original_stMatch50)) AND ((@IsNull_daDateTimeMatchGMT = 1 AND [d"& _ 
@@ -898,9 +898,9 @@ Namespace ZalteVikSQLiDataSetTableAdapters
             param.SourceColumn = "idAut_ListMatch"
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
-            param.ParameterName = "@stLsu2Nut6Tkz4Nxx4"
+            param.ParameterName = "@stSpo3Sta3Sou5Wom3"
             param.DbType = Global.System.Data.DbType.[String]
-            param.SourceColumn = "stLsu2Nut6Tkz4Nxx4"
+            param.SourceColumn = "stSpo3Sta3Sou5Wom3"
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
             param.ParameterName = "@stLeague50"
@@ -1023,17 +1023,17 @@ Namespace ZalteVikSQLiDataSetTableAdapters
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
-            param.ParameterName = "@IsNull_stLsu2Nut6Tkz4Nxx4"
+            param.ParameterName = "@IsNull_stSpo3Sta3Sou5Wom3"
             param.DbType = Global.System.Data.DbType.Int32
             param.DbType = Global.System.Data.DbType.Int32
-            param.SourceColumn = "stLsu2Nut6Tkz4Nxx4"
+            param.SourceColumn = "stSpo3Sta3Sou5Wom3"
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             param.SourceColumnNullMapping = true
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
-            param.ParameterName = "@Original_stLsu2Nut6Tkz4Nxx4"
+            param.ParameterName = "@Original_stSpo3Sta3Sou5Wom3"
             param.DbType = Global.System.Data.DbType.[String]
-            param.SourceColumn = "stLsu2Nut6Tkz4Nxx4"
+            param.SourceColumn = "stSpo3Sta3Sou5Wom3"
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
@@ -1268,7 +1268,7 @@ Namespace ZalteVikSQLiDataSetTableAdapters
             Me._commandCollection = New Global.System.Data.SQLite.SQLiteCommand(6) {}
             Me._commandCollection(0) = New Global.System.Data.SQLite.SQLiteCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT idAut, stEvent_ID, idAut_ListMatch, stLsu2Nut6Tkz4Nxx4, stLeague50, stMatc"& _ 
+            Me._commandCollection(0).CommandText = "SELECT idAut, stEvent_ID, idAut_ListMatch, stSpo3Sta3Sou5Wom3, stLeague50, stMatc"& _ 
                 "h50, daDateTimeMatchGMT, daDateTimeMatchUser, stTypKomb, stParVyp, inDavkaKomb, "& _ 
                 "shTypKurNumZakl, stTypKurTexZakl, sgKoefReturnMAX, sgKoefReturnMaxN, sgKoefRetur"& _ 
                 "nMax1, sgKoefReturnMax0, daDateTimeMatchVyp, idAut_SureBetsA FROM SureBetsAbook"
@@ -1283,7 +1283,7 @@ Namespace ZalteVikSQLiDataSetTableAdapters
                 "ta3Sou5Wom3, stLeague50, stMatch50, daDateTimeMatchGMT, daDateTimeMatchUser, stTy"& _ 
                 "pKomb, stParVyp, inDavkaKomb, shTypKurNumZakl, stTypKurTexZakl, sgKoefReturnMAX,"& _ 
                 " sgKoefReturnMaxN, sgKoefReturnMax1, sgKoefReturnMax0, daDateTimeMatchVyp) VALUE"& _ 
-                "S (@stEvent_ID, @idAut_SureBetsA, @idAut_ListMatch, @stLsu2Nut6Tkz4Nxx4, @stLeag"& _ 
+                "S (@stEvent_ID, @idAut_SureBetsA, @idAut_ListMatch, @stSpo3Sta3Sou5Wom3, @stLeag"& _ 
                 "ue50, @stMatch50, @daDateTimeMatchGMT, @daDateTimeMatchUser, @stTypKomb, @stParV"& _ 
                 "yp, @inDavkaKomb, @shTypKurNumZakl, @stTypKurTexZakl, @sgKoefReturnMAX, @sgKoefR"& _ 
                 "eturnMaxN, @sgKoefReturnMax1, @sgKoefReturnMax0, @daDateTimeMatchVyp)"
@@ -1308,10 +1308,10 @@ Namespace ZalteVikSQLiDataSetTableAdapters
             param.SourceColumn = "idAut_ListMatch"
             Me._commandCollection(2).Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
-            param.ParameterName = "@stLsu2Nut6Tkz4Nxx4"
+            param.ParameterName = "@stSpo3Sta3Sou5Wom3"
             param.DbType = Global.System.Data.DbType.[String]
             param.Size = 2147483647
-            param.SourceColumn = "stLsu2Nut6Tkz4Nxx4"
+            param.SourceColumn = "stSpo3Sta3Sou5Wom3"
             Me._commandCollection(2).Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
             param.ParameterName = "@stLeague50"

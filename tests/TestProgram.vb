@@ -1,0 +1,31 @@
+''' <summary>
+''' Shared test helper: gives a test its own copy of the shipped database (the program folder of the
+''' tests is their output folder, as the build lays out _DATA there) and points the program's module
+''' adapters at it the way frmMDIparent_Load does.
+''' </summary>
+Public Module TestProgram
+    ''' <summary>Copies _DATA\zaltevik.DB to a fresh temp file, connects the program to it and returns its path.</summary>
+    Public Function FceNovaTestDB() As String
+        Dim stPath As String = Path.Combine(Path.GetTempPath(), "zaltevik_test_" & Guid.NewGuid().ToString("N") & ".DB")
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "_DATA", "zaltevik.DB"), stPath)
+        stPathMdb = stPath
+        ZalteVikSQLiDataSetMAIN = New ZalteVikSQLiDataSet
+        stConnectionString_ZalteVikSQLiAktualni = "data source=" & stPath
+        ta_Ver.Connection.ConnectionString = stConnectionString_ZalteVikSQLiAktualni
+        taCurr.Connection.ConnectionString = stConnectionString_ZalteVikSQLiAktualni
+        taBook.Connection.ConnectionString = stConnectionString_ZalteVikSQLiAktualni
+        taExch.Connection.ConnectionString = stConnectionString_ZalteVikSQLiAktualni
+        taBookExchOther.Connection.ConnectionString = stConnectionString_ZalteVikSQLiAktualni
+        taListMatch.Connection.ConnectionString = stConnectionString_ZalteVikSQLiAktualni
+        taListOdds.Connection.ConnectionString = stConnectionString_ZalteVikSQLiAktualni
+        taOddsExch.Connection.ConnectionString = stConnectionString_ZalteVikSQLiAktualni
+        taSureBetsA.Connection.ConnectionString = stConnectionString_ZalteVikSQLiAktualni
+        taSureBetsB.Connection.ConnectionString = stConnectionString_ZalteVikSQLiAktualni
+        taSureBetsC.Connection.ConnectionString = stConnectionString_ZalteVikSQLiAktualni
+        taSureBetsD.Connection.ConnectionString = stConnectionString_ZalteVikSQLiAktualni
+        taSureBetsAbook.Connection.ConnectionString = stConnectionString_ZalteVikSQLiAktualni
+        taSureBetsBbook.Connection.ConnectionString = stConnectionString_ZalteVikSQLiAktualni
+        taValuBets1Book.Connection.ConnectionString = stConnectionString_ZalteVikSQLiAktualni
+        Return stPath
+    End Function
+End Module
