@@ -113,16 +113,15 @@ Partial Public Class frmMDIoddsZobZal
     ''' </summary>
     Private shIndSazKanAkt As Short             'pokud je -2 nebo 2 zobrazene, tak jsou to sazky na co je treba dat pozor
     ''' <summary>
-    ''' Arrays declared with empty parentheses are Nothing until ReDim or assignment, so reading
-    ''' Length or an element before then throws NullReferenceException. Single keeps about seven
+    ''' One slot per market type 0 to 262, as in arBLaExchan. Single keeps about seven
     ''' significant digits, so a value like 1.85 is stored as the nearest binary fraction.
     ''' </summary>
-    Private arBLoExchan() As Single 'pole bud vsech nebo jen cen vsech 'vsech bursovnich sazek
+    Private arBLoExchan(262) As Single 'pole bud vsech nebo jen cen vsech 'vsech bursovnich sazek
     ''' <summary>
     ''' Same element type and default as the array above; the two names differ in letter order, not
     ''' only in case, so both compile.
     ''' </summary>
-    Private aroBlExchan() As Single    'pole vsech nabidkovych cen pro 'vsechny bursovni sazky, podle stSeznStEventID_idAut_ZOBZAL a boJenAKT_ZOBZAL
+    Private aroBlExchan(262) As Single    'pole vsech nabidkovych cen pro 'vsechny bursovni sazky, podle stSeznStEventID_idAut_ZOBZAL a boJenAKT_ZOBZAL
     ''' <summary>
     ''' Private despite the _ZOBZAL suffix shared with the public fields, so only code inside this
     ''' class can change it.

@@ -542,7 +542,7 @@ Partial Public Class frmMDIseznZapa
                 SubDownKurzy(True)
 
             Case enTypCinnSZ.enTypCinnOddsZobrAll05
-                SubKurzyProZapas(boJenAKT_SAKA:=False)
+                frmMDIparent.SubMenuKurzyProZapasyExchClickPom(False, stEvent_IDy, loIdAutListMatchY, stLeague50y)
 
             Case enTypCinnSZ.enTypCinnValuBetsZap06
                 SubCinnValuBets(False)

@@ -289,7 +289,7 @@ errNUMVAL:
     End Sub
 
     ''' <summary>
-    ''' Multiplies the row-5 stake of all four wcTabTip columns by re_KOEF. When both reKOEF_Cit and
+    ''' Multiplies the row-5 stake of the used wcTabTip columns by re_KOEF. When both reKOEF_Cit and
     ''' reKOEF_Jme differ from reNUL0, a column whose stake equals reKOEF_Jme is set to reKOEF_Cit
     ''' instead. For unregistered users, the loop repeats until the EUR total fits the cap.
     ''' </summary>
@@ -303,7 +303,7 @@ errNUMVAL:
         re_KOEF_ORIG = re_KOEF
         Do
             With wcTabTip
-                For lo_RAD = 0 To 3
+                For lo_RAD = 0 To shTabTipPocRad - 1
                     reKurs = CSng(.TextMatrix(5, lo_RAD))
                     ' Example: with "3/2" the factor is 1.5. A column holding 2 becomes exactly 3,
                     ' and the others are multiplied by 1.5.

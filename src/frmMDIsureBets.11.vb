@@ -208,13 +208,14 @@ Partial Public Class frmMDIsureBets
         shTabTipPocRad = 0
         For inIND = 0 To 3
             Call SubFillGrBoFrmSureBets(Choose(inIND + 1, grbSazka0, grbSazka1, grbSazka2, grbSazka3), inIND)
+            ' The slot's parameters as its combo would set them: odds type and base type (0 for an
+            ' unused slot), and for a used one bookmaker, BAC/LAY text and short name; the fixed
+            ' flag goes to the slot's check box.
+            Choose(inIND + 1, chkMeUpDo0, chkMeUpDo1, chkMeUpDo2, chkMeUpDo3).Checked = (UCase(arImpTexty(inIND, 4)) = "Y")
+            wcTabCmbSaKaPar(1, inIND) = CInt(FceTextToTypKur(wcTabTip(1, inIND))) : wcTabCmbSaKaPar(5, inIND) = Val(wcTabTip(9, inIND))
             If inIND < shTabTipPocRad Then
-                ' The slot's parameters as its combo would set them: bookmaker, odds type, BAC/LAY
-                ' text, short name and base type; the fixed flag goes to the slot's check box.
-                Choose(inIND + 1, chkMeUpDo0, chkMeUpDo1, chkMeUpDo2, chkMeUpDo3).Checked = (UCase(arImpTexty(inIND, 4)) = "Y")
-                wcTabCmbSaKaPar(0, inIND) = wcTabTip(0, inIND) : wcTabCmbSaKaPar(1, inIND) = CInt(FceTextToTypKur(wcTabTip(1, inIND)))
-                wcTabCmbSaKaPar(2, inIND) = wcTabTip(2, inIND) : wcTabCmbSaKaPar(4, inIND) = FceSazKanNazZkr5(CShort(wcTabTip(0, inIND)))
-                wcTabCmbSaKaPar(5, inIND) = wcTabTip(9, inIND)
+                wcTabCmbSaKaPar(0, inIND) = wcTabTip(0, inIND) : wcTabCmbSaKaPar(2, inIND) = wcTabTip(2, inIND)
+                wcTabCmbSaKaPar(4, inIND) = FceSazKanNazZkr5(CShort(wcTabTip(0, inIND)))
             End If
         Next
         Call SubRefreshFrmSureBets(-1, wcTabCmbSaKaPar)

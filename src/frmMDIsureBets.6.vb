@@ -71,9 +71,10 @@ Partial Public Class frmMDIsureBets
                         enTypKur_DOTAZ_BaseOrg = FceTypKurBase(FceTypKurFrom_TKtexBacLay3(.T(1, inI_Sha), .T(2, inI_Sha)))
 
                         ' Collects the show type of every slot, since SubKombTypSaz needs all
-                        ' four. A show type below 3 is stored as -1.
+                        ' four. A show type below 3 is stored as -1, as is a slot past the last
+                        ' row, whose empty column 9 counts as 0.
                         For shIRadTS = 0 To 3
-                            arTypKur_ENLN_shaORG(shIRadTS) = FceTypKurShow(CType(.T(9, shIRadTS), ENtk))
+                            arTypKur_ENLN_shaORG(shIRadTS) = FceTypKurShow(CType(Val(.T(9, shIRadTS)), ENtk))
                             If (arTypKur_ENLN_shaORG(shIRadTS) < 3) Then
                                 arTypKur_ENLN_shaORG(shIRadTS) = CType(-1, ENtk)
                             End If

@@ -40,8 +40,8 @@ Partial Public Class frmMDIvaluBets
     ''' Loads a 'VALU' file, the path stFILE or with boDIALOG the file picked in the open dialog.
     ''' The form is rebuilt for the file's base type in the imported-text mode, the IN, BAC and LAY
     ''' lines fill the header, and each GBn line, its odds-type texts turned back into numbers, goes
-    ''' as row 0 of arImpTexty through SubFillGrBoFrmValuBets into group box n. Without a file the
-    ''' form shows the odds of the chosen base type, as after picking it in the combo.
+    ''' as row 0 of arImpTexty through SubFillGrBoFrmValuBets into group box n. Without a file
+    ''' nothing is loaded; the group boxes follow once a base type is picked.
     ''' </summary>
     Private Sub SubNacti_Click(ByVal stFILE As String, ByVal boDIALOG As Boolean)
         Dim stOBSAH As String = "", stTAG As String = ""
@@ -59,10 +59,7 @@ Partial Public Class frmMDIvaluBets
         End If
 
         ReDim arSaveTypKurzu(7, 2)
-        If stOBSAH = "" Then
-            Call cmbZaklTypKurzu_DropDownClosed(cmbZaklTypKurzu, EventArgs.Empty)
-            Exit Sub
-        End If
+        If stOBSAH = "" Then Exit Sub
 
         Dim arRADKY() As String = Split(Replace(stOBSAH, vbCr, ""), vbLf)
         For Each stRAD As String In arRADKY
@@ -312,7 +309,7 @@ Partial Public Class frmMDIvaluBets
             modKurzyRutiny.FceDejBaseShowTypKurViceEX(CType(inTYP_KURZ, modKurzyRutiny.ENtk), stZvolTYP_KURZ_A, stZvolTYP_KURZ_B, CType(-1, modKurzyRutiny.ENtk), CType(-1, modKurzyRutiny.ENtk), CType(-1, modKurzyRutiny.ENtk))
             modKurzyRutiny.FceDejBaseShowTypKurViceEX(CType(inTYP_KURZ2, modKurzyRutiny.ENtk), stZvolTYP_KURZ_C, stZvolTYP_KURZ_B, CType(-1, modKurzyRutiny.ENtk), CType(-1, modKurzyRutiny.ENtk), CType(-1, modKurzyRutiny.ENtk))
             ' Bet A is accepted only when both types map to the same base type. Bets B and C are
-            ' then checked the same way using columns 3 and 6.
+            ' then checked the same way using columns 3 and 6, where a bet unused on both sides passes.
             If stZvolTYP_KURZ_A <> stZvolTYP_KURZ_C Then Exit Do
             ' ===========================================================================================================================
 
@@ -320,7 +317,7 @@ Partial Public Class frmMDIvaluBets
             ' --------------------------------------------------------------------
             inTYP_KURZ = arSaveTypKurzu(inIND, 1)
             inTYP_KURZ2 = arImpTexty(inPOZIC, 3)
-            If inTYP_KURZ <= 0 Or inTYP_KURZ2 <= 0 Then Exit Do
+            If (inTYP_KURZ <= 0) <> (inTYP_KURZ2 <= 0) Then Exit Do
             ' ===========================================================================================================================
             modKurzyRutiny.FceDejBaseShowTypKurViceEX(CType(inTYP_KURZ, modKurzyRutiny.ENtk), stZvolTYP_KURZ_A, stZvolTYP_KURZ_B, CType(-1, modKurzyRutiny.ENtk), CType(-1, modKurzyRutiny.ENtk), CType(-1, modKurzyRutiny.ENtk))
             modKurzyRutiny.FceDejBaseShowTypKurViceEX(CType(inTYP_KURZ2, modKurzyRutiny.ENtk), stZvolTYP_KURZ_C, stZvolTYP_KURZ_B, CType(-1, modKurzyRutiny.ENtk), CType(-1, modKurzyRutiny.ENtk), CType(-1, modKurzyRutiny.ENtk))
@@ -328,7 +325,7 @@ Partial Public Class frmMDIvaluBets
             ' ===========================================================================================================================
             inTYP_KURZ = arSaveTypKurzu(inIND, 2)
             inTYP_KURZ2 = arImpTexty(inPOZIC, 6)
-            If inTYP_KURZ <= 0 Or inTYP_KURZ2 <= 0 Then Exit Do
+            If (inTYP_KURZ <= 0) <> (inTYP_KURZ2 <= 0) Then Exit Do
             ' ===========================================================================================================================
             modKurzyRutiny.FceDejBaseShowTypKurViceEX(CType(inTYP_KURZ, modKurzyRutiny.ENtk), stZvolTYP_KURZ_A, stZvolTYP_KURZ_B, CType(-1, modKurzyRutiny.ENtk), CType(-1, modKurzyRutiny.ENtk), CType(-1, modKurzyRutiny.ENtk))
             modKurzyRutiny.FceDejBaseShowTypKurViceEX(CType(inTYP_KURZ2, modKurzyRutiny.ENtk), stZvolTYP_KURZ_C, stZvolTYP_KURZ_B, CType(-1, modKurzyRutiny.ENtk), CType(-1, modKurzyRutiny.ENtk), CType(-1, modKurzyRutiny.ENtk))

@@ -52,7 +52,7 @@ Partial Module modKurzyRutinyPlus
         ' does; each usable odds becomes a row: 0 type "000", 1 bookmaker, 2 its index, 3 odds, 4 net
         ' odds "000.000".
         loWcTAB = wcTAB.FindSR(2, loWcTAB_SeZa)
-        Do While loWcTAB >= 0 AndAlso loWcTAB < wcTAB.CountSR AndAlso CLng(wcTAB(2, loWcTAB)) = loWcTAB_SeZa
+        Do While loWcTAB >= 0 AndAlso loWcTAB < wcTAB.CountSR AndAlso wcTAB(2, loWcTAB) = CStr(loWcTAB_SeZa)
             stIND_BOOK_Stake4 = Mid(wcTAB(0, loWcTAB), 1, 4)
             shIND_TYP_Kurzu = CShort(wcTAB(1, loWcTAB))
             FceSingleTryParseOK(wcTAB(3, loWcTAB), sgKurzHRU, 0)

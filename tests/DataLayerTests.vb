@@ -86,8 +86,8 @@ Public Class DataLayerTests
             frmSta.DataGridView1.CurrentCell = frmSta.DataGridView1.Rows(Array.IndexOf(FceSloupec(frmSta.DataGridView1, 0), "CZE")).Cells(0)
             frmSta.butDetail.PerformClick()
             Application.DoEvents()
-            Dim g = MyProject.Forms.frmMDIsouMuzDet.DataGridView1
-            Console.WriteLine(String.Join("|", FceSloupec(g, 0)) & " / " & String.Join("|", FceSloupec(g, 1)) & " / " & String.Join("|", FceSloupec(g, 2)))
+            ' A header row for the competition, then its three teams.
+            Assert.Equal({"====", "  1.", "  2.", "  3."}, FceSloupec(MyProject.Forms.frmMDIsouMuzDet.DataGridView1, 1))
         Finally
             For Each f As Form In frmP.MdiChildren
                 f.Close()

@@ -17,6 +17,7 @@ Public Class DownloadTests
         Assert.True(File.Exists(stExe), "build the stand-in first: " & stExe)
         Dim prc As Process = Process.Start(New ProcessStartInfo("mono", """" & stExe & """ " & inPort) With {.UseShellExecute = False, .RedirectStandardOutput = True})
         prc.BeginOutputReadLine()
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub(o, e) If Not prc.HasExited Then prc.Kill()
         Dim stProxy As String = "http://127.0.0.1:" & inPort
         Environment.SetEnvironmentVariable("http_proxy", stProxy)
         ' Mono reads http_proxy once; an earlier test may already have made a web request.

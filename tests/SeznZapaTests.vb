@@ -5,7 +5,8 @@ Imports ZalteVik.My
 ''' <summary>
 ''' The match list frmMDIseznZapa as the five menu jobs open it (Aktuální kurzy › Seznam zápasů, › Kurzy
 ''' pro zápasy; Výhodné sázky › pro zápas; Jisté sázky › Download + … pro zápas, › Výpočet pro zápas),
-''' filled from a fresh test database; the list's Shown reads the competition index from the stand-in.
+''' filled from a fresh test database; the list's Shown reads the competition index from the stand-in
+''' (http_proxy, set by tests/run).
 ''' </summary>
 Public Class SeznZapaTests
 
@@ -35,8 +36,9 @@ Public Class SeznZapaTests
         Using con As New SQLiteConnection(stConnectionString_ZalteVikSQLiAktualni)
             con.Open()
             For i As Integer = 1 To inKURZU
-                Dim cmd As New SQLiteCommand("INSERT INTO ListOdds (stEvent_ID, stSaKa4, byIdent, stKurz01, stKurz02, stKurz03, daLastWri) " &
-                                             "VALUES (@ev, @sk, 0, '1.95', '3.60', '4.10', @da)", con)
+                Dim cmd As New SQLiteCommand("INSERT INTO ListOdds (stEvent_ID, stEvent_IDsaka, stSaKa4, byIdent, " &
+                    String.Join(", ", Enumerable.Range(1, 18).Select(Function(k) "stKurz" & k.ToString("00"))) & ", daLastWri, boAmeInv, stSour2) " &
+                    "VALUES (@ev, @ev, @sk, 0, '1.95', '3.60', '4.10'" & String.Concat(Enumerable.Repeat(", ''", 15)) & ", @da, 0, 'ZV')", con)
                 cmd.Parameters.AddWithValue("@ev", stEventID)
                 cmd.Parameters.AddWithValue("@sk", If(i = 1, "PINA", "B365"))
                 cmd.Parameters.AddWithValue("@da", Now)
@@ -45,11 +47,9 @@ Public Class SeznZapaTests
         End Using
     End Sub
 
-    ''' <summary>Runs one match-list job: stand-in, fresh DB, matches, then the test body with the list.</summary>
+    ''' <summary>Runs one match-list job: fresh DB, matches, the menu handler, then the test body with the list.</summary>
     Private Shared Sub SubSeznam(enZDROJ As frmZalteVikDown.enKurzyDowSlowTurboTyp, stMENU As String, akce As Action(Of frmMDIseznZapa, Long, Long))
         Dim hlidac = StartTests.Watchdog(180)
-        Dim prxPuvodni As Net.IWebProxy = Net.WebRequest.DefaultWebProxy
-        Dim prcWebHosts = CType(GetType(DownloadTests).GetMethod("FceStartWebHosts", BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, Nothing), Process)
         Dim frmP = MyProject.Forms.frmMDIparent
         Dim enPuvodni = MyProject.Forms.frmZalteVikDown.enKurzyDowSlowTurboAkt
         Try
@@ -71,9 +71,6 @@ Public Class SeznZapaTests
                 f.Close()
             Next
             MyProject.Forms.frmZalteVikDown.enKurzyDowSlowTurboAkt = enPuvodni
-            prcWebHosts.Kill()
-            Environment.SetEnvironmentVariable("http_proxy", Nothing)
-            Net.WebRequest.DefaultWebProxy = prxPuvodni
             hlidac.Cancel()
         End Try
     End Sub
@@ -99,7 +96,6 @@ Public Class SeznZapaTests
                 Assert.Equal({"Arsenal v Chelsea", "Liverpool v Manchester City"}, FceZapasy(frm))
                 ' A second click on the same "Pr" cell lowers the priority; the change goes to the database.
                 SubGrid(frm, "DataGridViewSEZA_CellMouseClick", 1, 5, 2)
-                frm.SubZapisZmen_ListMatch()
                 Dim dt As New ZalteVikSQLiDataSet.ListMatchDataTable
                 taListMatch.Fill(dt)
                 Assert.Equal(2, dt.Single(Function(r) r.idAut = loId2).shPrio)
@@ -176,7 +172,6 @@ Public Class SeznZapaTests
                         {frm.dgSubMenu, New DataGridViewCellMouseEventArgs(0, inRad, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
                     Assert.Equal(0L, loKurzu("E201"))
                     Assert.Equal(If(enCinn = 10, 1L, 0L), loKurzu("E202"))
-                    Assert.Equal(1L, loKurzu("E100"))
                     If enCinn = 10 Then SubKurzy("E201", 1)
                 Next
             End Sub)
