@@ -1,44 +1,14 @@
-Imports System.Net
 Imports ZalteVik.My
 
 ''' <summary>
 ''' Odds download (Aktuální kurzy › Download kurzů – pro Soutěž) against the stand-in web hosts of
-''' stubs/ (built by "dotnet build stubs/WebHosts.vbproj"), reached through http_proxy.
+''' stubs/, which tests/run starts and the tests reach through http_proxy.
 ''' </summary>
 Public Class DownloadTests
-
-    ''' <summary>Starts the stand-in on a free port and points the process's web requests at it.</summary>
-    Private Shared Function FceStartWebHosts() As Process
-        Dim lsn As New Sockets.TcpListener(IPAddress.Loopback, 0)
-        lsn.Start()
-        Dim inPort As Integer = CType(lsn.LocalEndpoint, IPEndPoint).Port
-        lsn.Stop()
-        Dim stExe As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "stubs", "bin", "Debug", "WebHosts.exe"))
-        Assert.True(File.Exists(stExe), "build the stand-in first: " & stExe)
-        Dim prc As Process = Process.Start(New ProcessStartInfo("mono", """" & stExe & """ " & inPort) With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        prc.BeginOutputReadLine()
-        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub(o, e) If Not prc.HasExited Then prc.Kill()
-        Dim stProxy As String = "http://127.0.0.1:" & inPort
-        Environment.SetEnvironmentVariable("http_proxy", stProxy)
-        ' Mono reads http_proxy once; an earlier test may already have made a web request.
-        WebRequest.DefaultWebProxy = New WebProxy(stProxy)
-        For i As Integer = 1 To 100
-            Try
-                Using tcp As New Sockets.TcpClient("127.0.0.1", inPort)
-                End Using
-                Exit For
-            Catch ex As Sockets.SocketException
-                Threading.Thread.Sleep(100)
-            End Try
-        Next
-        Return prc
-    End Function
 
     <Fact>
     Public Sub CompetitionDownloadStoresMatchesAndOdds()
         Dim hlidac = StartTests.Watchdog(120)
-        Dim prxPuvodni As IWebProxy = WebRequest.DefaultWebProxy
-        Dim prcWebHosts As Process = FceStartWebHosts()
         Try
             MyProject.Forms.frmMDIparent.Show()
             TestProgram.FceNovaTestDB()
@@ -87,9 +57,6 @@ Public Class DownloadTests
             Next
             frm.Close()
         Finally
-            prcWebHosts.Kill()
-            Environment.SetEnvironmentVariable("http_proxy", Nothing)
-            WebRequest.DefaultWebProxy = prxPuvodni
             hlidac.Cancel()
         End Try
     End Sub
