@@ -187,14 +187,14 @@ Partial Class frmMDIoddsZobrExch
         '
         'SgOddBACDataGridViewTextBoxColumn
         '
-        Me.SgOddBACDataGridViewTextBoxColumn.DataPropertyName = "sgOddBAC"
+        Me.SgOddBACDataGridViewTextBoxColumn.DataPropertyName = "stOddBAC"
         Me.SgOddBACDataGridViewTextBoxColumn.HeaderText = "Kurz BAC"
         Me.SgOddBACDataGridViewTextBoxColumn.Name = "SgOddBACDataGridViewTextBoxColumn"
         Me.SgOddBACDataGridViewTextBoxColumn.Width = 78
         '
         'SgOddLAYDataGridViewTextBoxColumn
         '
-        Me.SgOddLAYDataGridViewTextBoxColumn.DataPropertyName = "sgOddLAY"
+        Me.SgOddLAYDataGridViewTextBoxColumn.DataPropertyName = "stOddLAY"
         Me.SgOddLAYDataGridViewTextBoxColumn.HeaderText = "Kurz LAY"
         Me.SgOddLAYDataGridViewTextBoxColumn.Name = "SgOddLAYDataGridViewTextBoxColumn"
         Me.SgOddLAYDataGridViewTextBoxColumn.Width = 78

@@ -259,6 +259,18 @@ Public Class frmMDIoddsZobrExch
 
     End Sub
 
+    ''' <summary>
+    ''' The BAC and LAY columns are bound to the odds as OddsExch stores them (FKK text); they show
+    ''' the odds value.
+    ''' </summary>
+    Private Sub DataGridView1_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles DataGridView1.CellFormatting
+        If e.ColumnIndex <> SgOddBACDataGridViewTextBoxColumn.Index And e.ColumnIndex <> SgOddLAYDataGridViewTextBoxColumn.Index Then Exit Sub
+        If TypeOf e.Value Is String Then
+            e.Value = FceNumToStr3N(FceDekodKurz(e.Value))
+            e.FormattingApplied = True
+        End If
+    End Sub
+
     Private Sub FrmMDIoddsZobrExch_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then dgSubMenu.Visible = False
     End Sub

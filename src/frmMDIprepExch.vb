@@ -167,7 +167,8 @@ Public Class frmMDIprepExch
     ''' </summary>
     Private Sub SubButShow_Click()
         Dim stKomis As String
-        stKomis = cmbProcKomis.Text
+        ' The list items are written with a comma; the decimal separator of this PC is put in.
+        stKomis = Replace(cmbProcKomis.Text, chOddelDMer, chOddelDMok)
         Dim dsKOMIS As Single
         If Not FceSingleTryParseOK(stKomis, dsKOMIS, 0) Then
             MsgBox(FceTextJA("Nesprávná hodnota") & " !!!", vbCritical, stTitlePrepExch)

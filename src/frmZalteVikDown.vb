@@ -883,7 +883,7 @@ dat3:
                         wcTabSeZa.SUffic_PR(2, loDelWcTabZa) = staSpo3 & "|" & staSta3 & "|" & Mid(staSou5 & "     ", 1, 5) & "|" & staWom3
                         wcTabSeZa.SUffic_PR(3, loDelWcTabZa) = ""
                         wcTabSeZa.SUffic_PR(4, loDelWcTabZa) = staKodZasKon
-                        wcTabSeZa.SUffic_PR(5, loDelWcTabZa) = Format(daMatchStart, "dd.MM.yyyy HH:mm")
+                        wcTabSeZa.SUffic_PR(5, loDelWcTabZa) = Format(daMatchStart, "yyyy-MM-dd HH:mm")
                         wcTabSeZa.SUffic_PR(6, loDelWcTabZa) = staPopisZap
                         wcTabSeZa.SUffic_PR(7, loDelWcTabZa) = staHomeNewName
                         wcTabSeZa.SUffic_PR(8, loDelWcTabZa) = staAwayNewName

@@ -1736,7 +1736,7 @@ Public Class frmZalteVikImpo
         Dim stU_KurzKOD As String
 
         ' Navratova hodnota 
-        Dim loIdAutZapas As Int64
+        Dim loIdAutZapas As Int64?
 
         ' Searches for the match in up to ten steps, each looser than the one before, and stops at
         ' the first positive ID. shUROVshody_Back gets the step number, or 99 when every step
@@ -1895,7 +1895,7 @@ Public Class frmZalteVikImpo
                 stPopMatch_BACK = ""
                 daDATcas_BACK = daDAT_CASin
 
-                FceSpoStaSouZapasToIdAut = loIdAutZapas
+                FceSpoStaSouZapasToIdAut = If(loIdAutZapas, 0)
                 Exit Function
             Else
                 shStep = shStep + 1

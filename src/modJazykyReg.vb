@@ -412,6 +412,9 @@ Module modJazykyReg
             ' turns that into the error message and a Nothing result.
             rk = Registry.CurrentUser.OpenSubKey(stVETEV, True)
             rk.SetValue(stJmeno_HOD, stRet_HOD)
+            ' Closing the key writes the value out at once (Mono saves registry keys later otherwise, too late
+            ' for a value written just before End).
+            rk.Close()
             st = stRet_HOD
         Catch
             MsgBox(FceTextJA("Neúspěšný zápis/přepis parametru") & " " & stJmeno_HOD & " " & FceTextJA("v klíči registru HKEY_CURRENT_USER") & " : " & stVETEV, MsgBoxStyle.Critical)

@@ -43,6 +43,8 @@ Public Class DownloadTests
                 taListMatch.Fill(dtZapasy)
                 Assert.Equal({"Arsenal v Chelsea", "Liverpool v Manchester City"}, dtZapasy.AsEnumerable().Select(Function(r) r.stMatch50).OrderBy(Function(s) s).ToArray())
                 Assert.All(dtZapasy, Sub(r) Assert.Equal("FOO|ENG|1.L  |M", r.stSpo3Sta3Sou5Wom3))
+                ' The plain match list shows matches with at least 0 odds counted.
+                Assert.All(dtZapasy, Sub(r) Assert.False(r.IsloPocOddsBookOrExchNull()))
 
                 Dim dtKurzy As New ZalteVikSQLiDataSet.ListOddsDataTable
                 taListOdds.FillByOddsWhere_stEventIDbefaANDstSaKa4EQ(dtKurzy, "E201", "PINA")
