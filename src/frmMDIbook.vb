@@ -189,7 +189,10 @@ Public Class frmMDIbook
   '-------------------------
   BookTableAdapter1.Connection.ConnectionString = stConnectionString_ZalteVikSQLiAktualni
   '------------------------------------
+  ' Under Mono the grid's new row takes the rows a Fill adds unless it is off during the Fill.
+  DataGridViewBOOK.AllowUserToAddRows = False
   BookTableAdapter1.FillBy_Def_stBook4(ZalteVikSQLiDataSet.Book)
+  DataGridViewBOOK.AllowUserToAddRows = True
   inBOOKPOC = ZalteVikSQLiDataSet.Book.Count
   '-------------------------
   Me.ShowIcon = False
@@ -241,6 +244,8 @@ Public Class frmMDIbook
     Exit Sub
    End If
   End If
+  ' Mono clears the grid rows when it disposes the closed form; RowsRemoved must not save that.
+  If Not e.Cancel Then boFormNaplnen = False
   '--------------
  End Sub
  '-----------------------------------
@@ -808,6 +813,7 @@ Public Class frmMDIbook
   ' Import replaces the table rather than merging into it. The refill then shows the now empty
   ' table until the inserts are done.
   BookTableAdapter1.DeleteQuery_ALL()
+  DataGridViewBOOK.AllowUserToAddRows = False
   BookTableAdapter1.FillBy_Def_stBook4(ZalteVikSQLiDataSet.Book)
   '----------------------
   stBook4 = "" : stBookName = "" : stBookTax = "" : stBookCur = ""
@@ -848,6 +854,7 @@ Public Class frmMDIbook
   End While
   '-------------------
   BookTableAdapter1.FillBy_Def_stBook4(ZalteVikSQLiDataSet.Book)
+  DataGridViewBOOK.AllowUserToAddRows = True
   ' The grid is reloaded from the database. The flags are reset afterwards, so the imported list
   ' counts as unchanged.
   DataGridViewBOOK.Refresh()
@@ -998,7 +1005,7 @@ Public Class frmMDIbook
    If lnID_ODB_777 <= 0 Then
    ElseIf lnID_ODB_777 > 0 Then
     Try
-     taBook.DeleteQuery_ALL()
+     taBook.DeleteQueryWHERE_idAut(lnID_ODB_777)
     Catch ex As Exception
      If modDatabase.boVyvojProstr Then Stop
     End Try

@@ -235,6 +235,14 @@ Public Class frmMDIcurr
         End If
     End Sub
     ''' <summary>
+    ''' Mono validates every box when a form closes (.NET only the active one), so the empty boxes of
+    ''' a missing fourth currency would stop every close with a message; each box is validated
+    ''' when it is left.
+    ''' </summary>
+    Public Overrides Function ValidateChildren() As Boolean
+        Return True
+    End Function
+    ''' <summary>
     ''' Clears boZmenaCurr after the user confirms, so the FormClosing raised by Close does not ask
     ''' a second time.
     ''' </summary>

@@ -134,6 +134,7 @@ Partial Class frmMDIeviSureBets
         '
         'DataGridViewSureBetsA
         '
+        Me.DataGridViewSureBetsA.AllowUserToAddRows = False
         Me.DataGridViewSureBetsA.AutoGenerateColumns = False
         Me.DataGridViewSureBetsA.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridViewSureBetsA.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.COLstEvent_ID, Me.COLdaDateTimeMatchUser, Me.COLstLeague50, Me.COLstMatch50, Me.COLinDavkaKomb, Me.COLdaDateTimeMatchVyp, Me.COLsgKoefReturnMAX, Me.COLsgKoefReturnMaxN, Me.COLsgKoefReturnMax1, Me.COLsgKoefReturnMax0, Me.COLidAut, Me.COLstTypKomb, Me.COLstSpo3Sta3Sou5Wom3, Me.COLdaDateTimeMatchGMT, Me.COLidAutListMatch, Me.COLstParVyp})
@@ -596,6 +597,7 @@ Partial Class frmMDIeviSureBets
         '
         'DataGridViewSureBetsB
         '
+        Me.DataGridViewSureBetsB.AllowUserToAddRows = False
         Me.DataGridViewSureBetsB.AutoGenerateColumns = False
         Me.DataGridViewSureBetsB.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridViewSureBetsB.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.COLstTypKurTexA, Me.COLstTypKurTexB, Me.COLstTypKurTexC, Me.COLstTypKurTexD, Me.COLst_BL_01nA, Me.COLst_BL_abcd, Me.COLsgKoefReturn, Me.sgKoefReturn0, Me.COLidAutB, Me.COLstEvent_IDb, Me.COLidAutSureBetsA, Me.COLshTypKurNumA, Me.COLshTypKurNumB, Me.COLshTypKurNumC, Me.COLshTypKurNumD})

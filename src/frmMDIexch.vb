@@ -225,7 +225,10 @@ Public Class frmMDIexch
 
         'aby uz nedelal dotazy VS studio-designer :
         ExchTableAdapter.Connection.ConnectionString = stConnectionString_ZalteVikSQLiAktualni
+        ' Under Mono the grid's new row takes the rows a Fill adds unless it is off during the Fill.
+        DataGridViewEXCH.AllowUserToAddRows = False
         ExchTableAdapter.FillBy_Def_stExch4(Me.ZalteVikSQLiDataSet.Exch)
+        DataGridViewEXCH.AllowUserToAddRows = True
 
         Dim inPOCUDAJ As Long
 
@@ -286,6 +289,8 @@ Public Class frmMDIexch
                 Exit Sub
             End If
         End If
+        ' Mono clears the grid rows when it disposes the closed form; RowsRemoved must not save that.
+        If Not e.Cancel Then boFormNaplnen = False
 
     End Sub
 
@@ -898,6 +903,7 @@ Public Class frmMDIexch
         ' The whole table is deleted before any line is inserted, so an import replaces all
         ' exchanges rather than merging them.
         taExch.DeleteQuery_ALL()
+        DataGridViewEXCH.AllowUserToAddRows = False
         taExch.FillBy_Def_stExch4(Me.ZalteVikSQLiDataSet.Exch)
 
         stEXCH4 = ""
@@ -954,6 +960,7 @@ Public Class frmMDIexch
             Me.DataGridViewEXCH.Refresh()
 
         Loop
+        DataGridViewEXCH.AllowUserToAddRows = True
 
         boFormNaplnen = True
         ' The database now matches the grid, so nothing is pending.
@@ -1179,7 +1186,7 @@ Public Class frmMDIexch
                 If inExchIdDb > 0 Then
 
                     Try
-                        taExch.DeleteQuery_ALL()
+                        taExch.DeleteQueryWHERE_idAut(inExchIdDb, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
                     Catch ex As Exception
                         If boVyvojProstr Then
                             System.Diagnostics.Debugger.Break()

@@ -336,12 +336,11 @@ Partial Public Class frmMDIsureBets
         Dim stMatchStartDatCasCELY As String
         ' A. CELKOVÁ INFO O ZÁPASU (HOME vs. AWAY)
         stMatchStartDatCasCELY = Format(Me.cmbMatchStartDatMes.SelectedIndex + 1, "00")
-        ' Gives text like "dd.MM.yyyy HH:mm". The month is padded to two digits, so SelectedIndex
-        ' 2 becomes "03".
-        stMatchStartDatCasCELY = Me.txtMatchStartDatDD.Text & "." & stMatchStartDatCasCELY & "." & Me.txtMatchStartDatYYYY.Text _
+        ' Gives text like "yyyy-MM-dd HH:mm", which CDate reads in any culture. The month is padded
+        ' to two digits, so SelectedIndex 2 becomes "03".
+        stMatchStartDatCasCELY = Me.txtMatchStartDatYYYY.Text & "-" & stMatchStartDatCasCELY & "-" & Me.txtMatchStartDatDD.Text _
                         & " " & Me.txtMatchStartCasHH.Text & ":" & Me.txtMatchStartCasMM.Text
-        ' CDate parses using the current culture and throws InvalidCastException if the assembled
-        ' text is not a valid date.
+        ' CDate throws InvalidCastException if the assembled text is not a valid date.
         frmMDIeviSazek.daMatchStart_ES = CDate(stMatchStartDatCasCELY)
         frmMDIeviSazek.stLeague50_ES = Me.txtLeague50.Text
         frmMDIeviSazek.stMatchDescr_ES = Me.txtMatchDescr.Text

@@ -163,6 +163,7 @@ Partial Class frmMDIvstuKoKu
     '
     'DataGridViewVSTUKO
     '
+    Me.DataGridViewVSTUKO.AllowUserToAddRows = False
     Me.DataGridViewVSTUKO.AutoGenerateColumns = False
     Me.DataGridViewVSTUKO.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
     Me.DataGridViewVSTUKO.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.StOddADataGridViewTextBoxColumn, Me.StOddBDataGridViewTextBoxColumn, Me.StOddCDataGridViewTextBoxColumn, Me.StOddDDataGridViewTextBoxColumn, Me.COLst_BL_abcd, Me.stKoefZlod, Me.stKoefZlod0, Me.idAut})

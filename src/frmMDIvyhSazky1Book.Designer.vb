@@ -460,6 +460,7 @@ Partial Class frmMDIvyhSazky1Book
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.StLeague50DataGridViewTextBoxColumn, Me.StMatch50DataGridViewTextBoxColumn, Me.DaDateTimeMatchUserDataGridViewTextBoxColumn, Me.stTypKurTex, Me.StTypKurTexDataGridViewTextBoxColumn, Me.stBookVyp, Me.StKurzZobrDataGridViewTextBoxColumn, Me.SgProcNetWinDataGridViewTextBoxColumn, Me.IdAutDataGridViewTextBoxColumn, Me.IdAutListMatchDataGridViewTextBoxColumn, Me.StEventIDDataGridViewTextBoxColumn, Me.DaDateTimeMatchGMTDataGridViewTextBoxColumn, Me.ShTypKurNumDataGridViewTextBoxColumn, Me.SgKurzBookDataGridViewTextBoxColumn})

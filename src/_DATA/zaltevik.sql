@@ -27,10 +27,10 @@ CREATE TABLE [ValuBets1Book] (idAut INTEGER PRIMARY KEY AUTOINCREMENT, stEvent_I
 CREATE VIEW View_ListMatch_OddsExch1 AS SELECT lm.stEvent_ID, lm.stSport3, lm.stLeague50, lm.stMatch50, lm.daDateTimeMatchUser, oe.idAut, oe.idAutListMatch, oe.stExch4, oe.inTypKurNum, oe.stTypKurTex16, oe.sgAmoBAC, oe.sgAmoLAY, NULL AS sgAmoBAC1, NULL AS sgAmoLAY1, NULL AS sgAmoBAC2, NULL AS sgAmoLAY2, oe.stCur, oe.stSour2, oe.stOddBAC, NULL AS stOddBAC1, NULL AS stOddBAC2, oe.stOddLAY, NULL AS stOddLAY1, NULL AS stOddLAY2 FROM OddsExch oe JOIN ListMatch lm ON lm.idAut = oe.idAutListMatch;
 CREATE VIEW View_ListMatch_ListOdds1 AS SELECT lm.stEvent_ID AS [stEvent_ID], lm.stSport3 AS [stSport3], lm.stLeague50 AS [stLeague50], lm.stMatch50 AS [stMatch50], lm.daDateTimeMatchUser AS [daDateTimeMatchUser], oe.idAut AS [idAut], oe.idAutListMatch AS [idAutListMatch], oe.stExch4 AS [stExch4], oe.inTypKurNum AS [inTypKurNum], oe.stTypKurTex16 AS [stTypKurTex16], oe.stOddBAC AS [stOddBAC], oe.sgAmoBAC AS [sgAmoBAC], oe.stOddLAY AS [stOddLAY], oe.sgAmoLAY AS [sgAmoLAY], NULL AS [stOddBAC1], NULL AS [sgAmoBAC1], NULL AS [stOddLAY1], NULL AS [sgAmoLAY1], NULL AS [stOddBAC2], NULL AS [sgAmoBAC2], NULL AS [stOddLAY2], NULL AS [sgAmoLAY2], oe.stCur AS [stCur], oe.stSour2 AS [stSour2] FROM OddsExch oe JOIN ListMatch lm ON lm.idAut = oe.idAutListMatch;
 -- Start rows: program version and first odds type (_Ver row 1; 1234567890 = no download yet), the three currencies
--- with their EUR rates (dbRate_0..2 = the cross rates the currency form shows), one exchange and one bookmaker.
+-- with their EUR rates (dbRate_0..2 = the cross rates the currency form shows) and the unset fourth one (???), one exchange and one bookmaker.
 INSERT INTO _Ver(idAut,stVer,inTypKurzuPrv,stInfoDealer,stRezerva,stInfoProgram) VALUES (1,'01.3.6',38,'1234567890','','1234567890');
 INSERT INTO Curr(idAut,boCurrOpt,stCurr,dbRateFromEur,dbRate_0,dbRate_1,dbRate_2) VALUES
-  (1,1,'EUR',1.0,0.9091,1.1765,0),(2,0,'USD',1.1,1.2941,0,0),(3,0,'GBP',0.85,0.7727,0,0);
+  (1,1,'EUR',1.0,0.9091,1.1765,0),(2,0,'USD',1.1,1.2941,0,0),(3,0,'GBP',0.85,0.7727,0,0),(4,0,'???',0,0,0,0);
 INSERT INTO Exch(stExch4,stExchName,stExchCur,stExchCur1ch,dbExchTax,boExchAkt,boExchDef,dbExchMin,inExchPrio)
   VALUES ('BEFA','BetFair','EUR',' ',5,1,1,0,0);
 INSERT INTO Book(stBook4,stBookName,stBookCur,stBookCur1ch,dbBookTax,boBookAkt,boBookDef,dbBookMin,inBookPrio,boBookMY,boBookSource1,boBookSource2,boBookSource3)
