@@ -44,7 +44,7 @@ Partial Public Class frmMDIeviSureBets
                     stLeague50savA = ""
                 End Try
                 Try
-                    stDD_MM_YYYY_HH_MMuserSavA = CStr(.CurrentRow.Cells("COLdaDateTimeMatchUser").Value)
+                    stDD_MM_YYYY_HH_MMuserSavA = Format(.CurrentRow.Cells("COLdaDateTimeMatchUser").Value, "dd.MM.yyyy HH:mm")
                 Catch ex As Exception
                     If boVyvojProstr Then Stop
                     stDD_MM_YYYY_HH_MMuserSavA = ""

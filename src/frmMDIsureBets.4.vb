@@ -1,6 +1,15 @@
 Partial Public Class frmMDIsureBets
     Inherits System.Windows.Forms.Form
 
+    ''' <summary>
+    ''' Mono validates every box when a form closes (.NET only the active one), so the empty odds
+    ''' boxes of unused bets would stop every close with a message; each box is validated when it
+    ''' is left.
+    ''' </summary>
+    Public Overrides Function ValidateChildren() As Boolean
+        Return True
+    End Function
+
     Private Sub SubMoveResize()
         Dim inWidthToDo_notNeg As Integer
         Dim inHeightToDo_notNeg As Integer

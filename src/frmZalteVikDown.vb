@@ -569,7 +569,7 @@ test3:
             If staCasOd < staCasAkt Then
                 Try
                     staDATumCAS = Format(Now, "dd.MM.yyyy") & " " & staCasOd
-                    Dim daDATumCAS As Date = CDate(staDATumCAS)
+                    Dim daDATumCAS As Date = Date.ParseExact(staDATumCAS, "dd.MM.yyyy H:m", Globalization.CultureInfo.InvariantCulture)
                     If daDATumCAS > Now - TimeSpan.FromMinutes(30) Then _
                        staDATumCAS = Format(Now, "dd.MM.yyyy HH:mm") : GoTo dat3
                 Catch exCONV As Exception : If boVyvojProstr Then Stop
@@ -593,7 +593,7 @@ dat3:
         Dim daDatCasMIN As Date
         Try
             ' If the built text is not a valid date, the current time is used.
-            daDatCasMIN = CDate(staDATumCAS)
+            daDatCasMIN = Date.ParseExact(staDATumCAS, "dd.MM.yyyy H:m", Globalization.CultureInfo.InvariantCulture)
         Catch ex As Exception : If boVyvojProstr Then Stop
             daDatCasMIN = Now
         End Try
