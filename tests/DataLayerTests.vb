@@ -72,9 +72,8 @@ Public Class DataLayerTests
         Try
             frmP.Show()
             For Each stMENU In {"MenuStatyEUR", "MenuSoutTeamFOO"}
-                frmP.GetType().GetMethod(stMENU & "_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frmP, {frmP, EventArgs.Empty})
+                SubMenu(stMENU)
             Next
-            Application.DoEvents()
             Dim frmSta = MyProject.Forms.frmMDIstates
             Assert.Contains("CZE", FceSloupec(frmSta.DataGridView1, 0))
             Assert.DoesNotContain("USA", FceSloupec(frmSta.DataGridView1, 0))

@@ -9,18 +9,6 @@ Imports ZalteVik.My
 ''' </summary>
 Public Class SettingsTests
 
-    Private Shared Sub SubMenu(stMENU As String)
-        Dim frmP = MyProject.Forms.frmMDIparent
-        frmP.GetType().GetMethod(stMENU & "_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frmP, {frmP, EventArgs.Empty})
-        Application.DoEvents()
-    End Sub
-
-    Private Shared Sub SubZavri()
-        For Each f As Form In MyProject.Forms.frmMDIparent.MdiChildren
-            f.Close()
-        Next
-    End Sub
-
     ''' <summary>Opens a modal dialog through its menu and runs akce once boPripraven says it is shown; then closes it.</summary>
     Private Shared Sub SubDialog(stMENU As String, frm As Form, boPripraven As Func(Of Boolean), akce As Action)
         Dim chyba As Runtime.ExceptionServices.ExceptionDispatchInfo = Nothing
@@ -81,7 +69,7 @@ Public Class SettingsTests
             Assert.Equal("CZK", dt.Single(Function(r) r.idAut = 4).stCurr)
             Assert.Equal(25.0, dt.Single(Function(r) r.idAut = 4).dbRateFromEur, 3)
         Finally
-            SubZavri()
+            SubZavriOkna()
             hlidac.Cancel()
         End Try
     End Sub
@@ -107,7 +95,7 @@ Public Class SettingsTests
             Assert.Equal("0.04", frm.txtKurzCU4toEUR.Text)
             frm.Dispose()
         Finally
-            SubZavri()
+            SubZavriOkna()
             hlidac.Cancel()
         End Try
     End Sub
@@ -195,7 +183,7 @@ Public Class SettingsTests
             frmDet.optSPOhoc.Checked = True
             Assert.Equal({"CZECH EXTRALIGA", "Kometa Brno", "Ocelari Trinec", "Sparta Prague"}, FceSloupec(frmDet.DataGridView1, 2))
         Finally
-            SubZavri()
+            SubZavriOkna()
             hlidac.Cancel()
         End Try
     End Sub
@@ -209,7 +197,7 @@ Public Class SettingsTests
             Dim dg = MyProject.Forms.frmMDIsouMuz.DataGridView1
             Assert.Equal({"CZE,ELH", "SWE,SHL", "USA,NHL"}, FceSloupec(dg, 0))
             Assert.Equal({"3", "1", "2"}, FceSloupec(dg, 2))
-            SubZavri()
+            SubZavriOkna()
             SubMenu("MenuSoutTeamFOO")
             dg = MyProject.Forms.frmMDIsouMuz.DataGridView1
             Assert.Equal("3", FceSloupec(dg, 2)(Array.IndexOf(FceSloupec(dg, 0), "ENG,PREM")))
@@ -218,7 +206,7 @@ Public Class SettingsTests
             Application.DoEvents()
             Assert.Equal({"PREMIER LEAGUE", "Arsenal", "Chelsea", "Liverpool"}, FceSloupec(MyProject.Forms.frmMDIsouMuzDet.DataGridView1, 2))
         Finally
-            SubZavri()
+            SubZavriOkna()
             hlidac.Cancel()
         End Try
     End Sub

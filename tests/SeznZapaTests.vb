@@ -61,8 +61,7 @@ Public Class SeznZapaTests
             FceZapas("E100", "Everton v Fulham", Now.AddDays(-2), 1)
 
             ' The menu item's own handler (items hidden for the other odds source cannot be clicked).
-            frmP.GetType().GetMethod(stMENU & "_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frmP, {frmP, EventArgs.Empty})
-            Application.DoEvents()
+            SubMenu(stMENU)
             Dim frm = MyProject.Forms.frmMDIseznZapa
             Assert.True(frm.Visible)
             akce(frm, loId1, loId2)

@@ -10,12 +10,6 @@ Imports ZalteVik.My
 ''' </summary>
 Public Class SureBetsTests
 
-    Private Shared Sub SubMenu(stMENU As String)
-        Dim frmP = MyProject.Forms.frmMDIparent
-        frmP.GetType().GetMethod(stMENU & "_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frmP, {frmP, EventArgs.Empty})
-        Application.DoEvents()
-    End Sub
-
     Private Shared Function FceTab(stSQL As String) As DataTable
         Dim dt As New DataTable
         Using da As New SQLiteDataAdapter(stSQL, stConnectionString_ZalteVikSQLiAktualni)

@@ -1,3 +1,6 @@
+Imports System.Reflection
+Imports ZalteVik.My
+
 ''' <summary>
 ''' Shared test helper: gives a test its own copy of the shipped database (the program folder of the
 ''' tests is their output folder, as the build lays out _DATA there) and points the program's module
@@ -28,4 +31,18 @@ Public Module TestProgram
         taValuBets1Book.Connection.ConnectionString = stConnectionString_ZalteVikSQLiAktualni
         Return stPath
     End Function
+
+    ''' <summary>Runs the main window's handler stMENU & "_Click", as a click on that menu item does.</summary>
+    Public Sub SubMenu(stMENU As String)
+        Dim frmP = MyProject.Forms.frmMDIparent
+        frmP.GetType().GetMethod(stMENU & "_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frmP, {frmP, EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Closes the main window's child windows.</summary>
+    Public Sub SubZavriOkna()
+        For Each f As Form In MyProject.Forms.frmMDIparent.MdiChildren
+            f.Close()
+        Next
+    End Sub
 End Module

@@ -8,11 +8,6 @@ Imports ZalteVik.My
 ''' </summary>
 Public Class ToolsTests
 
-    Private Shared Sub SubMenu(stHandler As String)
-        GetType(frmMDIparent).GetMethod(stHandler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(MyProject.Forms.frmMDIparent, {Nothing, EventArgs.Empty})
-        Application.DoEvents()
-    End Sub
-
     ''' <summary>A number written with the decimal separator the program found on this PC.</summary>
     Private Shared Function D(st As String) As String
         Return Replace(st, ".", modDataRutiny.chOddelDMok)
@@ -27,7 +22,7 @@ Public Class ToolsTests
             Dim stPath = Path.Combine(Path.GetTempPath(), "Juic_test.1X2")
             File.WriteAllText(stPath, "'JUIC'" & vbNewLine & "1.9;BOOK;0%" & vbNewLine & "2.1;BAC;5%" & vbNewLine & "3;LAY;2%" & vbNewLine)
             MyProject.Forms.frmMDIkoefNavr.stVstupniSouborJUIC = stPath
-            SubMenu("MenuKoefNavrat_Click")
+            SubMenu("MenuKoefNavrat")
             Dim frm = MyProject.Forms.frmMDIkoefNavr
             ' 100/1.9 + 100/(1 + 1.1*0.95) + 100/(1 + 0.5*0.98) = 168.65 -> 10000/168.65
             Assert.Equal(D("59.30") & " %", frm.labVysledek.Text)
@@ -49,7 +44,7 @@ Public Class ToolsTests
         Dim hlidac = StartTests.Watchdog(120)
         Try
             MyProject.Forms.frmMDIparent.Show()
-            SubMenu("MenuPrepKurzuSazkBurz_Click")
+            SubMenu("MenuPrepKurzuSazkBurz")
             Dim frm = MyProject.Forms.frmMDIprepExch
             frm.butShow.PerformClick()
             Dim rad = frm.dg1hruby2cisteKurzy.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(1).Value = FceNumToStr3N(3))
@@ -67,7 +62,7 @@ Public Class ToolsTests
         Dim hlidac = StartTests.Watchdog(120)
         Try
             MyProject.Forms.frmMDIparent.Show()
-            SubMenu("MenuPrepKurzuRuznForm_Click")
+            SubMenu("MenuPrepKurzuRuznForm")
             Dim frm = MyProject.Forms.frmMDIruznForm
             frm.txtKurzIN.Text = D("2.5")
             frm.butPrepocti.PerformClick()
@@ -86,7 +81,7 @@ Public Class ToolsTests
         Dim hlidac = StartTests.Watchdog(120)
         Try
             MyProject.Forms.frmMDIparent.Show()
-            SubMenu("MenuAsiaHand_Click")
+            SubMenu("MenuAsiaHand")
             Dim frm = MyProject.Forms.frmMDIasiaHand
             frm.cmbDruhKurzu.SelectedItem = "asi0:0,75 _1"
             frm.cmbVysledek.SelectedItem = "1:0"
@@ -106,7 +101,7 @@ Public Class ToolsTests
         Dim hlidac = StartTests.Watchdog(120)
         Try
             MyProject.Forms.frmMDIparent.Show()
-            SubMenu("MenuSystSazky_Click")
+            SubMenu("MenuSystSazky")
             Dim frm = MyProject.Forms.frmMDIsystSazky
             Assert.Same(MyProject.Forms.frmMDIparent, frm.MdiParent)
             frm.NumericUpDownPocSazek.Value = 6
@@ -126,7 +121,7 @@ Public Class ToolsTests
         Dim hlidac = StartTests.Watchdog(120)
         Try
             MyProject.Forms.frmMDIparent.Show()
-            SubMenu("MenuSlovnik_Click")
+            SubMenu("MenuSlovnik")
             Dim frm = MyProject.Forms.frmMDIslovnik
             Dim inRad = frm.dgJazykPrv.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(0).Value = "accumulator").Index
             GetType(frmMDIslovnik).GetMethod("dgJazykPrv_CellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, {frm.dgJazykPrv, New DataGridViewCellEventArgs(0, inRad)})
@@ -153,8 +148,8 @@ Public Class ToolsTests
                                     Next
                                 End Sub
             tm.Start()
-            SubMenu("Menu_Oprogramu_Click")
-            SubMenu("Menu_Ouzivateli_Click")
+            SubMenu("Menu_Oprogramu")
+            SubMenu("Menu_Ouzivateli")
             Assert.Contains(": " & modDatabase.stPgmVer & " (Program", stProg)
             Assert.Contains(": " & modDatabase.stMdbVer & " (Database", stProg)
             Assert.Contains(stSpecKeyREG & vbCrLf & FceTextJA("NEBYL NALEZEN !!!"), stUser)

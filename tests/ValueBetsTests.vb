@@ -13,12 +13,6 @@ Public Class ValueBetsTests
 
     Private Const stSOUTEZ As String = "FOO|ENG|1.L  |M"
 
-    Private Shared Sub SubMenu(stMENU As String)
-        Dim frmP = MyProject.Forms.frmMDIparent
-        frmP.GetType().GetMethod(stMENU & "_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frmP, {frmP, EventArgs.Empty})
-        Application.DoEvents()
-    End Sub
-
     ''' <summary>Runs a menu handler that shows a modal dialog; akce runs in the shown dialog, which then closes.</summary>
     Private Shared Sub SubMenuModalne(stMENU As String, akce As Action(Of Form))
         Dim chyba As ExceptionDispatchInfo = Nothing
@@ -38,12 +32,6 @@ Public Class ValueBetsTests
             SubMenu(stMENU)
         End Using
         If chyba IsNot Nothing Then chyba.Throw()
-    End Sub
-
-    Private Shared Sub SubZavriOkna()
-        For Each f As Form In MyProject.Forms.frmMDIparent.MdiChildren
-            f.Close()
-        Next
     End Sub
 
     ''' <summary>A match of the Premier League in ListMatch at the whole hour inHOD hours ahead (GMT); returns its idAut.</summary>
