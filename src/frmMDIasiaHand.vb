@@ -183,8 +183,6 @@ Public Class frmMDIasiaHand
             .SelectedIndex = 0
         End With
         '
-        ' The designer's odds are written with a comma; the decimal separator of this PC is put in.
-        txtKurzIN.Text = Replace(txtKurzIN.Text, chOddelDMer, chOddelDMok)
         SubVypoctiZobrVyhry()
     End Sub
 
@@ -471,8 +469,6 @@ Public Class frmMDIasiaHand
         sgVYH = 0.0
         sgVYH_Dom = 0.0
         sgVYH_Hos = 0.0
-        ' The lines are written with a comma ("0:0,5"); the decimal separator of this PC is put in.
-        stDRUH_HAND = Replace(stDRUH_HAND, chOddelDMer, chOddelDMok)
         iiPozDve = InStr(stDRUH_HAND, ":")
         If iiPozDve > 0 Then
             stHelp = Trim(Mid(stDRUH_HAND, 1, iiPozDve - 1))

@@ -167,8 +167,7 @@ Public Class frmMDIprepExch
     ''' </summary>
     Private Sub SubButShow_Click()
         Dim stKomis As String
-        ' The list items are written with a comma; the decimal separator of this PC is put in.
-        stKomis = Replace(cmbProcKomis.Text, chOddelDMer, chOddelDMok)
+        stKomis = cmbProcKomis.Text
         Dim dsKOMIS As Single
         If Not FceSingleTryParseOK(stKomis, dsKOMIS, 0) Then
             MsgBox(FceTextJA("Nesprávná hodnota") & " !!!", vbCritical, stTitlePrepExch)

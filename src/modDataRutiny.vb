@@ -57,8 +57,8 @@ Module modDataRutiny
     Public boEndDateREGok, boEndDateREGexp As Boolean    'indikuje, zda je sgERR_ch.Registrovano a zda datum neoexpirovalo
 
     ''' <summary>
-    ''' When a plain parse fails, FceSingleTryParseOK and FceDoubleTryParseOK replace every
-    ''' chOddelDMer with chOddelDMok and try again, so this pair drives the second parse attempt.
+    ''' FceSingleTryParseOK and FceDoubleTryParseOK replace every chOddelDMer with chOddelDMok
+    ''' before their first parse attempt, so this pair decides which character is read as decimal.
     ''' </summary>
     Public chOddelDMer As Char
     Public chOddelDMok As Char
@@ -712,18 +712,20 @@ FCEback:
         Return boBACK
     End Function
     ''' <summary>
-    ''' Tries three times, in order. First it parses under the current culture. Then it parses again
-    ''' after swapping chOddelDMer for chOddelDMok. Finally, an empty string is accepted as 0. Only
-    ''' the last try accepts empty input, so "" returns True, not the fallback.
+    ''' Tries three times, in order. First it parses after swapping chOddelDMer for chOddelDMok, so
+    ''' "2,70" and "2.70" both give 2.7 under either culture (a "." culture alone reads the comma
+    ''' as a thousands separator, 270). Then it parses the text as it is under the current culture.
+    ''' Finally, an empty string is accepted as 0. Only the last try accepts empty input, so ""
+    ''' returns True, not the fallback.
     ''' </summary>
     Public Function FceSingleTryParseOK(ByVal stSingle As String, ByRef sgSingle As Single, Optional ByVal sgERR As Single = 0) As Boolean
         Dim boBACK As Boolean = False
         Dim sgPOM As Single
-        If Single.TryParse(stSingle, sgPOM) Then
+        If Single.TryParse( _
+                Replace(stSingle, chOddelDMer, chOddelDMok), sgPOM) Then
             sgSingle = sgPOM
             boBACK = True
-        ElseIf Single.TryParse( _
-                Replace(stSingle, chOddelDMer, chOddelDMok), sgPOM) Then
+        ElseIf Single.TryParse(stSingle, sgPOM) Then
             sgSingle = sgPOM
             boBACK = True
         ElseIf stSingle = "" Then
@@ -735,17 +737,17 @@ FCEback:
         Return boBACK
     End Function
     ''' <summary>
-    ''' Uses the same three-step rule as FceSingleTryParseOK: a culture parse, then a parse with the
-    ''' separator swapped, then empty counted as 0 with True.
+    ''' Uses the same three-step rule as FceSingleTryParseOK: a parse with the separator swapped,
+    ''' then a culture parse of the text as it is, then empty counted as 0 with True.
     ''' </summary>
     Public Function FceDoubleTryParseOK(ByVal stDouble As String, ByRef dbDouble As Double, Optional ByVal dbERR As Single = 0) As Boolean
         Dim dbPOM As Double
         Dim boBACK As Boolean = False
-        If Double.TryParse(stDouble, dbPOM) Then
+        If Double.TryParse( _
+                Replace(stDouble, chOddelDMer, chOddelDMok), dbPOM) Then
             dbDouble = dbPOM
             boBACK = True
-        ElseIf Double.TryParse( _
-                Replace(stDouble, chOddelDMer, chOddelDMok), dbPOM) Then
+        ElseIf Double.TryParse(stDouble, dbPOM) Then
             dbDouble = dbPOM
             boBACK = True
         ElseIf stDouble = "" Then
