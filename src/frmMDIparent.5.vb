@@ -92,8 +92,6 @@ Partial Public Class frmMDIparent
     Private Sub MenuSystSazky_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuSystSazky.Click
         Dim stFRM, stSEZNFRM As String, i As Integer
 
-        frmMDIsystSazky.Show()
-
         'volá se zde prošmejdování FrmMdi instancí, které jsou již otevřeny, kvůli tomu tento cyklus
         stSEZNFRM = FceSeznFrmMDI()
 

@@ -95,7 +95,8 @@ Public Class ToolsTests
         End Try
     End Sub
 
-    ''' <summary>SYST: 3 of 6 gives C(6,3) = 20 tickets; with 1 error C(5,3) = 10 of them win.</summary>
+    ''' <summary>SYST: the first window shows its inputs on screen (not the green panel behind them); 3 of 4 gives
+    ''' C(4,3) = 4 tickets; with 1 error C(3,3) = 1 of them wins.</summary>
     <Fact>
     Public Sub SystSazkyTicketCounts()
         Dim hlidac = StartTests.Watchdog(120)
@@ -104,11 +105,16 @@ Public Class ToolsTests
             SubMenu("MenuSystSazky")
             Dim frm = MyProject.Forms.frmMDIsystSazky
             Assert.Same(MyProject.Forms.frmMDIparent, frm.MdiParent)
-            frm.NumericUpDownPocSazek.Value = 6
+            frm.Refresh()
+            Using bmp As New Bitmap(1, 1)
+                Graphics.FromImage(bmp).CopyFromScreen(frm.butShow.PointToScreen(New Point(3, 3)), Point.Empty, bmp.Size)
+                Assert.Equal(frm.butShow.BackColor.ToArgb(), bmp.GetPixel(0, 0).ToArgb())
+            End Using
+            frm.NumericUpDownPocSazek.Value = 4
             frm.NumericUpDownSazekNaTiketu.Value = 3
             frm.NumericUpDownPocChyb1.Value = 1
             frm.butShow.PerformClick()
-            Assert.Equal({"20", "10"}, {frm.txtTiketu.Text, frm.txtTiketuVyhravajicich.Text})
+            Assert.Equal({"4", "1"}, {frm.txtTiketu.Text, frm.txtTiketuVyhravajicich.Text})
             frm.Dispose()
         Finally
             hlidac.Cancel()
