@@ -157,6 +157,7 @@ Nap_1:
           stRAD = Trim(arSLO(3).ToUpper())
         End If
         SubUpdateZnamyFile_BACK(stRAD, stDirNAME_PCback, stSubDIR_INTback, loCisVER_PCback)
+        Dim stFileNAME_PCback As String = stRAD
 Nap_1_1:
         wcTabIndTxt(byTabIndTxtSlo01dirName_PC, byRAD) = stDirNAME_PCback
 Nap_2:
@@ -166,7 +167,7 @@ Nap_2:
         End If
         wcTabIndTxt(byTabIndTxtSlo02fileName, byRAD) = stRAD
 Nap_3:
-        Dim StSpec As String = System.IO.Path.Combine(wcTabIndTxt(byTabIndTxtSlo01dirName_PC, byRAD), stRAD)
+        Dim StSpec As String = System.IO.Path.Combine(wcTabIndTxt(byTabIndTxtSlo01dirName_PC, byRAD), stFileNAME_PCback)
 
         wcTabIndTxt(byTabIndTxtSlo00spec_PC, byRAD) = StSpec
 
@@ -311,34 +312,42 @@ Pokr_sy_1:
   Private Sub SubUpdateZnamyFile_BACK(ByRef stFILE_NAME As String, ByRef stDirNAME_PCback As String, ByRef stSubDIR_INTback As String, ByRef loCisVER_PCback As Long)
     Select Case stFILE_NAME.ToUpper
       Case "ZALTEVIK_NEW.ZIP", "JALMEVOFAIR_NEW.ZIP"
+        stFILE_NAME = If(stFILE_NAME.ToUpper = "ZALTEVIK_NEW.ZIP", "ZalteVik_new.ZIP", "JalmeVoFAIR_new.ZIP")
         stDirNAME_PCback = stAdr_Prog
         stSubDIR_INTback = "/UPG"
         loCisVER_PCback = loPgmVer
       Case "ZALTEVIK_NEW.BIN"
+        stFILE_NAME = "zaltevik_new.bin"
         stDirNAME_PCback = stAdr_Data
         stSubDIR_INTback = "/UPG"
         loCisVER_PCback = loMdbVer
       Case "NAMES_STATES.BIN"
+        stFILE_NAME = "Names_States.BIN"
         stDirNAME_PCback = stAdr_Prog
         stSubDIR_INTback = "/LM"
         loCisVER_PCback = -1
       Case "NAMES_LEAGUESFOO.BIN"
+        stFILE_NAME = "Names_LeaguesFOO.BIN"
         stDirNAME_PCback = stAdr_Prog
         stSubDIR_INTback = "/LM"
         loCisVER_PCback = -1
       Case "NAMES_LEAGUESHOC.BIN"
+        stFILE_NAME = "Names_LeaguesHOC.BIN"
         stDirNAME_PCback = stAdr_Prog
         stSubDIR_INTback = "/LM"
         loCisVER_PCback = -1
       Case "NAMES_TEAMSFOO.BIN"
+        stFILE_NAME = "Names_TeamsFOO.BIN"
         stDirNAME_PCback = stAdr_Prog
         stSubDIR_INTback = "/LM"
         loCisVER_PCback = -1
       Case "NAMES_TEAMSHOC.BIN"
+        stFILE_NAME = "Names_TeamsHOC.BIN"
         stDirNAME_PCback = stAdr_Prog
         stSubDIR_INTback = "/LM"
         loCisVER_PCback = -1
       Case "NAMES_BOOKEXCH.TXT"
+        stFILE_NAME = "Names_BookExch.TXT"
         stDirNAME_PCback = stAdr_Prog
         stSubDIR_INTback = "/LM"
         loCisVER_PCback = -1
