@@ -641,15 +641,22 @@ Partial Public Class frmMDIseznZapa
 
     ''' <summary>
     ''' Výhodné sázky pro zápas aktuálního řádku: kurzy sázkových kanceláří do arKurBookma, pak
-    ''' okno VALU se zápasem.
+    ''' okno VALU se zápasem. V TURBO kurzy v databázi nejsou: soutěž se načte znovu (jako frmMDIvstuKoKu).
     ''' </summary>
     Private Sub SubCinnValuBets(ByVal boSHOW_DIALOG As Boolean)
         Dim loPocKurz As Long
+        Dim inRadMatch As Long = -1
+        Dim boTURBO As Boolean = frmZalteVikDown.enKurzyDowSlowTurboAkt = frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikTURBO
 
         Call SubSetHodnotyProRadek()
         stSpo3Sta3Sou5Wom3y = FceDejUdajSeznIdAut_SpoStaSouWom(loIdAutListMatchY)
 
-        Call SubFillArKurBookma(False, stEvent_IDy, -1, False, False, loPocKurz)
+        If boTURBO Then
+            SubWcTabSeZaINIT() : SubWcTabKurBookINIT() : SubWcTabKurExchINIT()
+            frmZalteVikDownSuBe.FceZalteVikTURBO_SportsPunter_CtiSoutez(True, True, frmZalteVikDown.enKurzyDowSlowTurboAkt, wcTabIndeDown, _
+                FceSpoStaSouWom_ToIndRad_TABindeDown(stSpo3Sta3Sou5Wom3y), , , True, True, True, False, , stSpo3Sta3Sou5Wom3y, stEvent_IDy, inRadMatch)
+        End If
+        Call SubFillArKurBookma(boTURBO, stEvent_IDy, inRadMatch, False, False, loPocKurz)
         frmMDIparent.SubMenuValuBetsClickPom(boSHOW_DIALOG, True, stMatch50y, FceAddZlevaSpo3_ToStLeague50(stSpo3Sta3Sou5Wom3y, stLeague50y), _
                                              daDateTimeMatchUserY, loIdAutListMatchY)
     End Sub

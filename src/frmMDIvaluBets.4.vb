@@ -816,46 +816,46 @@ Partial Public Class frmMDIvaluBets
             ' Groups 2 to 7 repeat the test with the tags GB2 to GB7 and the odds boxes of their
             ' own group. The written groups therefore appear in ascending order, and groups that
             ' are skipped leave gaps in the numbering.
-            SubExpRadFrmValuBets(toWriteTXT, "GB2", arSaveTypKurzu(2, 0), txtKurz2a.Text, cmbKomis0a.Text, _
-                                 arSaveTypKurzu(2, 1), txtKurz2b.Text, cmbKomis0b.Text, _
-                                 arSaveTypKurzu(2, 2), txtKurz2c.Text, cmbKomis0c.Text)
+            SubExpRadFrmValuBets(toWriteTXT, "GB2", arSaveTypKurzu(2, 0), txtKurz2a.Text, cmbKomis2a.Text, _
+                                 arSaveTypKurzu(2, 1), txtKurz2b.Text, cmbKomis2b.Text, _
+                                 arSaveTypKurzu(2, 2), txtKurz2c.Text, cmbKomis2c.Text)
         End If
 
         'ukládání kurzů skupiny 3
         If arSaveTypKurzu(3, 0) > 0 Or arSaveTypKurzu(3, 1) > 0 Or arSaveTypKurzu(3, 2) > 0 Then
-            SubExpRadFrmValuBets(toWriteTXT, "GB3", arSaveTypKurzu(3, 0), txtKurz3a.Text, cmbKomis0a.Text, _
-                                 arSaveTypKurzu(3, 1), txtKurz3b.Text, cmbKomis0b.Text, _
-                                 arSaveTypKurzu(3, 2), txtKurz3c.Text, cmbKomis0c.Text)
+            SubExpRadFrmValuBets(toWriteTXT, "GB3", arSaveTypKurzu(3, 0), txtKurz3a.Text, cmbKomis3a.Text, _
+                                 arSaveTypKurzu(3, 1), txtKurz3b.Text, cmbKomis3b.Text, _
+                                 arSaveTypKurzu(3, 2), txtKurz3c.Text, cmbKomis3c.Text)
         End If
 
         'ukládání kurzů skupiny 4
         If arSaveTypKurzu(4, 0) > 0 Or arSaveTypKurzu(4, 1) > 0 Or arSaveTypKurzu(4, 2) > 0 Then
-            SubExpRadFrmValuBets(toWriteTXT, "GB4", arSaveTypKurzu(4, 0), txtKurz4a.Text, cmbKomis0a.Text, _
-                                 arSaveTypKurzu(4, 1), txtKurz4b.Text, cmbKomis0b.Text, _
-                                 arSaveTypKurzu(4, 2), txtKurz4c.Text, cmbKomis0c.Text)
+            SubExpRadFrmValuBets(toWriteTXT, "GB4", arSaveTypKurzu(4, 0), txtKurz4a.Text, cmbKomis4a.Text, _
+                                 arSaveTypKurzu(4, 1), txtKurz4b.Text, cmbKomis4b.Text, _
+                                 arSaveTypKurzu(4, 2), txtKurz4c.Text, cmbKomis4c.Text)
         End If
 
         'ukládání kurzů skupiny 5
         If arSaveTypKurzu(5, 0) > 0 Or arSaveTypKurzu(5, 1) > 0 Or arSaveTypKurzu(5, 2) > 0 Then
-            SubExpRadFrmValuBets(toWriteTXT, "GB5", arSaveTypKurzu(5, 0), txtKurz5a.Text, cmbKomis0a.Text, _
-                                 arSaveTypKurzu(5, 1), txtKurz5b.Text, cmbKomis0b.Text, _
-                                 arSaveTypKurzu(5, 2), txtKurz5c.Text, cmbKomis0c.Text)
+            SubExpRadFrmValuBets(toWriteTXT, "GB5", arSaveTypKurzu(5, 0), txtKurz5a.Text, cmbKomis5a.Text, _
+                                 arSaveTypKurzu(5, 1), txtKurz5b.Text, cmbKomis5b.Text, _
+                                 arSaveTypKurzu(5, 2), txtKurz5c.Text, cmbKomis5c.Text)
         End If
 
         'ukládání kurzů skupiny 6
         If arSaveTypKurzu(6, 0) > 0 Or arSaveTypKurzu(6, 1) > 0 Or arSaveTypKurzu(6, 2) > 0 Then
-            SubExpRadFrmValuBets(toWriteTXT, "GB6", arSaveTypKurzu(6, 0), txtKurz6a.Text, cmbKomis0a.Text, _
-                                 arSaveTypKurzu(6, 1), txtKurz6b.Text, cmbKomis0b.Text, _
-                                 arSaveTypKurzu(6, 2), txtKurz6c.Text, cmbKomis0c.Text)
+            SubExpRadFrmValuBets(toWriteTXT, "GB6", arSaveTypKurzu(6, 0), txtKurz6a.Text, cmbKomis6a.Text, _
+                                 arSaveTypKurzu(6, 1), txtKurz6b.Text, cmbKomis6b.Text, _
+                                 arSaveTypKurzu(6, 2), txtKurz6c.Text, cmbKomis6c.Text)
         End If
 
         'ukládání kurzů skupiny 7
         If arSaveTypKurzu(7, 0) > 0 Or arSaveTypKurzu(7, 1) > 0 Or arSaveTypKurzu(7, 2) > 0 Then
             ' Group 7 is the last possible group line, and nothing else is added to the text after
             ' it.
-            SubExpRadFrmValuBets(toWriteTXT, "GB7", arSaveTypKurzu(7, 0), txtKurz7a.Text, cmbKomis0a.Text, _
-                                 arSaveTypKurzu(7, 1), txtKurz7b.Text, cmbKomis0b.Text, _
-                                 arSaveTypKurzu(7, 2), txtKurz7c.Text, cmbKomis0c.Text)
+            SubExpRadFrmValuBets(toWriteTXT, "GB7", arSaveTypKurzu(7, 0), txtKurz7a.Text, cmbKomis7a.Text, _
+                                 arSaveTypKurzu(7, 1), txtKurz7b.Text, cmbKomis7b.Text, _
+                                 arSaveTypKurzu(7, 2), txtKurz7c.Text, cmbKomis7c.Text)
         End If
 
 

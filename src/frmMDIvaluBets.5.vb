@@ -612,6 +612,7 @@ Partial Public Class frmMDIvaluBets
         Dim soHODNOTA_2 As Single = 0
         Dim soHODNOTA_3 As Single = 0
         Dim soEXACT_TEXT As Single = 0
+        Dim soKOMIS As Single
         Dim fbKOEF_ZLOCINU As Single
         Dim stZaklTypKURZU As modKurzyRutiny.ENtk
         Dim inVYPOC_TIPOVANI As Integer
@@ -703,6 +704,11 @@ Partial Public Class frmMDIvaluBets
             inVYPOC_TIPOVANI = -1
             Return (inVYPOC_TIPOVANI)
         End If
+
+        ' A leg with a commission counts with its net odds, as the back row computes them.
+        modDataRutiny.FceSingleTryParseOK(stKomis_A, soKOMIS, 0) : soHODNOTA_1 = modKurzyRutiny.FceHrBACtoCiBAC(soHODNOTA_1, soKOMIS)
+        modDataRutiny.FceSingleTryParseOK(stKomis_B, soKOMIS, 0) : soHODNOTA_2 = modKurzyRutiny.FceHrBACtoCiBAC(soHODNOTA_2, soKOMIS)
+        modDataRutiny.FceSingleTryParseOK(stKomis_C, soKOMIS, 0) : soHODNOTA_3 = modKurzyRutiny.FceHrBACtoCiBAC(soHODNOTA_3, soKOMIS)
 
         ' Each tip is added with 33 when the row has three bets and with 50 when it has two.
         fbKOEF_ZLOCINU = CType(IIf(boTIP_NEBO_DVOJITY_C, 33, 50), Single)

@@ -189,6 +189,7 @@ Partial Public Class frmMDIvaluBets
             Dim stVstupSiteVAL_A As String, dbVstupSiteVAL_A As Single
             Dim stVstupSiteVAL_B As String, dbVstupSiteVAL_B As Single
             Dim stVstupSiteVAL_C As String, dbVstupSiteVAL_C As Single
+            Dim sgKomis As Single
             '' Alt-A:
             stVstupSiteVAL_A = stMyKurz1
             ' An odds value is replaced only when it parses as a number below 1.01. For example,
@@ -196,6 +197,9 @@ Partial Public Class frmMDIvaluBets
             ' Text that does not parse is passed on unchanged.
             If FceSingleTryParseOK(stVstupSiteVAL_A, dbVstupSiteVAL_A, 0) And dbVstupSiteVAL_A < 1.01 Then
                 stVstupSiteVAL_A = FceNumToStr4N(FceKurTestORarKurBookma(inIal_ENtk_A))
+            End If
+            If FceSingleTryParseOK(stMyKomise1, sgKomis, 0) And sgKomis > 0 And FceSingleTryParseOK(stVstupSiteVAL_A, dbVstupSiteVAL_A, 0) Then
+                stVstupSiteVAL_A = FceNumToStr4N(FceHrBACtoCiBAC(dbVstupSiteVAL_A, sgKomis))
             End If
             ' Record index 0 always carries the first slot, whichever textbox the branch mapped
             ' into it.
@@ -211,6 +215,9 @@ Partial Public Class frmMDIvaluBets
             If FceSingleTryParseOK(stVstupSiteVAL_B, dbVstupSiteVAL_B, 0) And dbVstupSiteVAL_B < 1.01 Then
                 stVstupSiteVAL_B = FceNumToStr4N(FceKurTestORarKurBookma(inIal_ENtk_B))
             End If
+            If FceSingleTryParseOK(stMyKomise2, sgKomis, 0) And sgKomis > 0 And FceSingleTryParseOK(stVstupSiteVAL_B, dbVstupSiteVAL_B, 0) Then
+                stVstupSiteVAL_B = FceNumToStr4N(FceHrBACtoCiBAC(dbVstupSiteVAL_B, sgKomis))
+            End If
             ' Record index 1 is always appended, even when its key is empty.
             frmMDIsureBets.SubPripojBeznouVetuVstupSouboruSURE(stMyCreateDate, 1, _
                                                  stMyTypKurzu2, stVstupSiteVAL_B, _
@@ -225,6 +232,9 @@ Partial Public Class frmMDIvaluBets
                 ' into inIal_ENtk_C.
                 If FceSingleTryParseOK(stVstupSiteVAL_C, dbVstupSiteVAL_C, 0) And dbVstupSiteVAL_C < 1.01 Then
                     stVstupSiteVAL_C = FceNumToStr4N(FceKurTestORarKurBookma(inIal_ENtk_C))
+                End If
+                If FceSingleTryParseOK(stMyKomise3, sgKomis, 0) And sgKomis > 0 And FceSingleTryParseOK(stVstupSiteVAL_C, dbVstupSiteVAL_C, 0) Then
+                    stVstupSiteVAL_C = FceNumToStr4N(FceHrBACtoCiBAC(dbVstupSiteVAL_C, sgKomis))
                 End If
                 frmMDIsureBets.SubPripojBeznouVetuVstupSouboruSURE(stMyCreateDate, 2, _
                                                      stMyTypKurzu3, stVstupSiteVAL_C, _
