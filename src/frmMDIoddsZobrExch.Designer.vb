@@ -264,6 +264,7 @@ Partial Class frmMDIoddsZobrExch
         Me.Controls.Add(Me.DataGridView1)
         Me.Controls.Add(Me.labLeague50)
         Me.Controls.Add(Me.txtLeague50)
+        Me.KeyPreview = True
         Me.Name = "frmMDIoddsZobrExch"
         Me.Text = "frmMDIoddsZobrExch"
         CType(Me.dgSubMenu, System.ComponentModel.ISupportInitialize).EndInit()

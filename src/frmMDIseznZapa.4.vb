@@ -385,9 +385,10 @@ Partial Public Class frmMDIseznZapa
                 .Rows(bytPOLOZSubMenu - 1).Cells(1).Value = enTypCinnSZ.enTypCinnZrusRad00
                 bytPOLOZSubMenu = bytPOLOZSubMenu + 1
 
-                ' bytPOLOZSubMenu is item count plus one, and the extra slot covers the header.
-                ' With one item: 2 * (17 + 5) + 2 = 46 pixels.
-                .Height = bytPOLOZSubMenu * (.RowTemplate.Height + 5) + 2
+                ' bytPOLOZSubMenu is item count plus one: the header and the items at their row
+                ' height, plus the border where it lies outside the client area, so no row after the
+                ' last item shows.
+                .Height = .ColumnHeadersHeight + (bytPOLOZSubMenu - 1) * .Rows(0).Height + .Height - .ClientSize.Height
                 ' e.X and e.Y are relative to the match grid. The menu opens 25 pixels below the
                 ' pointer.
                 .Left = e.X
@@ -542,7 +543,12 @@ Partial Public Class frmMDIseznZapa
                 SubDownKurzy(True)
 
             Case enTypCinnSZ.enTypCinnOddsZobrAll05
-                frmMDIparent.SubMenuKurzyProZapasyExchClickPom(False, stEvent_IDy, loIdAutListMatchY, stLeague50y)
+                ' ODDE reads the database, which only SLOW fills; otherwise the odds window reads the server.
+                If frmZalteVikDown.enKurzyDowSlowTurboAkt = frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikSLOW Then
+                    frmMDIparent.SubMenuKurzyProZapasyExchClickPom(False, stEvent_IDy, loIdAutListMatchY, stLeague50y)
+                Else
+                    SubKurzyProZapas(boJenAKT_SAKA:=True)
+                End If
 
             Case enTypCinnSZ.enTypCinnValuBetsZap06
                 SubCinnValuBets(False)

@@ -234,11 +234,15 @@ Module modSearchCom
         Try
 
             If boHTTP Then
-                Dim stFile As String = ""
-                Dim byERR As Byte
+                ' The bytes are fetched as they are, through a file as the Names_*.BIN download
+                ' does; a text download would decode them and lose every byte from 0x80 up.
+                Dim stFile As String = Path.GetTempFileName()
+                Dim byERR As Byte = FceDownLoadFileObec(stSpec, stFile, "")
+                If byERR = 0 Then byFileARR_HTTP = File.ReadAllBytes(stFile)
+                File.Delete(stFile)
                 '------------------------------------------------------------------------------------
-                If FceDownLoadObecX(stSpec, stFile, byERR, "") <> 0 Then
-                    ' A non-zero result from FceDownLoadObecX sets boERR_DownLoad. A failure while
+                If byERR <> 0 Then
+                    ' A non-zero result from FceDownLoadFileObec sets boERR_DownLoad. A failure while
                     ' converting the bytes does not set it, so callers can tell the two cases
                     ' apart.
                     boERR_DownLoad = True
@@ -247,17 +251,11 @@ Module modSearchCom
                 End If
                 ' An empty download counts as success with an empty result. The loaders then find
                 ' no "##" marker and return False themselves.
-                If stFile = "" Then
+                If byFileARR_HTTP.Length = 0 Then
                     stFileStr = ""
                     boRES = True
                     Exit Try
                 End If
-                Dim lenFile As Integer
-                lenFile = stFile.Length
-                ReDim byFileARR_HTTP(stFile.Length - 1)
-                For i = 1 To lenFile
-                    byFileARR_HTTP(i - 1) = Asc(Mid(stFile, i, 1))
-                Next
             Else
                 byFileARR_HTTP = File.ReadAllBytes(stSpec)
             End If

@@ -12,6 +12,10 @@
 ''' the login. The two index files carry no heading, as their readers take every line.
 ''' In .TXT files a mark {H+n} is sent as the GMT time n hours from now ("yyyy-mm-dd hh:00"), so the
 ''' matches of the odds files always lie ahead, as on the real feed.
+''' The match lists lists.example/LM/ListMatchesFoo.BIN and ListMatchesHoc.BIN are sent from the
+''' text files ListMatchesFoo.TXT and ListMatchesHoc.TXT beside them (lines "event;sport;state;
+''' competition;women;S3;GMT time;league;home v away;states;home;away", then a plain 16-character date
+''' stamp, no line end) in the program's match-list format: every byte but the last 16 shifted up by 67.
 ''' The data-feed login xml.sportspunter.com/xml?username=U&amp;password=P... is a plain sign-in: a
 ''' pair listed as "U;P" in data/xml.sportspunter.com/users.txt gets the file data/xml.sportspunter.com/xml,
 ''' any other the feed's refusal text.
@@ -43,6 +47,9 @@ Module WebHosts
         Dim stHost As String = uriDotaz.Host.ToLower()
         Dim stSoubor As String = Path.Combine(stAdrData, stHost & Uri.UnescapeDataString(uriDotaz.AbsolutePath))
         Dim byData() As Byte = Nothing
+        ' The match lists ListMatches*.BIN are made from their text ListMatches*.TXT.
+        Dim boListMatches As Boolean = stHost = "lists.example" AndAlso stSoubor.EndsWith(".BIN") AndAlso Path.GetFileName(stSoubor).StartsWith("ListMatches")
+        If boListMatches Then stSoubor = Path.ChangeExtension(stSoubor, ".TXT")
 
         If stHost = "xml.sportspunter.com" Then
             ' Login: the pair must be listed in users.txt.
@@ -59,6 +66,11 @@ Module WebHosts
                     byData = Encoding.UTF8.GetBytes(Regex.Replace(stText, "\{H\+(\d+)\}", _
                         Function(m) DateTime.UtcNow.AddHours(CInt(m.Groups(1).Value)).ToString("yyyy'-'MM'-'dd HH':00'", CultureInfo.InvariantCulture)))
                 End If
+            End If
+            If boListMatches Then
+                For i As Integer = 0 To byData.Length - 17
+                    byData(i) = CByte((byData(i) + 67) Mod 256)
+                Next
             End If
         End If
 

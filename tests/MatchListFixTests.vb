@@ -1,0 +1,122 @@
+Imports System.Data.SQLite
+Imports System.Reflection
+Imports ZalteVik.My
+
+''' <summary>
+''' The match list's pop-up menu (each item shown runs its own action; "Show prices for match" in
+''' TURBO), its Football/Hockey download from the stand-in (http_proxy, set by tests/run), and Esc on
+''' the exchange view's pop-up.
+''' </summary>
+Public Class MatchListFixTests
+
+    ''' <summary>A Premier League match inHOD hours ahead in ListMatch; returns its idAut.</summary>
+    Private Shared Function FceZapas(stEventID As String, stZapas As String, inHOD As Integer) As Long
+        Using con As New SQLiteConnection(stConnectionString_ZalteVikSQLiAktualni)
+            con.Open()
+            Dim cmd As New SQLiteCommand("INSERT INTO ListMatch (stEvent_ID, stSport3, stKodSta3, stKodSou5, stKodWom3, stCSN, shPrio, stStates19, " &
+                "stLeague50, stSpo3Sta3Sou5Wom3, daDateTimeMatchGMT, daDateTimeMatchUser, stMatch50, stZkrDom5, stZkrHos5, stHosteSort20, " &
+                "loPocOddsBookOrExch) VALUES (@ev, 'FOO', 'ENG', '1.L  ', 'M', 'S', 3, 'ENG', 'Premier League', 'FOO|ENG|1.L  |M', @da, @da, @zap, 'AAA', 'BBB', @zap, 0); " &
+                "SELECT last_insert_rowid();", con)
+            cmd.Parameters.AddWithValue("@ev", stEventID)
+            cmd.Parameters.AddWithValue("@da", Now.AddHours(inHOD))
+            cmd.Parameters.AddWithValue("@zap", stZapas)
+            Return CLng(cmd.ExecuteScalar())
+        End Using
+    End Function
+
+    ''' <summary>Fresh database with one match, odds source enZDROJ, the match list open; restores the source.</summary>
+    Private Shared Sub SubSeznam(enZDROJ As frmZalteVikDown.enKurzyDowSlowTurboTyp, akce As Action(Of frmMDIseznZapa, Long))
+        Dim hlidac = StartTests.Watchdog(120)
+        Dim enPuvodni = MyProject.Forms.frmZalteVikDown.enKurzyDowSlowTurboAkt
+        Try
+            MyProject.Forms.frmMDIparent.Show()
+            TestProgram.FceNovaTestDB()
+            MyProject.Forms.frmZalteVikDown.enKurzyDowSlowTurboAkt = enZDROJ
+            Dim loId = FceZapas("E201", "Arsenal v Chelsea", 8)
+            SubMenu("MenuSeznamZapasu")
+            akce(MyProject.Forms.frmMDIseznZapa, loId)
+        Finally
+            SubZavriOkna()
+            MyProject.Forms.frmZalteVikDown.enKurzyDowSlowTurboAkt = enPuvodni
+            hlidac.Cancel()
+        End Try
+    End Sub
+
+    ''' <summary>A right-click on the first match builds the pop-up; returns the row that holds the action enCINN.</summary>
+    Private Shared Function FcePopup(frm As frmMDIseznZapa, enCINN As Integer) As Integer
+        frm.DataGridViewSEZA.CurrentCell = frm.DataGridViewSEZA.Rows(0).Cells(6)
+        GetType(frmMDIseznZapa).GetMethod("DataGridViewSEZA_MouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm,
+            {frm.DataGridViewSEZA, New MouseEventArgs(MouseButtons.Right, 1, 10, 10, 0)})
+        Application.DoEvents()
+        Return frm.dgSubMenu.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(r.Cells(1).Value) = enCINN).Index
+    End Function
+
+    <Fact>
+    Public Sub PopupShowsItsItemsWholeUpToDeleteRow()
+        SubSeznam(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikTURBO,
+            Sub(frm, loId)
+                Dim inRad = FcePopup(frm, 0)     'enTypCinnZrusRad00, the last item
+                ' Every item is shown whole, and a click on the menu's lowest line still hits the last item.
+                Assert.Equal(inRad + 1, frm.dgSubMenu.DisplayedRowCount(False))
+                Assert.Equal(inRad, frm.dgSubMenu.HitTest(10, frm.dgSubMenu.Height - 1).RowIndex)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PopupShowPricesInTurboOpensOddsOfMatch()
+        SubSeznam(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikTURBO,
+            Sub(frm, loId)
+                Dim inRad = FcePopup(frm, 5)     'enTypCinnOddsZobrAll05
+                GetType(frmMDIseznZapa).GetMethod("dgSubMenu_CellMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm,
+                    {frm.dgSubMenu, New DataGridViewCellMouseEventArgs(0, inRad, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
+                Dim frmOdd = MyProject.Forms.frmMDIparent.MdiChildren.OfType(Of frmMDIoddsZobZal)().Single()
+                Assert.Equal(loId, frmOdd.loIdAutListMatch_ZOBZAL)
+                Assert.Contains(frmOdd.ZalteVikSQLiDataSet._WorKon0.Cast(Of DataRow)(), Function(r) r(1).ToString() = "PinnacleSports")
+                Assert.Empty(MyProject.Forms.frmMDIparent.MdiChildren.OfType(Of frmMDIoddsZobrExch)())
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FootballAndHockeyButtonsInsertServerMatches()
+        SubSeznam(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikTURBO,
+            Sub(frm, loId)
+                ' Each download ends with its summary box.
+                Using tmr As New Timer With {.Interval = 100}
+                    AddHandler tmr.Tick, Sub()
+                                             For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
+                                                 f.Close()
+                                             Next
+                                         End Sub
+                    tmr.Start()
+                    frm.butDownload_ZalteVikLIMAfoo.PerformClick()
+                    frm.butDownload_ZalteVikLIMAhoc.PerformClick()
+                End Using
+                Dim dt As New ZalteVikSQLiDataSet.ListMatchDataTable
+                taListMatch.Fill(dt)
+                Assert.Equal({"E201", "E202", "F101", "F102", "F103", "H301", "H302"}, dt.Select(Function(r) r.stEvent_ID).OrderBy(Function(s) s).ToArray())
+                ' The stored match is the one listed, kept under its own row.
+                Assert.Equal(loId, dt.Single(Function(r) r.stEvent_ID = "E201").idAut)
+                Dim drH = dt.Single(Function(r) r.stEvent_ID = "H301")
+                Assert.Equal("HOC|CZE|1.L  |M", drH.stSpo3Sta3Sou5Wom3)
+                Assert.Equal("Sparta Praha v Ocelari Trinec", drH.stMatch50)
+                Assert.True(drH.daDateTimeMatchGMT > Date.UtcNow)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EscHidesExchangeViewPopup()
+        SubSeznam(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikSLOW,
+            Sub(frmSez, loId)
+                MyProject.Forms.frmMDIparent.SubMenuKurzyProZapasyExchClickPom(False, "E201", loId, "Premier League")
+                Dim frm = MyProject.Forms.frmMDIoddsZobrExch
+                GetType(frmMDIoddsZobrExch).GetMethod("DataGridView1_MouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm,
+                    {frm.DataGridView1, New MouseEventArgs(MouseButtons.Right, 1, 10, 10, 0)})
+                Assert.True(frm.dgSubMenu.Visible)
+                ' Esc reaches the grid that has the focus, as a key press does.
+                Dim msg = Message.Create(frm.DataGridView1.Handle, &H100, New IntPtr(Keys.Escape), IntPtr.Zero)     'WM_KEYDOWN
+                GetType(Control).GetMethod("ProcessKeyMessage", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm.DataGridView1, {msg})
+                Assert.False(frm.dgSubMenu.Visible)
+            End Sub)
+    End Sub
+
+End Class
