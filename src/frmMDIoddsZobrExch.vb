@@ -336,9 +336,9 @@ Public Class frmMDIoddsZobrExch
             .Rows(2).Cells(1).Value = enTypCinnZE.enTypCinnSureBetsAll8
             byIndPol = byIndPol + 1
 
-            ' With RowTemplate.Height 17 this gives 4*(17+5)+2 = 90 pixels, enough for the header
-            ' and the three labelled rows, so the other rows stay cut off.
-            .Height = byIndPol * (.RowTemplate.Height + 5) + 2
+            ' The header and the three labelled rows at their row height, plus the border where it
+            ' lies outside the client area, so the other rows stay cut off.
+            .Height = .ColumnHeadersHeight + (byIndPol - 1) * .Rows(0).Height + .Height - .ClientSize.Height
             ' e.X and e.Y are relative to DataGridView1, and the menu is placed 25 pixels below
             ' the cursor.
             .Left = e.X

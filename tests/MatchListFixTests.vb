@@ -4,8 +4,8 @@ Imports ZalteVik.My
 
 ''' <summary>
 ''' The match list's pop-up menu (each item shown runs its own action; "Show prices for match" in
-''' TURBO), its Football/Hockey download from the stand-in (http_proxy, set by tests/run), and Esc on
-''' the exchange view's pop-up.
+''' TURBO), its Football/Hockey download from the stand-in (http_proxy, set by tests/run), and the
+''' exchange view's pop-up (its items, Esc).
 ''' </summary>
 Public Class MatchListFixTests
 
@@ -104,7 +104,7 @@ Public Class MatchListFixTests
     End Sub
 
     <Fact>
-    Public Sub EscHidesExchangeViewPopup()
+    Public Sub ExchangeViewPopupShowsItsItemsAndEscHidesIt()
         SubSeznam(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikSLOW,
             Sub(frmSez, loId)
                 MyProject.Forms.frmMDIparent.SubMenuKurzyProZapasyExchClickPom(False, "E201", loId, "Premier League")
@@ -112,6 +112,8 @@ Public Class MatchListFixTests
                 GetType(frmMDIoddsZobrExch).GetMethod("DataGridView1_MouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm,
                     {frm.DataGridView1, New MouseEventArgs(MouseButtons.Right, 1, 10, 10, 0)})
                 Assert.True(frm.dgSubMenu.Visible)
+                Assert.Equal(3, frm.dgSubMenu.DisplayedRowCount(False))
+                Assert.Equal(2, frm.dgSubMenu.HitTest(10, frm.dgSubMenu.Height - 1).RowIndex)
                 ' Esc reaches the grid that has the focus, as a key press does.
                 Dim msg = Message.Create(frm.DataGridView1.Handle, &H100, New IntPtr(Keys.Escape), IntPtr.Zero)     'WM_KEYDOWN
                 GetType(Control).GetMethod("ProcessKeyMessage", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm.DataGridView1, {msg})
