@@ -277,8 +277,8 @@ Public Class frmMDIbook
    With DataGridViewBOOK
     '-------------------
     Try
-     ' CStr throws on a DBNull cell, such as a new row. The Catch treats that as an empty name.
-     stNaz_SaK = Trim(CStr(.Rows(e.RowIndex).Cells(byColBookName).Value))
+     ' Mono raises this before the typed name is in the cell, so the typed text is read.
+     stNaz_SaK = Trim(CStr(.Rows(e.RowIndex).Cells(byColBookName).EditedFormattedValue))
     Catch aException
      stNaz_SaK = ""
     End Try
@@ -341,6 +341,17 @@ Public Class frmMDIbook
   End With
  End Sub
  '-----------------------------------
+ Private Sub DataGridViewBOOK_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DataGridViewBOOK.MouseDown
+  ' Mono's grid turns a click on the new line into two rows and edits the lower one, so the row is
+  ' added here first, as Load adds rows, and the click then lands in it.
+  If boFormNaplnen = False OrElse DataGridViewBOOK.HitTest(e.X, e.Y).RowIndex <> DataGridViewBOOK.NewRowIndex Then Exit Sub
+  boFormNaplnen = False
+  DataGridViewBOOK.AllowUserToAddRows = False
+  ZalteVikSQLiDataSet.Book.Rows.Add(ZalteVikSQLiDataSet.Book.NewRow())
+  DataGridViewBOOK.AllowUserToAddRows = True
+  boFormNaplnen = True
+ End Sub
+ '-----------------------------------
  Private Sub DataGridViewBOOK_CellMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridViewBOOK.CellMouseClick
   'Nutne aby se nejdriv rozdali BookDef, protoze de BOOK_CellValidated 
   'je nejake CurrentCellChange pro NON-Edit bunek. ????
@@ -366,6 +377,7 @@ Public Class frmMDIbook
     ' For a fresh row, boDef is forced to True so the default-clearing branch is skipped on this
     ' click, and the row gets its default values.
     boDef = True
+    ' Under Mono a click on the new line adds two rows and edits the second; the first, blank, goes.
     Call SubNovyRadek(e.RowIndex)
    End Try
    '-----------------------
@@ -375,7 +387,7 @@ Public Class frmMDIbook
     '------------------------
     For inND_0N = 0 To .Rows.Count - 1
      '-----------------------------
-     If inND_0N <> e.RowIndex Then .Rows(inND_0N).Cells(byColDefault).Value = False
+     If inND_0N <> e.RowIndex And Not .Rows(inND_0N).IsNewRow Then .Rows(inND_0N).Cells(byColDefault).Value = False
     Next
     '------------------------
     boFormNaplnen = True
@@ -594,6 +606,12 @@ Public Class frmMDIbook
   ' closes, so FormClosing does not ask.
   Dim inRows As Integer
   '----------------
+  ' Mono never raises RowValidating, so its checks run here on every row before the save.
+  For inRows = 0 To DataGridViewBOOK.Rows.Count - 1
+   Dim eRadek As New DataGridViewCellCancelEventArgs(byColBookName, inRows)
+   If Not DataGridViewBOOK.Rows(inRows).IsNewRow Then DataGridViewBOOK_RowValidating(DataGridViewBOOK, eRadek)
+   If eRadek.Cancel Then Exit Sub
+  Next
   Call SubZachranaRowsBook()
   '-------------------------------
   boZmenaBook = False
@@ -943,8 +961,8 @@ Public Class frmMDIbook
   With DataGridViewBOOK
    '--------------------
    For shRadekGrid = 0 To CShort(.Rows.Count - 1)
-    ' A DBNull code makes CStr throw here, because this loop has no Try.
-    stBook4 = CStr(.Rows(shRadekGrid).Cells(byColBook4).Value)
+    ' A blank row's DBNull code is read as "".
+    stBook4 = Convert.ToString(.Rows(shRadekGrid).Cells(byColBook4).Value)
     ' Blank codes and the "????" placeholder mark rows that have never been completed, and these
     ' are skipped.
     If Trim(stBook4) <> "" And Trim(stBook4) <> "????" Then

@@ -329,10 +329,9 @@ Public Class frmMDIexch
 
             With DataGridViewEXCH
 
-                ' CStr of a DBNull cell throws InvalidCastException, so an unset cell is read as
-                ' an empty string.
+                ' Mono raises this before the typed name is in the cell, so the typed text is read.
                 Try
-                    stNAZV_V_40 = Trim(CStr(.Rows(e.RowIndex).Cells(byColExchName).Value))
+                    stNAZV_V_40 = Trim(CStr(.Rows(e.RowIndex).Cells(byColExchName).EditedFormattedValue))
                 Catch ex As Exception
                     stNAZV_V_40 = ""
                 End Try
@@ -395,6 +394,19 @@ Public Class frmMDIexch
 
     End Sub
 
+    Private Sub DataGridViewExch_MouseDown(sender As Object, e As MouseEventArgs) Handles DataGridViewEXCH.MouseDown
+
+        ' Mono's grid turns a click on the new line into two rows and edits the lower one, so the row
+        ' is added here first, as Load adds rows, and the click then lands in it.
+        If Not boFormNaplnen OrElse DataGridViewEXCH.HitTest(e.X, e.Y).RowIndex <> DataGridViewEXCH.NewRowIndex Then Exit Sub
+        boFormNaplnen = False
+        DataGridViewEXCH.AllowUserToAddRows = False
+        ZalteVikSQLiDataSet.Exch.Rows.Add(ZalteVikSQLiDataSet.Exch.NewRow())
+        DataGridViewEXCH.AllowUserToAddRows = True
+        boFormNaplnen = True
+
+    End Sub
+
     Private Sub DataGridViewExch_CellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles DataGridViewEXCH.CellMouseClick
 
         Dim boPRAZDNY_RADEK As Boolean
@@ -430,7 +442,7 @@ Public Class frmMDIexch
                 boFormNaplnen = False
 
                 For inRADEK = 0 To CInt(.Rows.Count - 1)
-                    If inRADEK <> e.RowIndex Then
+                    If inRADEK <> e.RowIndex And Not .Rows(inRADEK).IsNewRow Then
                         .Rows(inRADEK).Cells(byColDefault).Value = False
                     End If
                 Next
@@ -665,7 +677,12 @@ Public Class frmMDIexch
     Private Sub butOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butOK.Click
 
         ' The grid is written to the database before closing. boZmenaExch is cleared so
-        ' FormClosing does not ask.
+        ' FormClosing does not ask. Mono never raises RowValidating, so its checks run here first.
+        For inRADEK As Integer = 0 To DataGridViewEXCH.Rows.Count - 1
+            Dim eRadek As New DataGridViewCellCancelEventArgs(byColExchName, inRADEK)
+            If Not DataGridViewEXCH.Rows(inRADEK).IsNewRow Then DataGridViewExch_RowValidating(DataGridViewEXCH, eRadek)
+            If eRadek.Cancel Then Exit Sub
+        Next
         SubZachranaRowsExch()
 
         boZmenaExch = False 'NECHCEME pak dotaz UKLADANI EXCHANGE pri closing Front Form
@@ -1083,9 +1100,10 @@ Public Class frmMDIexch
 
             For inRADEK = 0 To CInt(.Rows.Count - 1)
 
-                stExch4DB = CType(.Rows(inRADEK).Cells(byColExch4).Value, String)
+                stExch4DB = Convert.ToString(.Rows(inRADEK).Cells(byColExch4).Value)
 
-                ' Rows whose code is blank or the "????" placeholder are never written.
+                ' Rows whose code is blank (a blank row's DBNull too) or the "????" placeholder are
+                ' never written.
                 If (Trim(stExch4DB) <> "") And (Trim(stExch4DB) <> "????") Then
 
                     inPOZ_SEZN = 1
