@@ -377,7 +377,6 @@ Public Class frmMDIbook
     ' For a fresh row, boDef is forced to True so the default-clearing branch is skipped on this
     ' click, and the row gets its default values.
     boDef = True
-    ' Under Mono a click on the new line adds two rows and edits the second; the first, blank, goes.
     Call SubNovyRadek(e.RowIndex)
    End Try
    '-----------------------
