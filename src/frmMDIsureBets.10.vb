@@ -258,10 +258,10 @@ errNUMVAL:
             SubKorigujVsazMeToEur(True)
             ' The status is refreshed after the EUR conversion, so it reflects the scaled stakes.
             SubZobAktSta()
+            ' Reached on every path of the second phase that does not exit earlier, so the input
+            ' is closed once the number is applied.
+            SubEndDesCislo()
         End If
-        ' Reached on every path that does not exit earlier, so the input is always closed after
-        ' either phase.
-        SubEndDesCislo()
     End Sub
 
     ''' <summary>
@@ -464,8 +464,8 @@ errNUMVAL:
             '****
             'konec SUMKY
 
+            SubEndDesCislo()
         End If
-        SubEndDesCislo()
 
     End Sub
 

@@ -393,12 +393,6 @@ Partial Public Class frmMDIsureBets
 
                     End If
 
-                    'vyhra pro tip indTK 
-                    .Cells(8, shIndTK) = FceVyhraProTip(shIndTK, TypVyhra, reSkutVsazEurX)
-                    ' Storing reSkutVsazEurX keeps the EUR array in line with the stake
-                    ' FceVyhraProTip worked from.
-                    arTabTipVsazEurSkut(shIndTK) = reSkutVsazEurX
-
                 Else
                     .Cells(6, shIndTK) = CStr(0)
                     .Cells(7, shIndTK) = CStr(0)
@@ -407,6 +401,21 @@ Partial Public Class frmMDIsureBets
 
                 End If
 
+            Next
+
+            ' The exchange commission of a bet counts the stakes lost in its market (arProVkl_), so
+            ' they are refreshed from the stakes just set, as in the default split, before the wins.
+            arProVkl_ShTypKurNum(0) = wcTabCmbSaKaPar(1, 0)
+            arProVkl_ShTypKurNum(1) = wcTabCmbSaKaPar(1, 1)
+            arProVkl_ShTypKurNum(2) = wcTabCmbSaKaPar(1, 2)
+            arProVkl_ShTypKurNum(3) = wcTabCmbSaKaPar(1, 3)
+            Call SubNapln_arProVkl_()
+            For shIndTK = 0 To shTabTipPocRad - 1
+                'vyhra pro tip indTK 
+                .Cells(8, shIndTK) = FceVyhraProTip(shIndTK, TypVyhra, reSkutVsazEurX)
+                ' Storing reSkutVsazEurX keeps the EUR array in line with the stake
+                ' FceVyhraProTip worked from.
+                arTabTipVsazEurSkut(shIndTK) = reSkutVsazEurX
             Next
 
             'prepocteni celkovych sazek

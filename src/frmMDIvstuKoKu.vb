@@ -16,7 +16,7 @@ Public Class frmMDIvstuKoKu
 
   ''' <summary>
   ''' Not set anywhere in this class; its value is forwarded unchanged to FceFrmSureBets_1to3 when a
-  ''' new combination is opened for a row.
+  ''' new combination is opened for a row. False (TURBO) makes Shown read the match odds anew.
   ''' </summary>
   Public boUSEarBookmaKOKU As Boolean
 
@@ -426,8 +426,10 @@ Public Class frmMDIvstuKoKu
       KombTypSazTableAdapter.FillBy_stKoefZlodDESC(Me.ZalteVikSQLiDataSet.KombTypSaz)    'NUTNE VOLAT ZVLAST - Pri Berse opacne spatne - sort opacne point
       SubShowPocVet()
 
-      ' The grid now matches the options, so nothing is dirty and recording is allowed.
+      ' The grid now matches the options, so nothing is dirty and recording is allowed. Without
+      ' the odds in the arrays (TURBO keeps none in the database) they are read from the league.
       Me.boZmenaAKTsakaOrNab = False
+      If Not Me.boUSEarBookmaKOKU Then SubRefreshGrid(True)
       butEvidSureBets.Enabled = True
 
     Else
@@ -1380,9 +1382,9 @@ Handles optSkupKurGol.CheckedChanged
 
   ''' <summary>
   ''' Records the whole combination list for the current event as a new batch. It clears the event's
-  ''' old A, B and C rows, inserts one A header, then passes all rows through the shared
-  ''' wcTabZapSuBe table to the B and C inserts. It uses the table contents, not the grid order or
-  ''' filter.
+  ''' old A, B, C and D rows, inserts one A header, then passes all rows through the shared
+  ''' wcTabZapSuBe table to the B and C inserts, and the match odds to D when not SLOW. It uses
+  ''' the table contents, not the grid order or filter.
   ''' </summary>
   Private Sub butEvidSureBets_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
           Handles butEvidSureBets.Click
@@ -1428,6 +1430,11 @@ Handles optSkupKurGol.CheckedChanged
     End Try
     Try
       Call modDatabase.taSureBetsC.DeleteQuery_StEvent_IdEQ(Me.stEventID_VsKOKU)
+    Catch ExC As Exception
+      If boVyvojProstr Then Stop
+    End Try
+    Try
+      Call modDatabase.taSureBetsD.DeleteQuery_stEvent_IdEQ(Me.stEventID_VsKOKU)
     Catch ExC As Exception
       If boVyvojProstr Then Stop
     End Try
@@ -1540,6 +1547,12 @@ Handles optSkupKurGol.CheckedChanged
     ZalteVik.frmZalteVikDownSuBe.SubInsertSureBetsC(Me.stEventID_VsKOKU _
                                                   , loIdAutSureBetsA _
                                                   , "")
+
+    ' Not SLOW: the odds of the match are only in the league tables in memory, so they go to
+    ' SureBetsD, from which the register opens the combinations again.
+    If frmZalteVikDown.enKurzyDowSlowTurboAkt <> frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikSLOW AndAlso wcTabSeZa IsNot Nothing Then
+      ZalteVik.frmZalteVikDownSuBe.SubInsertSureBetsD(Me.stEventID_VsKOKU, loIdAutSureBetsA, wcTabSeZa.FindSR(0, Me.stEventID_VsKOKU), stKonstHeaderSure)
+    End If
 
     Try
       ' The shared working table is released afterwards. Any error while erasing it is ignored.

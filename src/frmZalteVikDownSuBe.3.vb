@@ -362,17 +362,14 @@ Partial Public Class frmZalteVikDownSuBe
             SubFillComboBox_PristiZapasy(cmbPristiZapasy, boPRO_1SOUT, boProfi)
         End If
 
-        If boPRISTI_ZAPASY Then
-            ' The default start is 20 minutes from now, formatted as 24-hour "HH:mm" and split by
-            ' position. For example, 23:50 becomes "00:10", giving "00" and "10". The date part is
-            ' dropped, so a start that crosses midnight keeps only its clock time.
-            dtDowZapasyOd = Now() + TimeSpan.FromMinutes(20)
-            stCasDowZapasyOd = Format(dtDowZapasyOd, "HH:mm")
-            txtDownZapasyOdHH.Text = Mid(stCasDowZapasyOd, 1, 2)
-            txtDownZapasyOdMM.Text = Mid(stCasDowZapasyOd, 4, 2)
-
-
-        End If
+        ' The default start is 20 minutes from now, formatted as 24-hour "HH:mm" and split by
+        ' position. For example, 23:50 becomes "00:10", giving "00" and "10". The date part is
+        ' dropped, so a start that crosses midnight keeps only its clock time. The boxes are filled
+        ' in every mode, because hidden boxes still validate when the dialog closes.
+        dtDowZapasyOd = Now() + TimeSpan.FromMinutes(20)
+        stCasDowZapasyOd = Format(dtDowZapasyOd, "HH:mm")
+        txtDownZapasyOdHH.Text = Mid(stCasDowZapasyOd, 1, 2)
+        txtDownZapasyOdMM.Text = Mid(stCasDowZapasyOd, 4, 2)
 
 
     End Sub

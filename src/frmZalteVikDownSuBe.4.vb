@@ -108,6 +108,7 @@ Partial Public Class frmZalteVikDownSuBe
             ' as "|" and is then passed to the calculation.
             Dim btKurzySpo3Sta3Sou5Wom3OK As Byte = frmZalteVikDown.FceDownKurzSout_ZalteVikOKbyErr(stBODSB_Spo3Sta3Sou5Wom3, stLogHTMLfile, stStP3s, loIDautListMatch, stEventIDzapasu, stSeznStEventID_idAutBODSB _
                              , ProgressBar1, labProbiha, True, dtCasGMTod, dtCasGMTdo, stBODSB_Protok_KurzyOK, chkSkupKurKon.Checked, chkSkupKurSco.Checked, chkSkupKurGol.Checked, False, 0, 0)
+            stLogTXT = stBODSB_Protok_KurzyOK                   'počet zápasů výpočtu = zápasy se staženými kurzy
         End If
         '..............................................................
 
@@ -115,7 +116,8 @@ Partial Public Class frmZalteVikDownSuBe
         If Not boStopGlobal Then
             Dim shPocZAPasyVdavka As Short
             ' The match count becomes the progress-bar maximum in the calculation. A single match
-            ' counts as 1; otherwise the count comes from the pipe-delimited items in stLogTXT.
+            ' counts as 1; otherwise the count comes from the pipe-delimited items in stLogTXT
+            ' (in SLOW the matches whose odds the download stored).
             If boDO_1zapasu Then
                 shPocZAPasyVdavka = 1 ' jediný zápas
             Else

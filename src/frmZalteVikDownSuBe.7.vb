@@ -21,9 +21,6 @@ Partial Public Class frmZalteVikDownSuBe
     Public Sub SubInsertSureBetsD(ByVal stEvent_ID As String, ByVal loIdAut_SureBetsA As Long,
                                   ByVal loWcTAB_SeZa As Long, ByVal stSEZNtypKurNum_BASE As String)
 
-        ' Set when the current row is the last row of the whole table, not merely the last row for
-        ' loWcTAB_SeZa.
-        Dim boPOSLEDNI_KURZ_TABKUREX As Boolean
         Dim boJINY_KURZ As Boolean 'True pokud jsou nové parametry TYP nebo KÓD
         Dim loRADakt_TABKurBo, loRADakt_TABKurEx As Long
         Dim loRAD_MAX_TABKurBo, loRAD_MAX_TABKurEx As Long
@@ -51,8 +48,6 @@ Partial Public Class frmZalteVikDownSuBe
         loRADakt_TABKurBo = wcTAB_KurzyBook0.FindSR(2, loWcTAB_SeZa)
         Do While loRADakt_TABKurBo >= 0
 
-            boPOSLEDNI_KURZ_TABKUREX = (loRADakt_TABKurBo = loRAD_MAX_TABKurBo - 1)
-
             stExtIDtypKur = wcTAB_KurzyBook0(2, loRADakt_TABKurBo)
             shTypKurBase2 = CShort(wcTAB_KurzyBook0(1, loRADakt_TABKurBo))
             stKlicKURZJ = wcTAB_KurzyBook0(0, loRADakt_TABKurBo)
@@ -74,18 +69,11 @@ Partial Public Class frmZalteVikDownSuBe
                 boJINY_KURZ = False
 
                 stSEZN_TypKurNum_KURZY = stSEZN_TypKurNum_KURZY & "|" & stCasovyKodKUR_CT5OZN_Ck & ";" & wcTAB_KurzyBook0(3, loRADakt_TABKurBo)
-                ' Forcing a flush on the table's last row is what makes the final group reach the
-                ' buffer, because no later row would change the type.
-                If boPOSLEDNI_KURZ_TABKUREX Then boJINY_KURZ = True 'aby se při limitu jeden zapsal i poslední kurz
             End If
 
-            If boJINY_KURZ Or boPOSLEDNI_KURZ_TABKUREX Then
+            If boJINY_KURZ Then
                 If shTypKurBaseThink <> -1 Then 'kurz i k zapsání a není to to 1.
-                    ' On the table's last row, the base type is taken from that row's own type
-                    ' rather than the held one. In other cases it comes from the group being
-                    ' closed.
-                    shTypKurBase = FceTypKurBase( _
-                                    IIf(boPOSLEDNI_KURZ_TABKUREX, shTypKurBase2, shTypKurBaseThink))
+                    shTypKurBase = FceTypKurBase(shTypKurBaseThink)
 
                     'shodný buď základní nebo KLASICKÝ nebo BASE(kurz jako KLASICKÝ typ)
                     If InStr(stSEZNtypKurNum_BASE, "|" & CStr(shTypKurBase) & "|") > 0 Then
@@ -98,9 +86,9 @@ Partial Public Class frmZalteVikDownSuBe
                 End If
             End If
 
-            ' A new group is opened only before the table's last row, so a differing last row is
-            ' never buffered as a group of its own.
-            If boJINY_KURZ And Not boPOSLEDNI_KURZ_TABKUREX Then 'je jiný kurz a ještě před nejposlednějším
+            ' A differing row opens a new group; the group still open when the match's rows end
+            ' is buffered after the loop.
+            If boJINY_KURZ Then 'je jiný kurz
                 shTypKurBaseThink = shTypKurBase2
                 stExtIDtypKurThink = stExtIDtypKur
                 stSEZN_TypKurNum_KURZY = CStr(shTypKurBase2) & "|" & stCasovyKodKUR_CT5OZN_Ck & ";" & wcTAB_KurzyBook0(3, loRADakt_TABKurBo)
@@ -118,6 +106,10 @@ Partial Public Class frmZalteVikDownSuBe
                 If loWcTABSeZa_2 <> loWcTAB_SeZa Then loRADakt_TABKurBo = -1
             End If
         Loop
+        'poslední kurz zápasu
+        If shTypKurBaseThink <> -1 AndAlso InStr(stSEZNtypKurNum_BASE, "|" & CStr(FceTypKurBase(shTypKurBaseThink)) & "|") > 0 Then
+            SubBUFR_SureBetsD_InsertQuery(stEvent_ID, loIdAut_SureBetsA, 0, stSEZN_TypKurNum_KURZY, stBUFR_TypKurNum_KURZY)
+        End If
         ' After the loop, the call below passes an empty list, which always takes the write branch
         ' of SubBUFR_SureBetsD_InsertQuery. That sends whatever remains in the buffer, even an
         ' empty string, with source flag 0.
@@ -142,8 +134,6 @@ Partial Public Class frmZalteVikDownSuBe
         loRADakt_TABKurEx = wcTAB_KurzyExt.FindSR(2, loWcTAB_SeZa)
         Do While loRADakt_TABKurEx >= 0
 
-            boPOSLEDNI_KURZ_TABKUREX = (loRADakt_TABKurEx = loRAD_MAX_TABKurEx - 1)
-
             stExtIDtypKur = wcTAB_KurzyExt(2, loRADakt_TABKurEx)
             shTypKurBase2 = CShort(wcTAB_KurzyExt(1, loRADakt_TABKurEx))
             stUdajEX_3 = wcTAB_KurzyExt(3, loRADakt_TABKurEx)
@@ -161,13 +151,11 @@ Partial Public Class frmZalteVikDownSuBe
                 boJINY_KURZ = False
 
                 stSEZN_TypKurNum_KURZY = stSEZN_TypKurNum_KURZY & "|" & stCasovyKodKUR_CT5OZN_Ck & ";" & stUdajEX_3 & ";" & stUdajEX_6
-                If boPOSLEDNI_KURZ_TABKUREX Then boJINY_KURZ = True 'aby se při limitu jeden zapsal i poslední kurz
             End If
 
-            If boJINY_KURZ Or boPOSLEDNI_KURZ_TABKUREX Then
+            If boJINY_KURZ Then
                 If shTypKurBaseThink <> -1 Then 'kurz i k zapsání a není to to 1.
-                    shTypKurBase = FceTypKurBase( _
-                                    IIf(boPOSLEDNI_KURZ_TABKUREX, shTypKurBase2, shTypKurBaseThink))
+                    shTypKurBase = FceTypKurBase(shTypKurBaseThink)
 
                     'shodný buď základní nebo KLASICKÝ nebo BASE(kurz jako KLASICKÝ typ)
                     If InStr(stSEZNtypKurNum_BASE, "|" & CStr(shTypKurBase) & "|") > 0 Then
@@ -177,7 +165,7 @@ Partial Public Class frmZalteVikDownSuBe
                 End If
             End If
 
-            If boJINY_KURZ And Not boPOSLEDNI_KURZ_TABKUREX Then 'je jiný kurz a ještě před nejposlednějším
+            If boJINY_KURZ Then 'je jiný kurz
                 shTypKurBaseThink = shTypKurBase2
                 stExtIDtypKurThink = stExtIDtypKur
                 stSEZN_TypKurNum_KURZY = CStr(shTypKurBase2) & "|" & stCasovyKodKUR_CT5OZN_Ck & ";" & stUdajEX_3 & ";" & stUdajEX_6
@@ -193,6 +181,10 @@ Partial Public Class frmZalteVikDownSuBe
                 If loWcTABSeZa_2 <> loWcTAB_SeZa Then loRADakt_TABKurEx = -1
             End If
         Loop
+        'poslední kurz zápasu
+        If shTypKurBaseThink <> -1 AndAlso InStr(stSEZNtypKurNum_BASE, "|" & CStr(FceTypKurBase(shTypKurBaseThink)) & "|") > 0 Then
+            SubBUFR_SureBetsD_InsertQuery(stEvent_ID, loIdAut_SureBetsA, 1, stSEZN_TypKurNum_KURZY, stBUFR_TypKurNum_KURZY)
+        End If
         wcTAB_KurzyExt = Nothing
 
         'zápis zbytku bufferu pro EXCH

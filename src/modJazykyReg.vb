@@ -271,15 +271,15 @@ Module modJazykyReg
 
         '   REG: koefreturnMIN
         stKoefReturnMIN = FceTestCtiNeboVytvorKlicHodnotu("SOFTWARE", "ZalteVik", "KoefReturnMIN", "95.0")
-        ' The Then part is empty, so the assignment after Else runs only when FceKoefReturnMinOK
-        ' returns False. On True, sgKoefReturnMINakt keeps whatever FceKoefReturnMinOK left in it.
-        If frmMDIeviSureBets.FceKoefReturnMinOK(stKoefReturnMIN, sgKoefReturnMINakt) Then Else : sgKoefReturnMINakt = sgKoefReturnMINdef
+        ' The default is put in place only when FceKoefReturnMinOK returns False. On True,
+        ' sgKoefReturnMINakt keeps whatever FceKoefReturnMinOK left in it.
+        If Not frmMDIeviSureBets.FceKoefReturnMinOK(stKoefReturnMIN, sgKoefReturnMINakt) Then sgKoefReturnMINakt = sgKoefReturnMINdef
 
         '   REG: SureBetsMatchMAX
         stSureBetsMatchMAX = FceTestCtiNeboVytvorKlicHodnotu("SOFTWARE", "ZalteVik", "SureBetsMatchMAX", "20")
         ' Same pattern as above. The default of 20 is put in place only when FceSureBetsMatchOK
         ' returns False.
-        If frmMDIeviSureBets.FceSureBetsMatchOK(stSureBetsMatchMAX, shSureBetsMatchMAXakt) Then Else : shSureBetsMatchMAXakt = shSureBetsMatchMAXdef
+        If Not frmMDIeviSureBets.FceSureBetsMatchOK(stSureBetsMatchMAX, shSureBetsMatchMAXakt) Then shSureBetsMatchMAXakt = shSureBetsMatchMAXdef
 
         ' die Einstellungen des Programms
         stJazyk_CZENsep3 = FceTestCtiNeboVytvorKlicHodnotu("SOFTWARE", "ZalteVik", "FormWidth", CStr(1024))

@@ -1,0 +1,264 @@
+Imports System.Data.SQLite
+Imports System.Reflection
+Imports ZalteVik.My
+
+''' <summary>
+''' Sure bets against the stand-in odds of Czech 1. Liga (F103 Slovan Liberec v Bohemians Praha): the
+''' SLOW download + calculation, OPTI's typed total and its return, the register's double-clicks on a
+''' match and on a combination, the general sure bets for a match in TURBO, and the register
+''' settings read at start.
+''' </summary>
+Public Class SureBetsFixTests
+
+    Private Const stSOUTEZ As String = "FOO|CZE|1.L  |M"
+
+    Private Shared Function FceTab(stSQL As String) As DataTable
+        Dim dt As New DataTable
+        Using da As New SQLiteDataAdapter(stSQL, stConnectionString_ZalteVikSQLiAktualni)
+            da.Fill(dt)
+        End Using
+        Return dt
+    End Function
+
+    Private Shared Sub SubZdroj(enZdroj As frmZalteVikDown.enKurzyDowSlowTurboTyp)
+        MyProject.Forms.frmZalteVikDown.enKurzyDowSlowTurboAkt = enZdroj
+    End Sub
+
+    ''' <summary>A match of Czech 1. Liga in ListMatch, as the match-list download keeps it; gives its idAut.</summary>
+    Private Shared Function FceZapas(stEventID As String, daGMT As Date) As Long
+        Using con As New SQLiteConnection(stConnectionString_ZalteVikSQLiAktualni)
+            con.Open()
+            Dim cmd As New SQLiteCommand("INSERT INTO ListMatch (stEvent_ID, stSport3, stKodSta3, stKodSou5, stKodWom3, shPrio, stStates19, stLeague50, " &
+                "stSpo3Sta3Sou5Wom3, daDateTimeMatchGMT, daDateTimeMatchUser, stMatch50, stZkrDom5, stZkrHos5, stHosteSort20, loPocOddsBookOrExch) " &
+                "VALUES (@ev, 'FOO', 'CZE', '1.L  ', 'M', 3, 'CZE', 'Czech 1. Liga', @sou, @da, @da, @ev, 'AAA', 'BBB', @ev, 1); SELECT last_insert_rowid();", con)
+            cmd.Parameters.AddWithValue("@ev", stEventID)
+            cmd.Parameters.AddWithValue("@sou", stSOUTEZ)
+            cmd.Parameters.AddWithValue("@da", daGMT)
+            Return CLng(cmd.ExecuteScalar())
+        End Using
+    End Function
+
+    Private Shared Function FceOpti() As Form
+        Return MyProject.Forms.frmMDIparent.MdiChildren.First(Function(f) f.Name = "frmMDIsureBets-1")
+    End Function
+
+    Private Shared Function FceText(frm As Form, stBOX As String) As String
+        Return frm.Controls.Find(stBOX, True)(0).Text
+    End Function
+
+    ''' <summary>Fresh database, odds source, main window; closes the windows afterwards (OPTI disposed,
+    ''' as Mono validates its empty unused boxes on closing).</summary>
+    Private Shared Sub SubTest(enZdroj As frmZalteVikDown.enKurzyDowSlowTurboTyp, akce As Action)
+        Dim hlidac = StartTests.Watchdog(180)
+        Dim enPuvodni = MyProject.Forms.frmZalteVikDown.enKurzyDowSlowTurboAkt
+        Try
+            MyProject.Forms.frmMDIparent.Show()
+            TestProgram.FceNovaTestDB()
+            SubZdroj(enZdroj)
+            akce()
+        Finally
+            For Each f As Form In MyProject.Forms.frmMDIparent.MdiChildren
+                If f.Name.StartsWith("frmMDIsureBets") Then f.Dispose() Else f.Close()
+            Next
+            SubZdroj(enPuvodni)
+            hlidac.Cancel()
+        End Try
+    End Sub
+
+    ''' <summary>frmZalteVikDownSuBe by its menu item for Czech 1. Liga over the longest span, and its button.</summary>
+    Private Shared Sub SubSoutez(stMENU As String, boJenVypocet As Boolean)
+        SubMenu(stMENU)
+        Dim frm = MyProject.Forms.frmZalteVikDownSuBe
+        frm.cmbPopisSouteze.SelectedIndex = 0
+        frm.cmbPristiZapasy.SelectedIndex = frm.cmbPristiZapasy.Items.Count - 1
+        If boJenVypocet Then frm.butJenVypocet.PerformClick() Else frm.butDownload_CalcSureBets.PerformClick()
+        Application.DoEvents()
+        frm.Close()
+    End Sub
+
+    ''' <summary>SLOW: the odds stored as the download stores them, then the menu's calculation from them.</summary>
+    Private Shared Sub SubVypocetSLOW()
+        Dim stBack As String = "|"
+        Using frmD As New frmZalteVikDown
+            frmD.FceDownKurzSout_ZalteVikOKbyErr(stSOUTEZ, "http://www.zaltevik.example/LM/FOO/CZE_1L.TXT", "", -1, "",
+                FceSeznListMatch(Date.MinValue, Date.MaxValue), Nothing, Nothing, True, Date.MinValue, Date.MaxValue, stBack, True, True, False, True)
+        End Using
+        SubSoutez("MenuVypocetJisteSazkyProSoutez", True)
+    End Sub
+
+    ''' <summary>The register with F103's row current in grid A.</summary>
+    Private Shared Function FceEvidenceF103() As frmMDIeviSureBets
+        MyProject.Forms.frmMDIparent.SubMenuEvidenceJistychSazekClick(False, False)
+        Dim frm = MyProject.Forms.frmMDIeviSureBets
+        frm.DataGridViewSureBetsA.CurrentCell = frm.DataGridViewSureBetsA.Rows.Cast(Of DataGridViewRow)().
+            First(Function(r) CStr(r.Cells("COLstEvent_ID").Value) = "F103").Cells(3)
+        Application.DoEvents()
+        Return frm
+    End Function
+
+    ''' <summary>Double-click on the register's best combination of F103: OPTI with it; gives the row's return.</summary>
+    Private Shared Function FceOptiZEvidence() As Double
+        Dim frm = FceEvidenceF103()
+        frm.DataGridViewSureBetsB.CurrentCell = frm.DataGridViewSureBetsB.Rows(0).Cells(0)
+        GetType(frmMDIeviSureBets).GetMethod("DataGridViewSureBetsB_DoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, {frm.DataGridViewSureBetsB, EventArgs.Empty})
+        Application.DoEvents()
+        Return CDbl(CType(frm.DataGridViewSureBetsB.Rows(0).DataBoundItem, DataRowView)("sgKoefReturn"))
+    End Function
+
+    <Fact>
+    Public Sub DownloadJisteSazkyProSoutezSLOWCalculatesAndStoresDownloadTime()
+        SubTest(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikSLOW,
+            Sub()
+                ' Only F101 listed before the download, which stores the odds of all three matches.
+                FceZapas("F101", Now.ToUniversalTime().AddHours(5))
+                Dim stCas = CStr(ta_Ver.ScalarQuery_stInfoDealer_SOUT_WhereIDautEQ(1))
+                Using tmr As New Timer With {.Interval = 100}
+                    ' The download's summary message box is answered.
+                    AddHandler tmr.Tick, Sub() Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList().ForEach(Sub(f) f.Close())
+                    tmr.Start()
+                    SubSoutez("MenuDownloadJisteSazkyProSoutez", False)
+                End Using
+                Assert.Equal(101.9, Math.Round(CDbl(FceTab("SELECT sgKoefReturnMAX FROM SureBetsA WHERE stEvent_ID = 'F103'").Rows(0)(0)), 1))
+                Assert.NotEqual(stCas, CStr(ta_Ver.ScalarQuery_stInfoDealer_SOUT_WhereIDautEQ(1)))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub OptiCelkemInputScalesStakesKeepingReturnOfRegisterRow()
+        SubTest(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikSLOW,
+            Sub()
+                SubVypocetSLOW()
+                Dim dbNavrat = FceOptiZEvidence()
+                Dim frmO = FceOpti()
+                Dim butCelkem = CType(frmO.Controls.Find("cmdVsazCelkSUMA", True)(0), Button)
+                Assert.Equal(Math.Round(dbNavrat, 1), Math.Round(CDbl(FceText(frmO, "txtCelkKoefZlodCom")), 1))
+                ' First click opens the input, the second applies the typed total.
+                butCelkem.PerformClick()
+                Assert.True(frmO.Controls.Find("txtDesCislo", True)(0).Visible)
+                frmO.Controls.Find("txtDesCislo", True)(0).Text = "45"
+                butCelkem.PerformClick()
+                Assert.False(frmO.Controls.Find("txtDesCislo", True)(0).Visible)
+                Assert.Equal("45.00", FceText(frmO, "txtCelkVsazEurCom"))
+                Assert.Equal(Math.Round(dbNavrat, 1), Math.Round(CDbl(FceText(frmO, "txtCelkKoefZlodCom")), 1))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub OptiT1X2ReturnTakesExchangeCommissionOnNetMarketWin()
+        SubTest(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikSLOW,
+            Sub()
+                Dim frmS = MyProject.Forms.frmMDIsureBets
+                Dim stPina = FceSazKanNazZkr5(FceIndBooExc("PINA", ""))
+                Dim stBefa = FceSazKanNazZkr5(FceIndBooExc("-BEFA", ""))
+                Dim stObs = frmS.FceGenerujHlavickuVstupSouboruSURE("20", "12", "2030", "18", "00", -1, "Czech 1. Liga", "", "Liberec v Bohemians", 3)
+                For Each stRad In {"0;38;2.6;23.32;" & stPina, "1;39;3.35;18.48;" & stBefa, "2;40;3.4;18.2;" & stBefa}
+                    Dim ar = stRad.Split(";"c)
+                    frmS.SubPripojBeznouVetuVstupSouboruSURE(stObs, CInt(ar(0)), "BAC~" & FceTypKurText(CShort(ar(1))) & "~" & ar(4), ar(2), ar(3), "EUR", "N", "EUR", "0", "", "")
+                Next
+                ' The odds types another window (value bets) leaves in the commission arrays.
+                Array.Clear(arProVkl_ShTypKurNum, 0, 4)
+                MyProject.Forms.frmMDIparent.FceFrmSureBets_1to3(False, False, stObs_VSTUt1X2toSURE:=stObs)
+                Application.DoEvents()
+                ' By hand: 1 wins 23.32*2.6 = 60.63; X wins 18.48*3.35 = 61.91 less 5 % of what the
+                ' exchange market nets (61.91 - 18.48 - 18.2), 1.26, so 60.65; 2 wins 61.88 - 1.26 =
+                ' 60.62. Weighted by the stakes 60.633 on 60 staked: 101.06 %.
+                Assert.Equal(101.06, CDbl(FceText(FceOpti(), "txtCelkKoefZlodCom")), 0.015)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EvidenceDoubleClickOnMatchDownloadsItAndDialogCloses()
+        SubTest(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikSLOW,
+            Sub()
+                SubVypocetSLOW()
+                Dim frm = FceEvidenceF103()
+                Dim stCas As String = Nothing
+                Dim boZavren As Boolean
+                ' The dialog is modal: a timer drives it while ShowDialog waits.
+                Dim tmr As New Timer With {.Interval = 200}
+                AddHandler tmr.Tick, Sub()
+                                         Dim frmD = MyProject.Forms.frmZalteVikDownSuBe
+                                         If Not frmD.Visible Then Return
+                                         tmr.Stop()
+                                         stCas = frmD.txtDownZapasyOdHH.Text & ":" & frmD.txtDownZapasyOdMM.Text
+                                         frmD.butDownload_CalcSureBets.PerformClick()
+                                         ' Empty boxes would answer the closing with a message box.
+                                         If stCas = ":" Then frmD.txtDownZapasyOdHH.Text = "0" : frmD.txtDownZapasyOdMM.Text = "0"
+                                         frmD.Close()
+                                         boZavren = Not frmD.Visible
+                                     End Sub
+                tmr.Start()
+                GetType(frmMDIeviSureBets).GetMethod("DataGridViewSureBetsA_MouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm,
+                    {frm.DataGridViewSureBetsA, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)})
+                tmr.Dispose()
+                Assert.Matches("^\d\d:\d\d$", stCas)
+                Assert.True(boZavren)
+                Assert.Equal(1, FceTab("SELECT * FROM SureBetsA WHERE stEvent_ID = 'F103'").Rows.Count)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub JisteSazkyProZapasTURBOShowsCombinationsAndRecordedBatchOpensInOpti()
+        SubTest(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikTURBO,
+            Sub()
+                FceZapas("F103", Now.ToUniversalTime().AddHours(50))
+                ' Download + Sure bets for Match: a second click on the match in the list.
+                SubMenu("MenuDownloadJisteSazkyProZapas")
+                Dim frmL = MyProject.Forms.frmMDIseznZapa
+                frmL.DataGridViewSEZA.CurrentCell = frmL.DataGridViewSEZA.Rows(0).Cells(6)
+                For i = 1 To 2
+                    GetType(frmMDIseznZapa).GetMethod("DataGridViewSEZA_CellMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frmL,
+                        {frmL.DataGridViewSEZA, New DataGridViewCellMouseEventArgs(6, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
+                Next
+                Application.DoEvents()
+                Dim frmK = MyProject.Forms.frmMDIvstuKoKu
+                Assert.True(frmK.DataGridViewVSTUKO.Rows.Count > 0)
+                frmK.butEvidSureBets.PerformClick()
+                Dim dbNavrat = FceOptiZEvidence()
+                Dim frmO = FceOpti()
+                For i = 0 To 2
+                    Assert.DoesNotContain("?", FceText(frmO, "lblSAKAtypKur" & i))
+                Next
+                Assert.Equal(Math.Round(dbNavrat, 1), Math.Round(CDbl(FceText(frmO, "txtCelkKoefZlodCom")), 1))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DownloadJisteSazkyProSoutezTURBOCombinationOpensWithAllItsOdds()
+        SubTest(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikTURBO,
+            Sub()
+                ' The match list the program keeps (TURBO keeps the odds in memory only).
+                For Each stZap In {"F101;5", "F102;29", "F103;50"}
+                    FceZapas(stZap.Split(";"c)(0), Now.ToUniversalTime().AddHours(CInt(stZap.Split(";"c)(1))))
+                Next
+                SubSoutez("MenuDownloadJisteSazkyProSoutez", False)
+                ' F103 is the league's last match; its best combination takes the exchange's last odds.
+                Dim dbNavrat = FceOptiZEvidence()
+                Assert.Equal(101.9, Math.Round(dbNavrat, 1))
+                Assert.Equal("101.91", FceText(FceOpti(), "txtCelkKoefZlodCom"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RegisterSettingsReadAtStartLimitTheCalculation()
+        Dim stMin = CStr(Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\ZalteVik").GetValue("KoefReturnMIN", "95.0"))
+        Dim stMax = CStr(Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\ZalteVik").GetValue("SureBetsMatchMAX", "20"))
+        Try
+            FceZapisHodnotuRegCurrentUser("Software\ZalteVik", "KoefReturnMIN", "99")
+            FceZapisHodnotuRegCurrentUser("Software\ZalteVik", "SureBetsMatchMAX", "5")
+            SubCtiNastavRegistryAndProg()
+            SubTest(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikSLOW,
+                Sub()
+                    SubVypocetSLOW()
+                    Dim dt = FceTab("SELECT sgKoefReturn FROM SureBetsB WHERE stEvent_ID = 'F103'")
+                    Assert.Equal(5, dt.Rows.Count)
+                    Assert.True(FceTab("SELECT * FROM SureBetsB WHERE sgKoefReturn < 99").Rows.Count = 0)
+                End Sub)
+        Finally
+            FceZapisHodnotuRegCurrentUser("Software\ZalteVik", "KoefReturnMIN", stMin)
+            FceZapisHodnotuRegCurrentUser("Software\ZalteVik", "SureBetsMatchMAX", stMax)
+            SubCtiNastavRegistryAndProg()
+        End Try
+    End Sub
+
+End Class
