@@ -241,8 +241,10 @@ Public Class SureBetsFixTests
 
     <Fact>
     Public Sub RegisterSettingsReadAtStartLimitTheCalculation()
-        Dim stMin = CStr(Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\ZalteVik").GetValue("KoefReturnMIN", "95.0"))
-        Dim stMax = CStr(Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\ZalteVik").GetValue("SureBetsMatchMAX", "20"))
+        ' The start writes the settings' key when it is missing.
+        MyProject.Forms.frmMDIparent.Show()
+        Dim stMin = CStr(If(Microsoft.Win32.Registry.GetValue("HKEY_CURRENT_USER\Software\ZalteVik", "KoefReturnMIN", Nothing), "95.0"))
+        Dim stMax = CStr(If(Microsoft.Win32.Registry.GetValue("HKEY_CURRENT_USER\Software\ZalteVik", "SureBetsMatchMAX", Nothing), "20"))
         Try
             FceZapisHodnotuRegCurrentUser("Software\ZalteVik", "KoefReturnMIN", "99")
             FceZapisHodnotuRegCurrentUser("Software\ZalteVik", "SureBetsMatchMAX", "5")
