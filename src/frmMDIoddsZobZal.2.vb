@@ -335,12 +335,11 @@ Partial Public Class frmMDIoddsZobZal
    ''' <summary>
    ''' Shows the wait text, clears and reloads the tab's working table, fills the shared arrays
    ''' through the SLOW or TURBO routine, and on success sorts and exports them into that tab's
-   ''' table. In SLOW mode, a refresh of the tab filled last returns at once, whatever
-   ''' boVCETNE_CTENI says, so radio changes on that tab read nothing.
+   ''' table. In SLOW mode, a refresh of the tab filled last without reading returns at once.
    ''' </summary>
    Private Sub SubRefresh(ByVal boVCETNE_CTENI As Boolean, ByVal shSel_INDEX As Short, _
    ByVal boJenAKT_SaKa As Boolean, ByRef shTabIndPOSL_BACK As Short)   '07ar LASTBACK↕back prom.zmena tabindex parametr V1
-      If shSel_INDEX = shTabIndPOSL_BACK AndAlso _
+      If Not boVCETNE_CTENI AndAlso shSel_INDEX = shTabIndPOSL_BACK AndAlso _
       frmZalteVikDown.enKurzyDowSlowTurboAkt = _
       frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikSLOW Then
          labCekejteProsim.Text = ""   '09pab 2010.05.29 $Ex0h$ - smaz

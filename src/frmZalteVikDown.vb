@@ -183,6 +183,9 @@ Public Class frmZalteVikDown
                 chkJen1zapas.Visible = True
                 chkJen1zapas.Checked = True
                 chkJen1zapas.Enabled = False
+                ' The hidden span combo may keep a span from an earlier download on this form;
+                ' no selection gives the whole future to the single match.
+                cmbPristiZapasy.SelectedIndex = -1
                 boPRO_1SOUT = True
                 SubShowPopisZapasuOrPristiZapasyCMB(False, boPRO_1SOUT)
             ' Next matches: the competition row is hidden and the time controls take its place.
@@ -193,6 +196,7 @@ Public Class frmZalteVikDown
             ' Competition download: the competition combo stays and the time controls replace the
             ' match description row.
             Case enBOD_RezimZapSoutTyp.enBOD_DownZapasySouteze
+                cmbPopisSouteze.Enabled = True
                 chkJen1zapas.Visible = False
                 boPRO_1SOUT = True
                 SubShowPopisZapasuOrPristiZapasyCMB(True, boPRO_1SOUT)
@@ -242,13 +246,12 @@ Public Class frmZalteVikDown
 
         ' The default start is twenty minutes ahead, with HH and MM cut from "HH:mm". At 23:50 the
         ' boxes get 00 and 10, and SubDatCasGMT_OdDo_FromHHMM_DelkaInt then finds 00:10 earlier
-        ' than now and moves it to the next day.
-        If boPRISTI_ZAPASY Then
-            Dim daCAS_PLUS_DELTA As Date = Now + TimeSpan.FromMinutes(20)
-            Dim staCas As String = Format(daCAS_PLUS_DELTA, "HH:mm")
-            txtDownZapasyOdHH.Text = Mid(staCas, 1, 2)
-            txtDownZapasyOdMM.Text = Mid(staCas, 4, 2)
-        End If
+        ' than now and moves it to the next day. The boxes are filled in every mode, because hidden
+        ' boxes are still validated when the form closes.
+        Dim daCAS_PLUS_DELTA As Date = Now + TimeSpan.FromMinutes(20)
+        Dim staCas As String = Format(daCAS_PLUS_DELTA, "HH:mm")
+        txtDownZapasyOdHH.Text = Mid(staCas, 1, 2)
+        txtDownZapasyOdMM.Text = Mid(staCas, 4, 2)
 
     End Sub
 
@@ -621,7 +624,8 @@ dat3:
                                              ByVal boZprKur_KON As Boolean, ByVal boZprKur_SCO As Boolean, _
                                              ByVal boZprKur_GOL As Boolean, ByVal boPRIS_ZAPASY As Boolean, _
                                              Optional ByRef loPRIS_ZAPASY_ZprBACK As Long = 0, _
-                                             Optional ByRef loPRIS_ZAPASY_PocBACK As Long = 0) As Byte
+                                             Optional ByRef loPRIS_ZAPASY_PocBACK As Long = 0, _
+                                             Optional ByVal boVSECH_SaKa As Boolean = False) As Byte
         'RETURN: 0 ... ok
         '        7 ... end or err
 
@@ -969,9 +973,10 @@ dat3:
                             boBookNoAktiv = Not (staPomInfo = "" OrElse UCase(staPomInfo) = "N")
                         End If
 
-                        ' Either all bookmakers are taken, or only those whose code occurs in
-                        ' stSeznBookAktMain as a case-insensitive substring.
-                        If rabKurzyVsech.Checked Then
+                        ' Either all bookmakers are taken (the form's radio or the caller's
+                        ' boVSECH_SaKa), or only those whose code occurs in stSeznBookAktMain as a
+                        ' case-insensitive substring.
+                        If rabKurzyVsech.Checked OrElse boVSECH_SaKa Then
                             boShowKurzExist = True
                         Else
                             boShowKurzExist = (InStr(stSeznBookAktMain, staBook4, CompareMethod.Text) > 0)
@@ -1068,7 +1073,7 @@ dat3:
                             boBookNoAktiv = Not (staPomInfo = "" OrElse UCase(staPomInfo) = "N")
                         End If
 
-                        If rabKurzyVsech.Checked Then
+                        If rabKurzyVsech.Checked OrElse boVSECH_SaKa Then
                             boShowKurzExist = True
                         Else
                             boShowKurzExist = (InStr(stSeznExchAktMain, staExch4, CompareMethod.Text) > 0)

@@ -62,12 +62,12 @@ Partial Public Class frmZalteVikDownSuBe
 
                 ' The download returns an error code, and only 0 counts as success. It receives
                 ' the full match list for all dates, the GMT window daDatCasGMT_OD to
-                ' daDatCasGMT_DO, and the three market-group flags. The final two arguments are
-                ' event-ID variables that the call can fill.
+                ' daDatCasGMT_DO, and the three market-group flags. Two event-ID variables that the
+                ' call can fill follow, and last the bookmaker choice: all unless boJenAKT_SaKa.
                 boOK = (frmZalteVikDown.FceDownKurzSout_ZalteVikOKbyErr(stSpoCode, stLeagURL, stLeagPara, -1, "", FceSeznListMatch(Date.MinValue, Date.MaxValue),
                                Nothing, Nothing, False,
                                daDatCasGMT_OD, daDatCasGMT_DO,
-                               stClipFile, boSKUP_KurKON, boSKUP_KurSCO, boSKUP_KurGOL, False, loEventID_DownSoutez, loEventID_PREVIOUS) = 0)
+                               stClipFile, boSKUP_KurKON, boSKUP_KurSCO, boSKUP_KurGOL, False, loEventID_DownSoutez, loEventID_PREVIOUS, Not boJenAKT_SaKa) = 0)
             Case frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_SportsPunter 'SLOW
                 If Not lab_PROBIHA Is Nothing Then
                     lab_PROBIHA.Text = FceTextJA("Download") & " " & FceTextJA("kurzů") & " *.XML ..."

@@ -137,10 +137,11 @@ Public Class ValueBetsTests
                 Assert.Equal(9, dt.Count)
                 Assert.Equal(9, frm.DataGridView1.Rows.Count)
                 Assert.All(dt, Sub(r) Assert.Equal("PINA", r.stBookVyp))
-                ' Away win: the exchange pays 4.30 less 5 % = 4.135 net, above PINA's 4.10.
+                ' Away win: Bet365's 4.20 (the read takes all bookmakers) beats the exchange's 4.30 less 5 % =
+                ' 4.135 net and PINA's 4.10.
                 Dim r2 = dt.Single(Function(r) r.stEvent_ID = "E201" AndAlso r.stTypKurTex = "tip2")
-                Assert.Equal("4.10  ( 4.14:BEFA )", r2.stKurzZobr)
-                Assert.InRange(r2.sgProcNetWin, 98.5D, 99D)
+                Assert.Equal("4.10  ( 4.20:B365 )", r2.stKurzZobr)
+                Assert.InRange(r2.sgProcNetWin, 96.5D, 97D)
                 Assert.Equal(100D, dt.Single(Function(r) r.stEvent_ID = "E201" AndAlso r.stTypKurTex = "tip1").sgProcNetWin)
                 Assert.Equal(Date.UtcNow.Date.AddHours(Date.UtcNow.Hour + 8), r2.daDateTimeMatchGMT)
             End Sub)
