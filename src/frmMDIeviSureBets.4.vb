@@ -83,7 +83,8 @@ Partial Public Class frmMDIeviSureBets
         '
         lo_ID_SoutSEZN_KurBoExUPDAT = 0
         '##############################################################################################################################
-        boKurZaF = InStr(stParVypSavA, "Ak1") > 0
+        ' Ak0 marks a batch calculated from the active bookmakers and exchanges only (SubParVyp).
+        boKurZaF = InStr(stParVypSavA, "Ak0") > 0
         '*****************************
         Select Case Mid(Trim(stParVypSavA), 1, 3)
             ' Only the first three characters of the trimmed parameter text count. For example,
