@@ -1334,13 +1334,13 @@ Handles optSkupKurGol.CheckedChanged
             Dim inStaZap As Long = 0
             'GENERUJ WC_TABULKU KURZU PRO ISKOMY match - potrebuji i pro Sem z dwscmb.. FIND ORIGIN SLOUPCE
             SubFillArKurBookma(True, stEventID_VsKOKU, inRadMatch _
-                               , True _
+                               , optVYBERjenAKTsaka.Checked _
                                , False _
                                , inStaZap)
             SubFillArBacLayExchan(True _
                                   , loIdAutListMatch_VsKOKU _
                                   , inRadMatch _
-                                  , True _
+                                  , optVYBERjenAKTsaka.Checked _
                                   , enEXCH01nA_Nabidky_BLtyp.enEXCH1_pouzNabidka_BL _
                                   , inStaZap)
 

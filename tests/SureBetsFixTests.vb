@@ -5,8 +5,8 @@ Imports ZalteVik.My
 ''' <summary>
 ''' Sure bets against the stand-in odds of Czech 1. Liga (F103 Slovan Liberec v Bohemians Praha): the
 ''' SLOW download + calculation, OPTI's typed total and its return, the register's double-clicks on a
-''' match and on a combination, the general sure bets for a match in TURBO, and the register
-''' settings read at start.
+''' match and on a combination, the general sure bets for a match in TURBO (active or all bookmakers),
+''' and the register settings read at start.
 ''' </summary>
 Public Class SureBetsFixTests
 
@@ -105,6 +105,20 @@ Public Class SureBetsFixTests
         Return CDbl(CType(frm.DataGridViewSureBetsB.Rows(0).DataBoundItem, DataRowView)("sgKoefReturn"))
     End Function
 
+    ''' <summary>TURBO: F103 listed, Download + Sure bets for Match by a second click on it: the combinations window.</summary>
+    Private Shared Function FceKoKuF103() As frmMDIvstuKoKu
+        FceZapas("F103", Now.ToUniversalTime().AddHours(50))
+        SubMenu("MenuDownloadJisteSazkyProZapas")
+        Dim frmL = MyProject.Forms.frmMDIseznZapa
+        frmL.DataGridViewSEZA.CurrentCell = frmL.DataGridViewSEZA.Rows(0).Cells(6)
+        For i = 1 To 2
+            GetType(frmMDIseznZapa).GetMethod("DataGridViewSEZA_CellMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frmL,
+                {frmL.DataGridViewSEZA, New DataGridViewCellMouseEventArgs(6, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
+        Next
+        Application.DoEvents()
+        Return MyProject.Forms.frmMDIvstuKoKu
+    End Function
+
     <Fact>
     Public Sub DownloadJisteSazkyProSoutezSLOWCalculatesAndStoresDownloadTime()
         SubTest(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikSLOW,
@@ -201,17 +215,7 @@ Public Class SureBetsFixTests
     Public Sub JisteSazkyProZapasTURBOShowsCombinationsAndRecordedBatchOpensInOpti()
         SubTest(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikTURBO,
             Sub()
-                FceZapas("F103", Now.ToUniversalTime().AddHours(50))
-                ' Download + Sure bets for Match: a second click on the match in the list.
-                SubMenu("MenuDownloadJisteSazkyProZapas")
-                Dim frmL = MyProject.Forms.frmMDIseznZapa
-                frmL.DataGridViewSEZA.CurrentCell = frmL.DataGridViewSEZA.Rows(0).Cells(6)
-                For i = 1 To 2
-                    GetType(frmMDIseznZapa).GetMethod("DataGridViewSEZA_CellMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frmL,
-                        {frmL.DataGridViewSEZA, New DataGridViewCellMouseEventArgs(6, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
-                Next
-                Application.DoEvents()
-                Dim frmK = MyProject.Forms.frmMDIvstuKoKu
+                Dim frmK = FceKoKuF103()
                 Assert.True(frmK.DataGridViewVSTUKO.Rows.Count > 0)
                 frmK.butEvidSureBets.PerformClick()
                 Dim dbNavrat = FceOptiZEvidence()
@@ -220,6 +224,21 @@ Public Class SureBetsFixTests
                     Assert.DoesNotContain("?", FceText(frmO, "lblSAKAtypKur" & i))
                 Next
                 Assert.Equal(Math.Round(dbNavrat, 1), Math.Round(CDbl(FceText(frmO, "txtCelkKoefZlodCom")), 1))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub JisteSazkyProZapasTURBOAllBookmakersRecordedBatchOpensInOptiWithThem()
+        SubTest(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikTURBO,
+            Sub()
+                Dim frmK = FceKoKuF103()
+                frmK.optVYBERvsechnySAKA.Checked = True
+                frmK.butPrepocitat.PerformClick()
+                frmK.butEvidSureBets.PerformClick()
+                ' With the inactive Bet365: PINA 1 2.60, Bet365 X 3.60, BetFair 2 3.50 (net 3.375),
+                ' 1 / (1/2.6 + 1/3.6 + 1/3.375) = 104.3 %.
+                Assert.Equal(104.3, Math.Round(FceOptiZEvidence(), 1))
+                Assert.Equal(104.3, Math.Round(CDbl(FceText(FceOpti(), "txtCelkKoefZlodCom")), 1))
             End Sub)
     End Sub
 
