@@ -1,4 +1,3 @@
-Imports System.Data.SQLite
 Imports System.Reflection
 Imports ZalteVik.My
 
@@ -9,21 +8,6 @@ Imports ZalteVik.My
 ''' </summary>
 Public Class MatchListFixTests
 
-    ''' <summary>A Premier League match inHOD hours ahead in ListMatch; returns its idAut.</summary>
-    Private Shared Function FceZapas(stEventID As String, stZapas As String, inHOD As Integer) As Long
-        Using con As New SQLiteConnection(stConnectionString_ZalteVikSQLiAktualni)
-            con.Open()
-            Dim cmd As New SQLiteCommand("INSERT INTO ListMatch (stEvent_ID, stSport3, stKodSta3, stKodSou5, stKodWom3, stCSN, shPrio, stStates19, " &
-                "stLeague50, stSpo3Sta3Sou5Wom3, daDateTimeMatchGMT, daDateTimeMatchUser, stMatch50, stZkrDom5, stZkrHos5, stHosteSort20, " &
-                "loPocOddsBookOrExch) VALUES (@ev, 'FOO', 'ENG', '1.L  ', 'M', 'S', 3, 'ENG', 'Premier League', 'FOO|ENG|1.L  |M', @da, @da, @zap, 'AAA', 'BBB', @zap, 0); " &
-                "SELECT last_insert_rowid();", con)
-            cmd.Parameters.AddWithValue("@ev", stEventID)
-            cmd.Parameters.AddWithValue("@da", Now.AddHours(inHOD))
-            cmd.Parameters.AddWithValue("@zap", stZapas)
-            Return CLng(cmd.ExecuteScalar())
-        End Using
-    End Function
-
     ''' <summary>Fresh database with one match, odds source enZDROJ, the match list open; restores the source.</summary>
     Private Shared Sub SubSeznam(enZDROJ As frmZalteVikDown.enKurzyDowSlowTurboTyp, akce As Action(Of frmMDIseznZapa, Long))
         Dim hlidac = StartTests.Watchdog(120)
@@ -32,7 +16,7 @@ Public Class MatchListFixTests
             MyProject.Forms.frmMDIparent.Show()
             TestProgram.FceNovaTestDB()
             MyProject.Forms.frmZalteVikDown.enKurzyDowSlowTurboAkt = enZDROJ
-            Dim loId = FceZapas("E201", "Arsenal v Chelsea", 8)
+            Dim loId = FceZapasPremierLeague("E201", "Arsenal v Chelsea", 8)
             SubMenu("MenuSeznamZapasu")
             akce(MyProject.Forms.frmMDIseznZapa, loId)
         Finally

@@ -1,4 +1,3 @@
-Imports System.Data.SQLite
 Imports System.Reflection
 Imports System.Runtime.ExceptionServices
 Imports ZalteVik.My
@@ -12,24 +11,6 @@ Imports ZalteVik.My
 Public Class OddsDownloadFixTests
 
     Private Const stSOUTEZ As String = "FOO|ENG|1.L  |M"
-
-    ''' <summary>A match of the Premier League in ListMatch at the whole hour inHOD hours ahead (GMT), as in the stand-in file; returns its idAut.</summary>
-    Private Shared Function FceZapas(stEventID As String, stZapas As String, inHOD As Integer) As Long
-        Dim daGMT = Date.UtcNow.Date.AddHours(Date.UtcNow.Hour + inHOD)
-        Using con As New SQLiteConnection(stConnectionString_ZalteVikSQLiAktualni)
-            con.Open()
-            Dim cmd As New SQLiteCommand("INSERT INTO ListMatch (stEvent_ID, stSport3, stKodSta3, stKodSou5, stKodWom3, shPrio, stStates19, " &
-                "stLeague50, stSpo3Sta3Sou5Wom3, daDateTimeMatchGMT, daDateTimeMatchUser, stMatch50, stZkrDom5, stZkrHos5, stHosteSort20, " &
-                "loPocOddsBookOrExch) VALUES (@ev, 'FOO', 'ENG', '1.L  ', 'M', 3, 'ENG', 'Premier League', @sou, @gmt, @da, @zap, 'AAA', 'BBB', @zap, 0); " &
-                "SELECT last_insert_rowid();", con)
-            cmd.Parameters.AddWithValue("@ev", stEventID)
-            cmd.Parameters.AddWithValue("@sou", stSOUTEZ)
-            cmd.Parameters.AddWithValue("@gmt", daGMT)
-            cmd.Parameters.AddWithValue("@da", daGMT + tsTimeSpanGMTtoUserCZkla)
-            cmd.Parameters.AddWithValue("@zap", stZapas)
-            Return CLng(cmd.ExecuteScalar())
-        End Using
-    End Function
 
     ''' <summary>Runs spust, which shows the download dialog modally; akce runs in the dialog once it is shown, and then it closes.</summary>
     Private Shared Sub SubDialog(spust As Action, akce As Action(Of frmZalteVikDown))
@@ -81,8 +62,8 @@ Public Class OddsDownloadFixTests
             ' The dialog as a new session first opens it.
             MyProject.Forms.frmZalteVikDown = Nothing
             MyProject.Forms.frmZalteVikDown.enKurzyDowSlowTurboAkt = frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikSLOW
-            FceZapas("E201", "Arsenal v Chelsea", 8)
-            FceZapas("E202", "Liverpool v Manchester City", 31)
+            FceZapasPremierLeague("E201", "Arsenal v Chelsea", 8)
+            FceZapasPremierLeague("E202", "Liverpool v Manchester City", 31)
             SubMenu("MenuSeznamZapasu")
 
             ' Opened first for a match, its hidden time boxes must not stop it from closing.
@@ -117,7 +98,7 @@ Public Class OddsDownloadFixTests
             TestProgram.FceNovaTestDB()
             MyProject.Forms.frmZalteVikDown.enKurzyDowSlowTurboAkt = enZDROJ
             FceCti__IndexDown("", False)
-            Dim loId = FceZapas("E201", "Arsenal v Chelsea", 8)
+            Dim loId = FceZapasPremierLeague("E201", "Arsenal v Chelsea", 8)
             If enZDROJ = frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikSLOW Then
                 ' SLOW shows stored odds: those of all bookmakers, as the download stores them on its choice "všechny".
                 Using frmD As New frmZalteVikDown

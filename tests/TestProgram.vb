@@ -45,4 +45,24 @@ Public Module TestProgram
             f.Close()
         Next
     End Sub
+    ''' <summary>
+    ''' A Premier League match (FOO|ENG|1.L  |M, as the stand-in's files have it) in ListMatch at the whole
+    ''' hour inHOD hours ahead (GMT), counting loPocOdds odds; returns its idAut.
+    ''' </summary>
+    Public Function FceZapasPremierLeague(stEventID As String, stZapas As String, inHOD As Integer, Optional loPocOdds As Long = 0) As Long
+        Dim daGMT = Date.UtcNow.Date.AddHours(Date.UtcNow.Hour + inHOD)
+        Using con As New System.Data.SQLite.SQLiteConnection(stConnectionString_ZalteVikSQLiAktualni)
+            con.Open()
+            Dim cmd As New System.Data.SQLite.SQLiteCommand("INSERT INTO ListMatch (stEvent_ID, stSport3, stKodSta3, stKodSou5, stKodWom3, stCSN, shPrio, stStates19, " &
+                "stLeague50, stSpo3Sta3Sou5Wom3, daDateTimeMatchGMT, daDateTimeMatchUser, stMatch50, stZkrDom5, stZkrHos5, stHosteSort20, " &
+                "loPocOddsBookOrExch) VALUES (@ev, 'FOO', 'ENG', '1.L  ', 'M', 'S', 3, 'ENG', 'Premier League', 'FOO|ENG|1.L  |M', @gmt, @da, @zap, 'AAA', 'BBB', @zap, @n); " &
+                "SELECT last_insert_rowid();", con)
+            cmd.Parameters.AddWithValue("@ev", stEventID)
+            cmd.Parameters.AddWithValue("@gmt", daGMT)
+            cmd.Parameters.AddWithValue("@da", daGMT + tsTimeSpanGMTtoUserCZkla)
+            cmd.Parameters.AddWithValue("@zap", stZapas)
+            cmd.Parameters.AddWithValue("@n", loPocOdds)
+            Return CLng(cmd.ExecuteScalar())
+        End Using
+    End Function
 End Module

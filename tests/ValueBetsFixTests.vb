@@ -1,4 +1,3 @@
-Imports System.Data.SQLite
 Imports System.Reflection
 Imports System.Runtime.ExceptionServices
 Imports ZalteVik.My
@@ -9,8 +8,6 @@ Imports ZalteVik.My
 ''' OPTI gets, and Save.
 ''' </summary>
 Public Class ValueBetsFixTests
-
-    Private Const stSOUTEZ As String = "FOO|ENG|1.L  |M"
 
     ''' <summary>Runs akce with a fresh database and the odds source enZDROJ, restoring the source.</summary>
     Private Shared Sub SubUloha(enZDROJ As frmZalteVikDown.enKurzyDowSlowTurboTyp, akce As Action)
@@ -47,16 +44,7 @@ Public Class ValueBetsFixTests
         SubUloha(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikTURBO,
             Sub()
                 FceCti__IndexDown("", False)
-                Using con As New SQLiteConnection(stConnectionString_ZalteVikSQLiAktualni)
-                    con.Open()
-                    Dim cmd As New SQLiteCommand("INSERT INTO ListMatch (stEvent_ID, stSport3, stKodSta3, stKodSou5, stKodWom3, shPrio, stStates19, " &
-                        "stLeague50, stSpo3Sta3Sou5Wom3, daDateTimeMatchGMT, daDateTimeMatchUser, stMatch50, stZkrDom5, stZkrHos5, stHosteSort20, " &
-                        "loPocOddsBookOrExch) VALUES ('E201', 'FOO', 'ENG', '1.L  ', 'M', 3, 'ENG', 'Premier League', @sou, @gmt, @gmt, " &
-                        "'Arsenal v Chelsea', 'ARS', 'CHE', 'Chelsea', 0)", con)
-                    cmd.Parameters.AddWithValue("@sou", stSOUTEZ)
-                    cmd.Parameters.AddWithValue("@gmt", Date.UtcNow.Date.AddHours(Date.UtcNow.Hour + 8))
-                    cmd.ExecuteNonQuery()
-                End Using
+                FceZapasPremierLeague("E201", "Arsenal v Chelsea", 8)
                 SubMenu("MenuSeznamZapasu")
                 Dim frmSez = MyProject.Forms.frmMDIseznZapa
                 frmSez.DataGridViewSEZA.CurrentCell = frmSez.DataGridViewSEZA.Rows(0).Cells(6)

@@ -1,4 +1,3 @@
-Imports System.Data.SQLite
 Imports System.Reflection
 Imports System.Runtime.ExceptionServices
 Imports ZalteVik.My
@@ -34,24 +33,6 @@ Public Class ValueBetsTests
         If chyba IsNot Nothing Then chyba.Throw()
     End Sub
 
-    ''' <summary>A match of the Premier League in ListMatch at the whole hour inHOD hours ahead (GMT); returns its idAut.</summary>
-    Private Shared Function FceZapas(stEventID As String, stZapas As String, inHOD As Integer) As Long
-        Dim daGMT = Date.UtcNow.Date.AddHours(Date.UtcNow.Hour + inHOD)
-        Using con As New SQLiteConnection(stConnectionString_ZalteVikSQLiAktualni)
-            con.Open()
-            Dim cmd As New SQLiteCommand("INSERT INTO ListMatch (stEvent_ID, stSport3, stKodSta3, stKodSou5, stKodWom3, shPrio, stStates19, " &
-                "stLeague50, stSpo3Sta3Sou5Wom3, daDateTimeMatchGMT, daDateTimeMatchUser, stMatch50, stZkrDom5, stZkrHos5, stHosteSort20, " &
-                "loPocOddsBookOrExch) VALUES (@ev, 'FOO', 'ENG', '1.L  ', 'M', 3, 'ENG', 'Premier League', @sou, @gmt, @da, @zap, 'AAA', 'BBB', @zap, 1); " &
-                "SELECT last_insert_rowid();", con)
-            cmd.Parameters.AddWithValue("@ev", stEventID)
-            cmd.Parameters.AddWithValue("@sou", stSOUTEZ)
-            cmd.Parameters.AddWithValue("@gmt", daGMT)
-            cmd.Parameters.AddWithValue("@da", daGMT + tsTimeSpanGMTtoUserCZkla)
-            cmd.Parameters.AddWithValue("@zap", stZapas)
-            Return CLng(cmd.ExecuteScalar())
-        End Using
-    End Function
-
     ''' <summary>Runs one job with a fresh database, the odds source enZDROJ and boProfi as given, restoring both.</summary>
     Private Shared Sub SubUloha(enZDROJ As frmZalteVikDown.enKurzyDowSlowTurboTyp, boPROFI_TEST As Boolean, akce As Action)
         Dim hlidac = StartTests.Watchdog(120)
@@ -75,7 +56,7 @@ Public Class ValueBetsTests
     Public Sub DownloadKurzuProPristiZapasyStoresOddsOfListedMatches()
         SubUloha(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikSLOW, True,
             Sub()
-                Dim loId = FceZapas("E201", "Arsenal v Chelsea", 8)
+                Dim loId = FceZapasPremierLeague("E201", "Arsenal v Chelsea", 8, 1)
                 SubMenuModalne("MenuDownloadKurzuProPristiZapasy",
                     Sub(f)
                         Dim frm = DirectCast(f, frmZalteVikDown)
@@ -96,7 +77,7 @@ Public Class ValueBetsTests
     Public Sub ImportKurzuOffersTheOnlyImpFileAndItsMatchSearchGivesZeroWhenNothingMatches()
         SubUloha(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikSLOW, True,
             Sub()
-                FceZapas("E201", "Arsenal v Chelsea", 8)
+                FceZapasPremierLeague("E201", "Arsenal v Chelsea", 8, 1)
                 Directory.CreateDirectory(stAdr_Impo)
                 For Each stF In Directory.GetFiles(stAdr_Impo, "*.IM*")
                     File.Delete(stF)
@@ -207,7 +188,7 @@ Public Class ValueBetsTests
             Sub()
                 ' The match list reads the competition index before it offers a match.
                 FceCti__IndexDown("", False)
-                Dim loId = FceZapas("E201", "Arsenal v Chelsea", 8)
+                Dim loId = FceZapasPremierLeague("E201", "Arsenal v Chelsea", 8, 1)
                 MyProject.Forms.frmMDIparent.SubMenuKurzyProZapas1ClickPom(False, loId, "E201", 0, "FOO Premier League", "Arsenal v Chelsea", Now, stSOUTEZ, False)
                 Dim frm = MyProject.Forms.frmMDIoddsZobZal
                 Dim arRadky = frm.ZalteVikSQLiDataSet._WorKon0.Cast(Of DataRow)().Select(Function(r) r.ItemArray.Select(Function(o) If(TypeOf o Is DBNull, "", CStr(o))).ToArray()).ToArray()
@@ -222,7 +203,7 @@ Public Class ValueBetsTests
     Public Sub ZobrazitKurzyProZapasFromMatchListShowsExchangeOdds()
         SubUloha(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikSLOW, False,
             Sub()
-                Dim loId = FceZapas("E202", "Liverpool v Manchester City", 31)
+                Dim loId = FceZapasPremierLeague("E202", "Liverpool v Manchester City", 31, 1)
                 ' Exchange odds stored as the download stores them.
                 taOddsExch.InsertQueryOEx(loId, "BEFA", 38, "tip1", FKK(2.5), 400, "EUR", FKK(2.54), 150, "ZV", False)
                 taOddsExch.InsertQueryOEx(loId, "BEFA", 40, "tip2", FKK(12.5), 300, "EUR", FKK(13), 100, "ZV", False)
