@@ -92,6 +92,7 @@ Module modRegis
     boAktuTeaFoo = False
     boAktuTeaHoc = False
     boAktuBooExc = False
+    wcTabIndTxt.EmptySR()
     Dim stOBSAH As String = "" ' jako kdyby soubor ..\Download\Index.txt  existoval
     Dim byChyba As Byte
     If FceDownLoadObecX("http://www.updatehost.example/LM/Index.txt", stOBSAH, byChyba, "") <> 0 Then

@@ -23,28 +23,32 @@ Public Class UpdateTests
     ''' <summary>
     ''' On the PC the list of states and the database are older than the index says. The start takes the list;
     ''' the update window shows the PC side of every row and its Update downloads the database; the next start
-    ''' swaps that database in.
+    ''' swaps that database in. With the states list older again, its Update shows the new PC date at once.
     ''' </summary>
     <Fact>
     Public Sub UpdateWindowAndNextStartTakeNewerFiles()
         Select Case Environment.GetEnvironmentVariable("ZV_AKTU")
             Case "Okno"
-                Dim arPC As String() = Nothing
+                Dim arPC As String() = Nothing, stPC2 As String = ""
                 Using odp = FceOdpovidac(), tmr As New Timer With {.Interval = 100}
                     MyProject.Forms.frmMDIparent.Show()
                     Assert.Equal("2024/01/01 00:00", FceDatumBINfile(Path.Combine(stAdr_Prog, "Names_States.BIN")))
+                    File.Copy(Path.Combine(stAdr_Prog, "Names_States.BIN_2023"), Path.Combine(stAdr_Prog, "Names_States.BIN"), True)
                     AddHandler tmr.Tick, Sub()
                                              Dim frm = Application.OpenForms.OfType(Of frmAktuSoftware).FirstOrDefault()
                                              If frm Is Nothing OrElse frm.txtInt1.Text = "" Then Exit Sub
                                              tmr.Stop()
                                              arPC = Enumerable.Range(0, 8).Select(Function(i) frm.Controls.Find("txtPC" & i, True)(0).Text).ToArray()
                                              frm.butAktualizovat1.PerformClick()
+                                             frm.butAktualizovat2.PerformClick()
+                                             stPC2 = frm.txtPC2.Text
                                              frm.Close()
                                          End Sub
                     tmr.Start()
                     SubMenu("MenuAktualizaceSoftware1")
                 End Using
                 Assert.DoesNotContain("", arPC)
+                Assert.Equal("2024/01/01 00:00", stPC2)
                 Environment.Exit(0)
             Case "Start"
                 Using odp = FceOdpovidac()
@@ -74,6 +78,7 @@ Public Class UpdateTests
             Dim byStates = File.ReadAllBytes(stStates)
             Text.Encoding.ASCII.GetBytes("2023").CopyTo(byStates, byStates.Length - 16)
             File.WriteAllBytes(stStates, byStates)
+            File.Copy(stStates, stStates & "_2023")
             For Each stKrok In {"Okno", "Start"}
                 Dim psi As New ProcessStartInfo("mono", """" & Path.Combine(stProg, "ZalteVik.Tests.exe") & """") With {.UseShellExecute = False, .RedirectStandardOutput = True}
                 psi.EnvironmentVariables("XUNIT_ARGS") = "-method ZalteVik.Tests.UpdateTests.UpdateWindowAndNextStartTakeNewerFiles"
