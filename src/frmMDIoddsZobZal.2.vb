@@ -546,7 +546,7 @@ Partial Public Class frmMDIoddsZobZal
             If inInd >= 0 Then
                Do
                   ' Exchange rows use the same grouping, skip rule and per-group reset as the
-                  ' bookmaker rows.
+                  ' bookmaker rows, the skip rule against the active exchanges (stSeznExchAktMain).
                   stExchTeK = Mid(.Item(0, inInd), 1, 4)
                   If UCase(stExchTeK) <> UCase(stExchTeD) Then
                      If boNECTIExch = False AndAlso Not stExchTeD = "" Then SubZpracBL_ExchanToWcTabGrid(shTAB_Ind, stExchTeD)
@@ -555,7 +555,7 @@ Partial Public Class frmMDIoddsZobZal
                      Else
                         Dim BookkName As String = ""
                         Dim incISOnum As Short = FceIndBookma(stExchTeK, BookkName)
-                        boNECTIExch = (boJEN_AKT AndAlso InStr(stSeznBookAktMain, "|" & stExchTeK & "|", CompareMethod.Text) <= 0)   '01 pridano a boJEN_AKT
+                        boNECTIExch = (boJEN_AKT AndAlso InStr(stSeznExchAktMain, "|" & stExchTeK & "|", CompareMethod.Text) <= 0)   '01 pridano a boJEN_AKT
                      End If
                      stExchTeD = stExchTeK
                      For sh2 = 0 To 262

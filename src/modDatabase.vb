@@ -866,6 +866,7 @@ dalsicilus:
                                     stSport3 = a_Pole(1).ToUpper
                                     If InStr("|FOO|HOC|", "|" & stSport3 & "|") = 0 Then
                                         boChyba = True
+                                        GoTo DalsiRadek
                                     End If
                                 Case 2
                                     stKodSta3 = a_Pole(2)
