@@ -352,6 +352,22 @@ Public Class frmMDIbook
   boFormNaplnen = True
  End Sub
  '-----------------------------------
+ Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
+  ' Down or Enter in the last row, or Tab from its last cell, takes Mono's grid into the new line the
+  ' same way, so the row is added here first too, with the values a click gives it.
+  With DataGridViewBOOK
+   If boFormNaplnen AndAlso .ContainsFocus AndAlso (keyData = Keys.Down Or keyData = Keys.Enter Or (keyData = Keys.Tab And .CurrentCellAddress.X = byColDefault)) AndAlso .CurrentCellAddress.Y = .NewRowIndex - 1 Then
+    boFormNaplnen = False
+    .AllowUserToAddRows = False
+    ZalteVikSQLiDataSet.Book.Rows.Add(ZalteVikSQLiDataSet.Book.NewRow())
+    .AllowUserToAddRows = True
+    Call SubNovyRadek(.NewRowIndex - 1)
+    boFormNaplnen = True
+   End If
+  End With
+  Return MyBase.ProcessCmdKey(msg, keyData)
+ End Function
+ '-----------------------------------
  Private Sub DataGridViewBOOK_CellMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridViewBOOK.CellMouseClick
   'Nutne aby se nejdriv rozdali BookDef, protoze de BOOK_CellValidated 
   'je nejake CurrentCellChange pro NON-Edit bunek. ????
@@ -449,6 +465,14 @@ Public Class frmMDIbook
    '------------------
    If e.KeyCode = Keys.Delete Then
     '----------------------  
+    ' Mono's grid deletes whatever KeyDown sets, so deleting is switched off while one row is left.
+    ' A deleted last row holding the current cell would leave it on a cell that is gone, so the
+    ' current cell moves up first and the row stays selected.
+    .AllowUserToDeleteRows = .Rows.Count > 2
+    If .Rows.Count > 2 AndAlso .CurrentCellAddress.Y = .NewRowIndex - 1 AndAlso .CurrentRow.Selected Then
+     .CurrentCell = .Rows(.NewRowIndex - 2).Cells(.CurrentCellAddress.X)
+     .Rows(.NewRowIndex - 1).Selected = True
+    End If
     If .Rows.Count <= 2 Then
      'if BugReport 2009-12-07. Pri odstraneni vsech radek, se zustali nejaky radek 
      'a vsechny ostatni jsou nove tj. bez Book name. Ok butt to pak nenahral discard.

@@ -407,6 +407,25 @@ Public Class frmMDIexch
 
     End Sub
 
+    Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
+
+        ' Down or Enter in the last row, or Tab from its last cell, takes Mono's grid into the new
+        ' line the same way, so the row is added here first too, with the values a click gives it.
+        With DataGridViewEXCH
+            If boFormNaplnen AndAlso .ContainsFocus AndAlso (keyData = Keys.Down Or keyData = Keys.Enter Or (keyData = Keys.Tab And .CurrentCellAddress.X = byColDefault)) AndAlso .CurrentCellAddress.Y = .NewRowIndex - 1 Then
+                boFormNaplnen = False
+                .AllowUserToAddRows = False
+                ZalteVikSQLiDataSet.Exch.Rows.Add(ZalteVikSQLiDataSet.Exch.NewRow())
+                .AllowUserToAddRows = True
+                SubNovyRadek(.NewRowIndex - 1)
+                boFormNaplnen = True
+            End If
+        End With
+
+        Return MyBase.ProcessCmdKey(msg, keyData)
+
+    End Function
+
     Private Sub DataGridViewExch_CellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles DataGridViewEXCH.CellMouseClick
 
         Dim boPRAZDNY_RADEK As Boolean
@@ -505,6 +524,15 @@ Public Class frmMDIexch
         With DataGridViewEXCH
 
             If e.KeyCode = Keys.Delete Then '46 = Delete
+
+                ' Mono's grid deletes whatever KeyDown sets, so deleting is switched off while one
+                ' row is left. A deleted last row holding the current cell would leave it on a cell
+                ' that is gone, so the current cell moves up first and the row stays selected.
+                .AllowUserToDeleteRows = .Rows.Count > 2
+                If .Rows.Count > 2 AndAlso .CurrentCellAddress.Y = .NewRowIndex - 1 AndAlso .CurrentRow.Selected Then
+                    .CurrentCell = .Rows(.NewRowIndex - 2).Cells(.CurrentCellAddress.X)
+                    .Rows(.NewRowIndex - 1).Selected = True
+                End If
 
                 ' Rows.Count includes the grid's new-row line, so 2 means a single real row. The
                 ' Delete key is swallowed then, keeping at least one exchange.

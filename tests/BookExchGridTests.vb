@@ -8,7 +8,7 @@ Imports ZalteVik.My
 Public Class BookExchGridTests
 
     ''' <summary>A left click at the middle of a grid cell, as Mono's grid takes it from the mouse.</summary>
-    Private Shared Sub SubKlik(dg As DataGridView, inRow As Integer, inCol As Integer)
+    Friend Shared Sub SubKlik(dg As DataGridView, inRow As Integer, inCol As Integer)
         Dim r = dg.GetCellDisplayRectangle(inCol, inRow, False)
         For Each stMetoda In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
             GetType(DataGridView).GetMethod(stMetoda, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dg,
@@ -18,7 +18,7 @@ Public Class BookExchGridTests
     End Sub
 
     ''' <summary>Clicks the cell, types stTEXT and presses Tab.</summary>
-    Private Shared Sub SubNapis(dg As DataGridView, inRow As Integer, inCol As Integer, stTEXT As String)
+    Friend Shared Sub SubNapis(dg As DataGridView, inRow As Integer, inCol As Integer, stTEXT As String)
         SubKlik(dg, inRow, inCol)
         dg.BeginEdit(True)
         dg.EditingControl.Text = stTEXT
@@ -26,11 +26,11 @@ Public Class BookExchGridTests
         Application.DoEvents()
     End Sub
 
-    Private Shared Function FceRadky(dg As DataGridView) As String()
+    Friend Shared Function FceRadky(dg As DataGridView) As String()
         Return dg.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) $"{r.Cells(0).Value};{r.Cells(1).Value};{r.Cells(6).Value}").ToArray()
     End Function
 
-    Private Shared Function FceTabulka(stTAB As String) As String()
+    Friend Shared Function FceTabulka(stTAB As String) As String()
         Dim dt As New DataTable
         Using con As New System.Data.SQLite.SQLiteConnection(stConnectionString_ZalteVikSQLiAktualni)
             con.Open()
@@ -39,7 +39,7 @@ Public Class BookExchGridTests
         Return dt.AsEnumerable().Select(Function(r) CStr(r(0))).ToArray()
     End Function
 
-    Private Shared Function FceOkno(stTAB As String, ByRef dg As DataGridView) As Form
+    Friend Shared Function FceOkno(stTAB As String, ByRef dg As DataGridView) As Form
         SubMenu("Menu" & stTAB)
         Dim frm As Form = If(stTAB = "Book", CType(MyProject.Forms.frmMDIbook, Form), MyProject.Forms.frmMDIexch)
         dg = frm.Controls.Find("DataGridView" & stTAB.ToUpper, True)(0)
