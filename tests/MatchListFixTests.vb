@@ -3,13 +3,13 @@ Imports ZalteVik.My
 
 ''' <summary>
 ''' The match list's pop-up menu (each item shown runs its own action; "Show prices for match" in
-''' TURBO), its Football/Hockey download from the stand-in (http_proxy, set by tests/run), and the
-''' exchange view's pop-up (its items, Esc).
+''' TURBO), its Football/Hockey download from the stand-in (http_proxy, set by tests/run), the
+''' exchange view's pop-up (its items, Esc), and the odds window (ODD1) opened from Prices for matches.
 ''' </summary>
 Public Class MatchListFixTests
 
-    ''' <summary>Fresh database with one match, odds source enZDROJ, the match list open; restores the source.</summary>
-    Private Shared Sub SubSeznam(enZDROJ As frmZalteVikDown.enKurzyDowSlowTurboTyp, akce As Action(Of frmMDIseznZapa, Long))
+    ''' <summary>Fresh database with one match, odds source enZDROJ, the match list open by stMENU; restores the source.</summary>
+    Private Shared Sub SubSeznam(enZDROJ As frmZalteVikDown.enKurzyDowSlowTurboTyp, akce As Action(Of frmMDIseznZapa, Long), Optional stMENU As String = "MenuSeznamZapasu")
         Dim hlidac = StartTests.Watchdog(120)
         Dim enPuvodni = MyProject.Forms.frmZalteVikDown.enKurzyDowSlowTurboAkt
         Try
@@ -17,7 +17,7 @@ Public Class MatchListFixTests
             TestProgram.FceNovaTestDB()
             MyProject.Forms.frmZalteVikDown.enKurzyDowSlowTurboAkt = enZDROJ
             Dim loId = FceZapasPremierLeague("E201", "Arsenal v Chelsea", 8)
-            SubMenu("MenuSeznamZapasu")
+            SubMenu(stMENU)
             akce(MyProject.Forms.frmMDIseznZapa, loId)
         Finally
             SubZavriOkna()
@@ -60,21 +60,26 @@ Public Class MatchListFixTests
             End Sub)
     End Sub
 
+    ''' <summary>Clicks each download button; each download ends with its summary box, which is closed.</summary>
+    Private Shared Sub SubStahni(ParamArray arBut() As Button)
+        Using tmr As New Timer With {.Interval = 100}
+            AddHandler tmr.Tick, Sub()
+                                     For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
+                                         f.Close()
+                                     Next
+                                 End Sub
+            tmr.Start()
+            For Each but In arBut
+                but.PerformClick()
+            Next
+        End Using
+    End Sub
+
     <Fact>
     Public Sub FootballAndHockeyButtonsInsertServerMatches()
         SubSeznam(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikTURBO,
             Sub(frm, loId)
-                ' Each download ends with its summary box.
-                Using tmr As New Timer With {.Interval = 100}
-                    AddHandler tmr.Tick, Sub()
-                                             For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
-                                                 f.Close()
-                                             Next
-                                         End Sub
-                    tmr.Start()
-                    frm.butDownload_ZalteVikLIMAfoo.PerformClick()
-                    frm.butDownload_ZalteVikLIMAhoc.PerformClick()
-                End Using
+                SubStahni(frm.butDownload_ZalteVikLIMAfoo, frm.butDownload_ZalteVikLIMAhoc)
                 Dim dt As New ZalteVikSQLiDataSet.ListMatchDataTable
                 taListMatch.Fill(dt)
                 Assert.Equal({"E201", "E202", "F101", "F102", "F103", "H301", "H302"}, dt.Select(Function(r) r.stEvent_ID).OrderBy(Function(s) s).ToArray())
@@ -103,6 +108,39 @@ Public Class MatchListFixTests
                 GetType(Control).GetMethod("ProcessKeyMessage", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm.DataGridView1, {msg})
                 Assert.False(frm.dgSubMenu.Visible)
             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FootballDownloadCountsUnknownSportIncorrect()
+        ' the stand-in of tests/run serves stubs/bin/Debug/data; its football list gets a line of sport XXX for this test
+        Dim stSeznam = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "stubs", "bin", "Debug", "data", "lists.example", "LM", "ListMatchesFoo.TXT")
+        Dim stPuvodni = File.ReadAllText(stSeznam)
+        Try
+            File.WriteAllText(stSeznam, "X101;XXX;CZE;1.L  ;M;S3;{H+5};Czech 1. Liga;Sparta Praha v Slavia Praha;CZE;SPA;SLA" & vbLf & stPuvodni)
+            SubSeznam(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikTURBO,
+                Sub(frm, loId)
+                    SubStahni(frm.butDownload_ZalteVikLIMAfoo)
+                    Dim dt As New ZalteVikSQLiDataSet.ListMatchDataTable
+                    taListMatch.Fill(dt)
+                    Assert.Equal({"E201", "E202", "F101", "F102", "F103"}, dt.Select(Function(r) r.stEvent_ID).OrderBy(Function(s) s).ToArray())
+                End Sub)
+        Finally
+            File.WriteAllText(stSeznam, stPuvodni)
+        End Try
+    End Sub
+
+    ''' <summary>ODD1 in TURBO with only the active bookmakers/exchanges, opened by a double click in Current prices › Prices for matches.</summary>
+    <Fact>
+    Public Sub OddsWindowTurboOnlyActiveShowsActiveExchange()
+        SubSeznam(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikTURBO,
+            Sub(frm, loId)
+                GetType(frmMDIseznZapa).GetMethod("DataGridViewSEZA_CellMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm,
+                    {frm.DataGridViewSEZA, New DataGridViewCellMouseEventArgs(6, 0, 10, 10, New MouseEventArgs(MouseButtons.Left, 2, 10, 10, 0))})
+                Dim frmOdd = MyProject.Forms.frmMDIparent.MdiChildren.OfType(Of frmMDIoddsZobZal)().Single()
+                Dim arNazvy = frmOdd.ZalteVikSQLiDataSet._WorKon0.Cast(Of DataRow)().Select(Function(r) CStr(r(1))).ToArray()
+                Assert.Contains("PinnacleSports", arNazvy)
+                Assert.Contains("-BetFair", arNazvy)     'its back and lay rows
+            End Sub, "MenuKurzyProZapasy")
     End Sub
 
 End Class
