@@ -47,6 +47,7 @@ Public Class UpdateTests
                     tmr.Start()
                     SubMenu("MenuAktualizaceSoftware1")
                 End Using
+                MyProject.Forms.frmAktuSoftware.Dispose()
                 Assert.DoesNotContain("", arPC)
                 Assert.Equal("2024/01/01 00:00", stPC2)
                 Environment.Exit(0)
