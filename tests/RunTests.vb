@@ -6,11 +6,11 @@
 ''' (a thread aborted inside the runtime's timer scheduler), and the process ends on the result.
 ''' </summary>
 Module RunTests
-    Function Main() As Integer
+    Sub Main()
         Dim stDir = AppDomain.CurrentDomain.BaseDirectory
         Dim arArg As New List(Of String) From {Path.Combine(stDir, "ZalteVik.Tests.exe"), "-appdomains", "denied"}
         Dim stVolby = Environment.GetEnvironmentVariable("XUNIT_ARGS")
         If stVolby <> "" Then arArg.AddRange(stVolby.Split(" "c))
         Environment.Exit(AppDomain.CurrentDomain.ExecuteAssembly(Path.Combine(stDir, "xunit.console.exe"), arArg.ToArray()))
-    End Function
+    End Sub
 End Module
