@@ -7,6 +7,8 @@ Imports System.IO
 Public Class frmMDIbook
  '=============
  Dim boFormNaplnen, boZmenaBook As Boolean
+ ''' <summary>RowEnter sets it when the current cell is entering the grid's new line.</summary>
+ Dim boVstupNovyRadek As Boolean
  ''' <summary>
  ''' CellValidated sets these after a name edit: the typed name and the code that FceSaKaNazTo_SaKa4
  ''' derived from it. RowValidating reads them to check or offer that code for the same name.
@@ -352,21 +354,9 @@ Public Class frmMDIbook
   boFormNaplnen = True
  End Sub
  '-----------------------------------
- Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
-  ' Down or Enter in the last row, or Tab from its last cell, takes Mono's grid into the new line the
-  ' same way, so the row is added here first too, with the values a click gives it.
-  With DataGridViewBOOK
-   If boFormNaplnen AndAlso .ContainsFocus AndAlso (keyData = Keys.Down Or keyData = Keys.Enter Or (keyData = Keys.Tab And .CurrentCellAddress.X = byColDefault)) AndAlso .CurrentCellAddress.Y = .NewRowIndex - 1 Then
-    boFormNaplnen = False
-    .AllowUserToAddRows = False
-    ZalteVikSQLiDataSet.Book.Rows.Add(ZalteVikSQLiDataSet.Book.NewRow())
-    .AllowUserToAddRows = True
-    Call SubNovyRadek(.NewRowIndex - 1)
-    boFormNaplnen = True
-   End If
-  End With
-  Return MyBase.ProcessCmdKey(msg, keyData)
- End Function
+ Private Sub DataGridViewBOOK_RowEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewBOOK.RowEnter
+  boVstupNovyRadek = boFormNaplnen And e.RowIndex = DataGridViewBOOK.NewRowIndex
+ End Sub
  '-----------------------------------
  Private Sub DataGridViewBOOK_CellMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridViewBOOK.CellMouseClick
   'Nutne aby se nejdriv rozdali BookDef, protoze de BOOK_CellValidated 
@@ -457,6 +447,20 @@ Public Class frmMDIbook
   '-----------------------------------
   boZmenaBook = True
   '----------------------
+  ' Any key that takes Mono's grid into the new line (Down, Enter, Tab, PageDown, Ctrl+End ...) would
+  ' make it add two blank rows after this event, so the row is added here instead, with the values a
+  ' click gives it, and the current cell moves into it.
+  If boVstupNovyRadek = False Then Exit Sub
+  With DataGridViewBOOK
+   Dim inCol As Integer = .CurrentCellAddress.X
+   boFormNaplnen = False
+   .AllowUserToAddRows = False
+   ZalteVikSQLiDataSet.Book.Rows.Add(ZalteVikSQLiDataSet.Book.NewRow())
+   .AllowUserToAddRows = True
+   .CurrentCell = .Rows(.NewRowIndex - 1).Cells(inCol)
+   Call SubNovyRadek(.NewRowIndex - 1)
+   boFormNaplnen = True
+  End With
  End Sub
  '-----------------------------------
  Private Sub DataGridViewBOOK_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridViewBOOK.KeyDown
@@ -466,12 +470,16 @@ Public Class frmMDIbook
    If e.KeyCode = Keys.Delete Then
     '----------------------  
     ' Mono's grid deletes whatever KeyDown sets, so deleting is switched off while one row is left.
-    ' A deleted last row holding the current cell would leave it on a cell that is gone, so the
-    ' current cell moves up first and the row stays selected.
+    ' Its own deletion leaves the current cell on a deleted row, and a deleted row above the current
+    ' one clears the selection it is still deleting, so the selected rows are deleted here, after the
+    ' current cell has moved to a row that stays.
     .AllowUserToDeleteRows = .Rows.Count > 2
-    If .Rows.Count > 2 AndAlso .CurrentCellAddress.Y = .NewRowIndex - 1 AndAlso .CurrentRow.Selected Then
-     .CurrentCell = .Rows(.NewRowIndex - 2).Cells(.CurrentCellAddress.X)
-     .Rows(.NewRowIndex - 1).Selected = True
+    Dim arVyber = .SelectedRows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).ToList()
+    Dim rwZbyva = .Rows.Cast(Of DataGridViewRow)().FirstOrDefault(Function(r) Not r.Selected And Not r.IsNewRow)
+    If .Rows.Count > 2 AndAlso arVyber.Count > 0 AndAlso rwZbyva IsNot Nothing Then
+     .AllowUserToDeleteRows = False
+     .CurrentCell = rwZbyva.Cells(Math.Max(.CurrentCellAddress.X, 0))
+     arVyber.ForEach(Sub(r) CType(r.DataBoundItem, DataRowView).Delete())
     End If
     If .Rows.Count <= 2 Then
      'if BugReport 2009-12-07. Pri odstraneni vsech radek, se zustali nejaky radek 
@@ -488,7 +496,8 @@ Public Class frmMDIbook
   ' The rows are then scanned bottom-up for one marked default.
   Dim inRows As Integer
   '-----------------
-  If boFormNaplnen = False Then Exit Sub
+  ' A header click re-sorts Mono's grid, which empties it first and raises this too; that is no deletion.
+  If boFormNaplnen = False Or DataGridViewBOOK.Rows.Count <= 1 Then Exit Sub
   'Test existence puvodniho radku s boDefault = True a pokud neexistuje, tak ho novy nastavit
   Call SubZachranaRowsBook()
   '--------------------------

@@ -24,6 +24,10 @@ Public Class frmMDIexch
     ''' SubZachranaRowsExch clear it.
     ''' </summary>
     Dim boZmenaExch As Boolean
+    ''' <summary>
+    ''' RowEnter sets it when the current cell is entering the grid's new line.
+    ''' </summary>
+    Dim boVstupNovyRadek As Boolean
 
     ''' <summary>
     ''' Built once in Load and reused as the window text and as the caption of every message box.
@@ -407,24 +411,11 @@ Public Class frmMDIexch
 
     End Sub
 
-    Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
+    Private Sub DataGridViewExch_RowEnter(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridViewEXCH.RowEnter
 
-        ' Down or Enter in the last row, or Tab from its last cell, takes Mono's grid into the new
-        ' line the same way, so the row is added here first too, with the values a click gives it.
-        With DataGridViewEXCH
-            If boFormNaplnen AndAlso .ContainsFocus AndAlso (keyData = Keys.Down Or keyData = Keys.Enter Or (keyData = Keys.Tab And .CurrentCellAddress.X = byColDefault)) AndAlso .CurrentCellAddress.Y = .NewRowIndex - 1 Then
-                boFormNaplnen = False
-                .AllowUserToAddRows = False
-                ZalteVikSQLiDataSet.Exch.Rows.Add(ZalteVikSQLiDataSet.Exch.NewRow())
-                .AllowUserToAddRows = True
-                SubNovyRadek(.NewRowIndex - 1)
-                boFormNaplnen = True
-            End If
-        End With
+        boVstupNovyRadek = boFormNaplnen And e.RowIndex = DataGridViewEXCH.NewRowIndex
 
-        Return MyBase.ProcessCmdKey(msg, keyData)
-
-    End Function
+    End Sub
 
     Private Sub DataGridViewExch_CellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles DataGridViewEXCH.CellMouseClick
 
@@ -517,6 +508,21 @@ Public Class frmMDIexch
         ' Any move of the current cell marks the form as changed, even when no value was edited.
         boZmenaExch = True
 
+        ' Any key that takes Mono's grid into the new line (Down, Enter, Tab, PageDown, Ctrl+End ...)
+        ' would make it add two blank rows after this event, so the row is added here instead, with
+        ' the values a click gives it, and the current cell moves into it.
+        If Not boVstupNovyRadek Then Exit Sub
+        With DataGridViewEXCH
+            Dim inCol As Integer = .CurrentCellAddress.X
+            boFormNaplnen = False
+            .AllowUserToAddRows = False
+            ZalteVikSQLiDataSet.Exch.Rows.Add(ZalteVikSQLiDataSet.Exch.NewRow())
+            .AllowUserToAddRows = True
+            .CurrentCell = .Rows(.NewRowIndex - 1).Cells(inCol)
+            SubNovyRadek(.NewRowIndex - 1)
+            boFormNaplnen = True
+        End With
+
     End Sub
 
     Private Sub DataGridViewExch_KeyDown(sender As Object, e As KeyEventArgs) Handles DataGridViewEXCH.KeyDown
@@ -526,12 +532,16 @@ Public Class frmMDIexch
             If e.KeyCode = Keys.Delete Then '46 = Delete
 
                 ' Mono's grid deletes whatever KeyDown sets, so deleting is switched off while one
-                ' row is left. A deleted last row holding the current cell would leave it on a cell
-                ' that is gone, so the current cell moves up first and the row stays selected.
+                ' row is left. Its own deletion leaves the current cell on a deleted row, and a
+                ' deleted row above the current one clears the selection it is still deleting, so the
+                ' selected rows are deleted here, after the current cell has moved to a row that stays.
                 .AllowUserToDeleteRows = .Rows.Count > 2
-                If .Rows.Count > 2 AndAlso .CurrentCellAddress.Y = .NewRowIndex - 1 AndAlso .CurrentRow.Selected Then
-                    .CurrentCell = .Rows(.NewRowIndex - 2).Cells(.CurrentCellAddress.X)
-                    .Rows(.NewRowIndex - 1).Selected = True
+                Dim arVyber = .SelectedRows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).ToList()
+                Dim rwZbyva = .Rows.Cast(Of DataGridViewRow)().FirstOrDefault(Function(r) Not r.Selected And Not r.IsNewRow)
+                If .Rows.Count > 2 AndAlso arVyber.Count > 0 AndAlso rwZbyva IsNot Nothing Then
+                    .AllowUserToDeleteRows = False
+                    .CurrentCell = rwZbyva.Cells(Math.Max(.CurrentCellAddress.X, 0))
+                    arVyber.ForEach(Sub(r) CType(r.DataBoundItem, DataRowView).Delete())
                 End If
 
                 ' Rows.Count includes the grid's new-row line, so 2 means a single real row. The
@@ -552,7 +562,9 @@ Public Class frmMDIexch
 
         Dim inRADEK As Integer
 
-        If Not boFormNaplnen Then Exit Sub
+        ' A header click re-sorts Mono's grid, which empties it first and raises this too; that is
+        ' no deletion.
+        If Not boFormNaplnen Or DataGridViewEXCH.Rows.Count <= 1 Then Exit Sub
 
         ' The deletion is written to the database at once, before the default flag is checked.
         SubZachranaRowsExch()

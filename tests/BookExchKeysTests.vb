@@ -1,6 +1,7 @@
 ''' <summary>
 ''' Settings › Bookmakers and › Betting exchanges under Mono driven by keys: moving into the grid's new
-''' line by Down, Enter or Tab, deleting the last row and deleting the only row.
+''' line by Down, Enter, Tab, PageDown or Ctrl+End, deleting the last row, several rows with it and the
+''' only row; a column-header click.
 ''' </summary>
 Public Class BookExchKeysTests
 
@@ -78,6 +79,27 @@ Public Class BookExchKeysTests
                         End Sub)
     End Sub
 
+    ''' <summary>PageDown from a named row, and Ctrl+End from the first row, give one fresh row each; OK stores exactly the typed rows.</summary>
+    <Theory>
+    <InlineData("Book")>
+    <InlineData("Exch")>
+    Public Sub PageDownAndCtrlEndIntoNewLineAddOneFreshRow(stTAB As String)
+        SubUloha(stTAB, Sub(frm, dg)
+                            Dim stPrvni = BookExchGridTests.FceRadky(dg)(0)
+                            BookExchGridTests.SubNapis(dg, 1, 0, "Bet365")
+                            SubKlavesa(dg, Keys.PageDown)
+                            Assert.Equal({stPrvni, "Bet365;B365;False", ";????;False"}, BookExchGridTests.FceRadky(dg))
+                            BookExchGridTests.SubNapis(dg, 2, 0, "Alpha Beta")
+                            BookExchGridTests.SubKlik(dg, 0, 0)
+                            GetType(DataGridView).GetMethod("ProcessDataGridViewKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dg, {New KeyEventArgs(Keys.Control Or Keys.End)})
+                            Application.DoEvents()
+                            Assert.Equal({stPrvni, "Bet365;B365;False", "Alpha Beta;ALPH;False", ";????;False"}, BookExchGridTests.FceRadky(dg))
+                            BookExchGridTests.SubNapis(dg, 3, 0, "Gamma")
+                            SubOK(frm)
+                            Assert.Equal(4, BookExchGridTests.FceTabulka(stTAB).Length)
+                        End Sub)
+    End Sub
+
     ''' <summary>Delete of the last row while the current cell is in it; a click in the grid and OK then work.</summary>
     <Theory>
     <InlineData("Book")>
@@ -92,6 +114,43 @@ Public Class BookExchKeysTests
                             Assert.Equal({stPrvni}, BookExchGridTests.FceRadky(dg))
                             SubOK(frm)
                             Assert.Equal(1, BookExchGridTests.FceTabulka(stTAB).Length)
+                        End Sub)
+    End Sub
+
+    ''' <summary>Delete of two selected rows, the last one among them, in either order of selection; a click in the grid and OK then work.</summary>
+    <Theory>
+    <InlineData("Book", 1, 2)>
+    <InlineData("Exch", 2, 1)>
+    Public Sub DeleteOfSeveralRowsWithLastLeavesGridWorking(stTAB As String, inKlik As Integer, inShift As Integer)
+        SubUloha(stTAB, Sub(frm, dg)
+                            Dim stPrvni = BookExchGridTests.FceRadky(dg)(0)
+                            BookExchGridTests.SubNapis(dg, 1, 0, "Bet365")
+                            BookExchGridTests.SubNapis(dg, 2, 0, "William Hill")
+                            BookExchGridTests.SubKlik(dg, inKlik, -1)
+                            dg.Rows(inShift).Selected = True
+                            SubKlavesa(dg, Keys.Delete)
+                            BookExchGridTests.SubKlik(dg, 0, 0)
+                            Assert.Equal({stPrvni}, BookExchGridTests.FceRadky(dg))
+                            SubOK(frm)
+                            Assert.Equal(1, BookExchGridTests.FceTabulka(stTAB).Length)
+                        End Sub)
+    End Sub
+
+    ''' <summary>A click on a column header re-sorts the grid and leaves the stored rows and their Default as they were, also after OK.</summary>
+    <Theory>
+    <InlineData("Book")>
+    <InlineData("Exch")>
+    Public Sub HeaderClickKeepsStoredTable(stTAB As String)
+        SubUloha(stTAB, Sub(frm, dg)
+                            BookExchGridTests.SubNapis(dg, 1, 0, "Bet365")
+                            SubOK(frm)
+                            Dim stUlozeno = BookExchGridTests.FceTabulka(stTAB)
+                            frm = BookExchGridTests.FceOkno(stTAB, dg)
+                            BookExchGridTests.SubKlik(dg, -1, 1)
+                            Assert.Equal(stUlozeno, BookExchGridTests.FceTabulka(stTAB))
+                            Assert.Equal(1, BookExchGridTests.FceRadky(dg).Count(Function(r) r.EndsWith("True")))
+                            SubOK(frm)
+                            Assert.Equal(stUlozeno, BookExchGridTests.FceTabulka(stTAB))
                         End Sub)
     End Sub
 
