@@ -4,8 +4,9 @@
 ''' starts this program from the program folder with one argument and ends. The argument
 ''' "20|PROG\ZalteVik.EXE|PROG\ZalteVik_old.ZIP|PROG|PROG\ZalteVik.EXE" holds the seconds to wait for the calling
 ''' program, the calling program, the package, the folder to unpack it into and the program to start afterwards.
-''' UnZipRun waits up to those seconds until no program of the caller's name runs, unpacks the package into the folder
-''' (files there are overwritten) and starts the program again. Under Mono the argument arrives without its
+''' UnZipRun waits up to those seconds until no program of the caller's name runs (under Mono every process is named
+''' after the runtime, so the caller's file name is looked for in each command line), unpacks the package into the
+''' folder (files there are overwritten) and starts the program again. Under Mono the argument arrives without its
 ''' backslashes, so each file is taken as the name after the folder and found there in any letter case; started by
 ''' such a path, the runtime does not look for assemblies beside it, so only the framework's own are used.
 ''' </summary>
@@ -18,7 +19,14 @@ Module UnZipRun
         Dim FceSoubor = Function(st As String) Directory.GetFiles(stDir).First(Function(f) String.Equals(Path.GetFileName(f), FceJmeno(st), StringComparison.OrdinalIgnoreCase))
 
         Dim daKonec As Date = Date.Now.AddSeconds(CInt(arArg(0)))
-        Do While Process.GetProcessesByName(Path.GetFileNameWithoutExtension(FceJmeno(arArg(1)))).Length > 0 AndAlso Date.Now < daKonec
+        Dim FceVolajici = Function(p As Process)
+                              Try
+                                  Return File.ReadAllText("/proc/" & p.Id & "/cmdline").Split(ChrW(0)).Any(Function(a) String.Equals(Path.GetFileName(a), FceJmeno(arArg(1)), StringComparison.OrdinalIgnoreCase))
+                              Catch ex As Exception
+                                  Return False
+                              End Try
+                          End Function
+        Do While Process.GetProcesses().Any(FceVolajici) AndAlso Date.Now < daKonec
             Threading.Thread.Sleep(200)
         Loop
         Using zip As ZipArchive = ZipFile.OpenRead(FceSoubor(arArg(2)))
