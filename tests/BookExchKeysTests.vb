@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Settings › Bookmakers and › Betting exchanges under Mono driven by keys: moving into the grid's new
-''' line by Down, Enter, Tab, PageDown or Ctrl+End, deleting the last row, several rows with it and the
-''' only row; a column-header click.
+''' line by Down, Enter, Tab, PageDown or Ctrl+End, deleting the last row (also with the row above) and
+''' the only row; a column-header click.
 ''' </summary>
 Public Class BookExchKeysTests
 
@@ -100,39 +100,27 @@ Public Class BookExchKeysTests
                         End Sub)
     End Sub
 
-    ''' <summary>Delete of the last row while the current cell is in it; a click in the grid and OK then work.</summary>
+    ''' <summary>
+    ''' Delete of the last row while the current cell is in it, alone or selected with the row above in
+    ''' either order; a click in the grid and OK then work.
+    ''' </summary>
     <Theory>
-    <InlineData("Book")>
-    <InlineData("Exch")>
-    Public Sub DeleteOfLastRowHoldingCurrentCellLeavesGridWorking(stTAB As String)
-        SubUloha(stTAB, Sub(frm, dg)
-                            Dim stPrvni = BookExchGridTests.FceRadky(dg)(0)
-                            BookExchGridTests.SubNapis(dg, 1, 0, "Bet365")
-                            BookExchGridTests.SubKlik(dg, 1, -1)
-                            SubKlavesa(dg, Keys.Delete)
-                            BookExchGridTests.SubKlik(dg, 0, 0)
-                            Assert.Equal({stPrvni}, BookExchGridTests.FceRadky(dg))
-                            SubOK(frm)
-                            Assert.Equal(1, BookExchGridTests.FceTabulka(stTAB).Length)
-                        End Sub)
-    End Sub
-
-    ''' <summary>Delete of two selected rows, the last one among them, in either order of selection; a click in the grid and OK then work.</summary>
-    <Theory>
+    <InlineData("Book", 2, 2)>
+    <InlineData("Exch", 2, 2)>
     <InlineData("Book", 1, 2)>
     <InlineData("Exch", 2, 1)>
-    Public Sub DeleteOfSeveralRowsWithLastLeavesGridWorking(stTAB As String, inKlik As Integer, inShift As Integer)
+    Public Sub DeleteOfLastRowHoldingCurrentCellLeavesGridWorking(stTAB As String, inKlik As Integer, inShift As Integer)
         SubUloha(stTAB, Sub(frm, dg)
-                            Dim stPrvni = BookExchGridTests.FceRadky(dg)(0)
                             BookExchGridTests.SubNapis(dg, 1, 0, "Bet365")
                             BookExchGridTests.SubNapis(dg, 2, 0, "William Hill")
                             BookExchGridTests.SubKlik(dg, inKlik, -1)
                             dg.Rows(inShift).Selected = True
+                            Dim arZbyva = BookExchGridTests.FceRadky(dg).Where(Function(r, i) Not dg.Rows(i).Selected).ToArray()
                             SubKlavesa(dg, Keys.Delete)
                             BookExchGridTests.SubKlik(dg, 0, 0)
-                            Assert.Equal({stPrvni}, BookExchGridTests.FceRadky(dg))
+                            Assert.Equal(arZbyva, BookExchGridTests.FceRadky(dg))
                             SubOK(frm)
-                            Assert.Equal(1, BookExchGridTests.FceTabulka(stTAB).Length)
+                            Assert.Equal(arZbyva.Length, BookExchGridTests.FceTabulka(stTAB).Length)
                         End Sub)
     End Sub
 
