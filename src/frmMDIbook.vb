@@ -476,7 +476,7 @@ Public Class frmMDIbook
     .AllowUserToDeleteRows = .Rows.Count > 2
     Dim arVyber = .SelectedRows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).ToList()
     Dim rwZbyva = .Rows.Cast(Of DataGridViewRow)().FirstOrDefault(Function(r) Not r.Selected And Not r.IsNewRow)
-    If .Rows.Count > 2 AndAlso arVyber.Count > 0 AndAlso rwZbyva IsNot Nothing Then
+    If arVyber.Count > 0 AndAlso rwZbyva IsNot Nothing Then
      .AllowUserToDeleteRows = False
      .CurrentCell = rwZbyva.Cells(Math.Max(.CurrentCellAddress.X, 0))
      arVyber.ForEach(Sub(r) CType(r.DataBoundItem, DataRowView).Delete())

@@ -19,9 +19,10 @@ Module UnZipRun
         Dim FceSoubor = Function(st As String) Directory.GetFiles(stDir).First(Function(f) String.Equals(Path.GetFileName(f), FceJmeno(st), StringComparison.OrdinalIgnoreCase))
 
         Dim daKonec As Date = Date.Now.AddSeconds(CInt(arArg(0)))
+        Dim stVolajici As String = FceJmeno(arArg(1))
         Dim FceVolajici = Function(p As Process)
                               Try
-                                  Return File.ReadAllText("/proc/" & p.Id & "/cmdline").Split(ChrW(0)).Any(Function(a) String.Equals(Path.GetFileName(a), FceJmeno(arArg(1)), StringComparison.OrdinalIgnoreCase))
+                                  Return File.ReadAllText("/proc/" & p.Id & "/cmdline").Split(ChrW(0)).Any(Function(a) String.Equals(Path.GetFileName(a), stVolajici, StringComparison.OrdinalIgnoreCase))
                               Catch ex As Exception
                                   Return False
                               End Try
