@@ -13,7 +13,7 @@ Public Class OddsDownloadFixTests
     Private Const stSOUTEZ As String = "FOO|ENG|1.L  |M"
 
     ''' <summary>Runs spust, which shows the download dialog modally; akce runs in the dialog once it is shown, and then it closes.</summary>
-    Private Shared Sub SubDialog(spust As Action, akce As Action(Of frmZalteVikDown))
+    Friend Shared Sub SubDialog(spust As Action, akce As Action(Of frmZalteVikDown))
         Dim chyba As ExceptionDispatchInfo = Nothing
         Dim frm = MyProject.Forms.frmZalteVikDown
         Using tmr As New Timer With {.Interval = 100}

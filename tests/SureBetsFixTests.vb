@@ -188,11 +188,11 @@ Public Class SureBetsFixTests
                 Dim frm = FceEvidenceF103()
                 Dim stCas As String = Nothing
                 Dim boZavren As Boolean
-                ' The dialog is modal: a timer drives it while ShowDialog waits.
+                ' The dialog is modal: a timer drives it while ShowDialog waits, started once the
+                ' dialog is shown, as its Load pumps messages before it fills the boxes.
+                Dim frmD = MyProject.Forms.frmZalteVikDownSuBe
                 Dim tmr As New Timer With {.Interval = 200}
                 AddHandler tmr.Tick, Sub()
-                                         Dim frmD = MyProject.Forms.frmZalteVikDownSuBe
-                                         If Not frmD.Visible Then Return
                                          tmr.Stop()
                                          stCas = frmD.txtDownZapasyOdHH.Text & ":" & frmD.txtDownZapasyOdMM.Text
                                          frmD.butDownload_CalcSureBets.PerformClick()
@@ -201,9 +201,11 @@ Public Class SureBetsFixTests
                                          frmD.Close()
                                          boZavren = Not frmD.Visible
                                      End Sub
-                tmr.Start()
+                Dim hShown As EventHandler = Sub() tmr.Start()
+                AddHandler frmD.Shown, hShown
                 GetType(frmMDIeviSureBets).GetMethod("DataGridViewSureBetsA_MouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm,
                     {frm.DataGridViewSureBetsA, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)})
+                RemoveHandler frmD.Shown, hShown
                 tmr.Dispose()
                 Assert.Matches("^\d\d:\d\d$", stCas)
                 Assert.True(boZavren)

@@ -93,24 +93,16 @@ Public Class SureBetsTests
                     TestProgram.FceNovaTestDB()
                     SubZdroj(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikSLOW)
                     SubZapas("F101", Now.ToUniversalTime().AddHours(4.5))
-                    ' The dialog is modal: a timer drives it while ShowDialog waits. The window starts
-                    ' 3 hours ahead (typed in user time) and spans 2 hours, so only F101 (kick-off
-                    ' within 5 hours) gets its odds.
-                    Dim tmr As New Timer With {.Interval = 200}
-                    AddHandler tmr.Tick, Sub()
-                                             Dim frm = MyProject.Forms.frmZalteVikDown
-                                             If Not frm.Visible Then Return
-                                             tmr.Stop()
-                                             Dim daOd = Now.ToUniversalTime().AddHours(3) + tsTimeSpanGMTtoUserCZkla
-                                             frm.txtDownZapasyOdHH.Text = daOd.ToString("HH")
-                                             frm.txtDownZapasyOdMM.Text = daOd.ToString("mm")
-                                             frm.cmbPristiZapasy.SelectedIndex = frm.cmbPristiZapasy.Items.Count - 1
-                                             frm.butDownload.PerformClick()
-                                             frm.Close()
-                                         End Sub
-                    tmr.Start()
-                    SubMenu("MenuJenDownSuBeProPristiZapasy")
-                    tmr.Dispose()
+                    ' The window starts 3 hours ahead (typed in user time) and spans 2 hours, so only
+                    ' F101 (kick-off within 5 hours) gets its odds.
+                    OddsDownloadFixTests.SubDialog(Sub() SubMenu("MenuJenDownSuBeProPristiZapasy"),
+                        Sub(frm)
+                            Dim daOd = Now.ToUniversalTime().AddHours(3) + tsTimeSpanGMTtoUserCZkla
+                            frm.txtDownZapasyOdHH.Text = daOd.ToString("HH")
+                            frm.txtDownZapasyOdMM.Text = daOd.ToString("mm")
+                            frm.cmbPristiZapasy.SelectedIndex = frm.cmbPristiZapasy.Items.Count - 1
+                            frm.butDownload.PerformClick()
+                        End Sub)
                     Assert.Equal({"F101"}, FceTab("SELECT DISTINCT stEvent_ID FROM ListOdds").AsEnumerable().Select(Function(r) CStr(r(0))).ToArray())
                     Assert.Equal(3, FceTab("SELECT * FROM OddsExch").Rows.Count)
                 End Sub)

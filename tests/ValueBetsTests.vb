@@ -57,9 +57,8 @@ Public Class ValueBetsTests
         SubUloha(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikSLOW, True,
             Sub()
                 Dim loId = FceZapasPremierLeague("E201", "Arsenal v Chelsea", 8, 1)
-                SubMenuModalne("MenuDownloadKurzuProPristiZapasy",
-                    Sub(f)
-                        Dim frm = DirectCast(f, frmZalteVikDown)
+                OddsDownloadFixTests.SubDialog(Sub() SubMenu("MenuDownloadKurzuProPristiZapasy"),
+                    Sub(frm)
                         frm.cmbPristiZapasy.SelectedIndex = frm.cmbPristiZapasy.Items.Count - 1
                         frm.butDownload.PerformClick()
                     End Sub)
