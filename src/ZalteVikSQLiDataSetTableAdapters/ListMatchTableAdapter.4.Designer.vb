@@ -1178,7 +1178,7 @@ Namespace ZalteVikSQLiDataSetTableAdapters
             Me._commandCollection(23) = New Global.System.Data.SQLite.SQLiteCommand()
             Me._commandCollection(23).Connection = Me.Connection
             Me._commandCollection(23).CommandText = "SELECT COUNT(*) FROM ListMatch WHERE daDateTimeMatchGMT>=@daDateTimeGmtOD AND daD"& _ 
-                "ateTimeMatchGMT<=@daDateTimeGmtDO AND @stSEZNdvoj LIKE '%|'+stEvent_ID+',%'"
+                "ateTimeMatchGMT<=@daDateTimeGmtDO AND @stSEZNdvoj LIKE '%|'||stEvent_ID||',%'"
             Me._commandCollection(23).CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SQLite.SQLiteParameter()
             param.ParameterName = "@daDateTimeGmtOD"
@@ -1196,7 +1196,7 @@ Namespace ZalteVikSQLiDataSetTableAdapters
             Me._commandCollection(23).Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
             param.ParameterName = "@stSEZNdvoj"
-            param.DbType = Global.System.Data.DbType.DateTime
+            param.DbType = Global.System.Data.DbType.String
             param.SourceColumn = ""
             Me._commandCollection(23).Parameters.Add(param)
         End Sub
