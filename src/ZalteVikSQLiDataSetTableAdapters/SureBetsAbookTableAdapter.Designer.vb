@@ -1464,7 +1464,7 @@ Namespace ZalteVikSQLiDataSetTableAdapters
             Me._commandCollection(5).Parameters.Add(param)
             Me._commandCollection(6) = New Global.System.Data.SQLite.SQLiteCommand()
             Me._commandCollection(6).Connection = Me.Connection
-            Me._commandCollection(6).CommandText = "UPDATE SureBetsA SET stTypKomb = @stTypKomb WHERE  stEvent_ID = @Original_StEvent"& _ 
+            Me._commandCollection(6).CommandText = "UPDATE SureBetsAbook SET stTypKomb = @stTypKomb WHERE  stEvent_ID = @Original_StEvent"& _ 
                 "_ID"
             Me._commandCollection(6).CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SQLite.SQLiteParameter()
