@@ -431,6 +431,7 @@ Public Class frmInfoSureBets
             ' into "Góle" or "Goale".
             txtVsadit1.Text = "Over/Under , " & FceTextJA("Počet gólů")
             '
+            st_Pom = st_HandicapText
             Select Case st_HandicapText
                 '
                 Case "<0,5"

@@ -46,6 +46,21 @@ Public Class SureBetsFixTests
         Return frm.Controls.Find(stBOX, True)(0).Text
     End Function
 
+    ''' <summary>OPTI on a SURE text of F103 at PINA, 10 staked on each bet, one bet a line:
+    ''' "index;odds type;odds;currency;VTO stake;VTO win T".</summary>
+    Private Shared Function FceOptiPina(ParamArray stRADY As String()) As Form
+        Dim frmS = MyProject.Forms.frmMDIsureBets
+        Dim stPina = FceSazKanNazZkr5(FceIndBooExc("PINA", ""))
+        Dim stObs = frmS.FceGenerujHlavickuVstupSouboruSURE("20", "12", "2030", "18", "00", -1, "Czech 1. Liga", "", "Liberec v Bohemians", 3)
+        For Each stRad In stRADY
+            Dim ar = stRad.Split(";"c)
+            frmS.SubPripojBeznouVetuVstupSouboruSURE(stObs, CInt(ar(0)), "BAC~" & FceTypKurText(CShort(ar(1))) & "~" & stPina, ar(2), "10", ar(3), "N", "EUR", ar(4), ar(5), "")
+        Next
+        MyProject.Forms.frmMDIparent.FceFrmSureBets_1to3(False, False, stObs_VSTUKOKUtoSURE:=stObs)
+        Application.DoEvents()
+        Return FceOpti()
+    End Function
+
     ''' <summary>Fresh database, odds source, main window; closes the windows afterwards (OPTI disposed,
     ''' as Mono validates its empty unused boxes on closing).</summary>
     Private Shared Sub SubTest(enZdroj As frmZalteVikDown.enKurzyDowSlowTurboTyp, akce As Action)
@@ -177,6 +192,30 @@ Public Class SureBetsFixTests
                 ' exchange market nets (61.91 - 18.48 - 18.2), 1.26, so 60.65; 2 wins 61.88 - 1.26 =
                 ' 60.62. Weighted by the stakes 60.633 on 60 staked: 101.06 %.
                 Assert.Equal(101.06, CDbl(FceText(FceOpti(), "txtCelkKoefZlodCom")), 0.015)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub OptiInfoOfGoalsBetShowsItsMarketNotItsWin()
+        SubTest(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikSLOW,
+            Sub()
+                Dim frmO = FceOptiPina("0;" & CInt(ENtk.enGoalsM2p) & ";1.9;EUR;0;", "1;" & CInt(ENtk.enGoalsV2p) & ";2.2;EUR;0;")
+                Dim frmI = MyProject.Forms.frmInfoSureBets
+                Dim stTrh As String = Nothing
+                ' The info is modal: a timer reads it once shown and closes it.
+                Dim tmr As New Timer With {.Interval = 200}
+                AddHandler tmr.Tick, Sub()
+                                         tmr.Stop()
+                                         stTrh = frmI.txtVsadit2.Text
+                                         frmI.Close()
+                                     End Sub
+                Dim hShown As EventHandler = Sub() tmr.Start()
+                AddHandler frmI.Shown, hShown
+                CType(frmO.Controls.Find("butInfoA", True)(0), Button).PerformClick()
+                RemoveHandler frmI.Shown, hShown
+                tmr.Dispose()
+                Assert.NotNull(stTrh)
+                Assert.DoesNotContain(Trim(FceText(frmO, "txtVyhraDet0")), stTrh)
             End Sub)
     End Sub
 
