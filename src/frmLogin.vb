@@ -82,7 +82,7 @@ Public Class frmLogin
 
         boLoginSent = True
 
-        XmlDoc = "http://xml.sportspunter.com/xml?username=" & Trim(txtUserName.Text) & "&password=" & Trim(txtPassword.Text) & "&cid=1,38&format=xml&markets=matchup"
+        XmlDoc = "http://xml.sportspunter.com/xml?username=" & Uri.EscapeDataString(Trim(txtUserName.Text)) & "&password=" & Uri.EscapeDataString(Trim(txtPassword.Text)) & "&cid=1,38&format=xml&markets=matchup"
 
         If Trim(txtUserName.Text) = "" Or Trim(txtPassword.Text) = "" Then
             rv = 0
