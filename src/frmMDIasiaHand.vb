@@ -217,8 +217,8 @@ Public Class frmMDIasiaHand
     ''' <summary>
     ''' Reads txtKurzIN and writes the parsed odds to sg_KURZ only when FceSingleTryParseOK
     ''' succeeds; otherwise the caller's variable keeps its value. A non-numeric entry shows a
-    ''' critical message box and returns False. A blank entry shows the not-entered message but
-    ''' leaves boVstupOK unchanged.
+    ''' critical message box and returns False. A blank entry shows the not-entered message and
+    ''' returns False.
     ''' </summary>
     Private Function FceVstupKurzOK(ByRef sg_KURZ As Single) As Boolean
         Dim boVstupOK As Boolean   'JE VSTUP OK ?,  TRUE = vstup je OK
@@ -235,7 +235,7 @@ Public Class frmMDIasiaHand
         stHelp = Trim(txtKurzIN.Text)
         If Trim(stHelp) = "" Then
             MsgBox(FceStr1charToUp(FceTextJA("kurz")) & " " & FceTextJA("NEBYL ZADÁN !!!") & vbCrLf & stTest, MsgBoxStyle.Critical, stNadpis)
-            boHelp = False    'nahozen vyber
+            Return False    'nahozen vyber
         ElseIf FceSingleTryParseOK(stHelp, sgVstup, 0) Then  'cislo OK
             '
             sg_KURZ = sgVstup
@@ -269,7 +269,7 @@ Public Class frmMDIasiaHand
         stHelp = Trim(txtVkladIN.Text)
         If Trim(stHelp) = "" Then
             MsgBox(FceStr1charToUp(FceTextJA("vklad")) & " " & FceTextJA("NEBYL ZADÁN !!!") & vbCrLf & stTest, MsgBoxStyle.Critical, stNadpis)
-            boHelp = False    'nahozen vyber
+            Return False    'nahozen vyber
         ElseIf FceSingleTryParseOK(stHelp, sgVstup, 0) Then  'cislo OK
             '
             sg_VKLAD = sgVstup

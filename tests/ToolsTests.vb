@@ -95,6 +95,33 @@ Public Class ToolsTests
         End Try
     End Sub
 
+    ''' <summary>ASIA: with the odds box empty, Zobrazit reports the missing odds and shows no total.</summary>
+    <Fact>
+    Public Sub AsiaHandEmptyOddsShowsNoTotal()
+        Dim hlidac = StartTests.Watchdog(120)
+        Dim tm As New Windows.Forms.Timer With {.Interval = 100}
+        Try
+            MyProject.Forms.frmMDIparent.Show()
+            SubMenu("MenuAsiaHand")
+            Dim frm = MyProject.Forms.frmMDIasiaHand
+            Dim inZprav As Integer = 0
+            AddHandler tm.Tick, Sub()
+                                    For Each f In Application.OpenForms.OfType(Of Form).Where(Function(x) x.Modal).ToList()
+                                        inZprav += 1 : f.Close()
+                                    Next
+                                End Sub
+            tm.Start()
+            frm.txtKurzIN.Text = ""
+            frm.butShow.PerformClick()
+            Assert.Equal(1, inZprav)
+            Assert.Equal("", frm.txtCelkVyhra.Text)
+            frm.Dispose()
+        Finally
+            tm.Dispose()
+            hlidac.Cancel()
+        End Try
+    End Sub
+
     ''' <summary>SYST: the first window shows its inputs on screen (not the green panel behind them); 3 of 4 gives
     ''' C(4,3) = 4 tickets; with 1 error C(3,3) = 1 of them wins.</summary>
     <Fact>
