@@ -375,6 +375,7 @@ Public Class frmMDIbook
   '----------------------------
   With DataGridViewBOOK
    '--------------------
+   If e.RowIndex < 0 Then Exit Sub
    Try
     ' CBool throws on a DBNull Default cell, which is what a fresh row holds. The designer's
     ' NullValue "False" only affects how the cell is displayed.
@@ -699,6 +700,7 @@ Public Class frmMDIbook
   ' Each field is read inside its own Try, so one unreadable column does not stop the line from
   ' being written. A fee that cannot be read is written as 0.
   For Each doBOOKDataRow In doBOOKDataTable.Rows
+   stBook4 = "" : stBookName = "" : stBookCur = "" : boBookAkt = False : boBookDef_UNUSED = False
    '-------------------------------
    Try
     stBook4 = CStr(doBOOKDataRow("stBook4"))
@@ -834,6 +836,7 @@ Public Class frmMDIbook
             FceTextJA("BYLO NEÚSPĚŠNÉ !!!") & vbCrLf & stVstupSoub_BOOK_PR), _
             MsgBoxStyle.Critical, stTitleBook)
      ' A failed read exits before DeleteQuery_ALL, so the stored list is untouched.
+     boFormNaplnen = True
      Exit Function
     End If
    ElseIf FceFileToStrOpenDial(stSoub_BOOK_PR, stAdr_Book, stVstupSoub_BOOK_PR, _
@@ -841,10 +844,12 @@ Public Class frmMDIbook
                                         FceTextJA("z textového souboru")), _
                                         enFileTyp.enFileTxt) Then
    Else
+    boFormNaplnen = True
     Exit Function
    End If
    '-----------------------------------------
    inPosition = InStr(stSoub_BOOK_PR, vbCrLf)
+   If inPosition = 0 Then inPosition = Len(stSoub_BOOK_PR) + 1
    ' The first line, up to the first CRLF, is the header. The remaining text starts two characters
    ' past it.
    stSubString_Help = Trim(Mid(stSoub_BOOK_PR, 1, CInt(inPosition - 1)))
@@ -855,6 +860,7 @@ Public Class frmMDIbook
     MsgBox(FceTextJA("NEJDE O VSTUPNÍ SOUBOR") & " " & _
            FceTextJA("pro") & " " & stTitleBook & " !!!" & vbCrLf & _
            stVstupSoub_BOOK_PR, MsgBoxStyle.Critical, stTitleBook)
+    boFormNaplnen = True
     Exit Function
    End If
   End If
@@ -1003,7 +1009,7 @@ Public Class frmMDIbook
      ' The text that StringBetween12 returns between "|CODE," and the next "|" is used as the row
      ' id. An empty result means the code is not stored yet.
      stRADEK_NEW = StringBetween12(lnStringBetween, stRADEK_MAX, "|" & UCase(stBook4) & ",", "|", False)
-     stBookName = CStr(.Rows(shRadekGrid).Cells(byColBookName).Value)
+     stBookName = Convert.ToString(.Rows(shRadekGrid).Cells(byColBookName).Value)
      stBookCur = CStr(.Rows(shRadekGrid).Cells(byColCurr3ch).Value)
      stBookTax = CStr(.Rows(shRadekGrid).Cells(byColBookTax).Value)
      FceDoubleTryParseOK(stBookTax, dbBookTax, 0)

@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Settings › Bookmakers and › Betting exchanges under Mono driven by keys: moving into the grid's new
 ''' line by Down, Enter, Tab, PageDown or Ctrl+End, deleting the last row (also with the row above) and
-''' the only row; a column-header click.
+''' the only row; a column-header click; OK on a row given only a code.
 ''' </summary>
 Public Class BookExchKeysTests
 
@@ -139,6 +139,17 @@ Public Class BookExchKeysTests
                             Assert.Equal(1, BookExchGridTests.FceRadky(dg).Count(Function(r) r.EndsWith("True")))
                             SubOK(frm)
                             Assert.Equal(stUlozeno, BookExchGridTests.FceTabulka(stTAB))
+                        End Sub)
+    End Sub
+
+    ''' <summary>A row given only a code (no name) is stored by OK with an empty name.</summary>
+    <Theory>
+    <InlineData("Book")>
+    Public Sub OkStoresRowWithCodeButNoName(stTAB As String)
+        SubUloha(stTAB, Sub(frm, dg)
+                            BookExchGridTests.SubNapis(dg, 1, 1, "ZETA")
+                            SubOK(frm)
+                            Assert.Contains(";ZETA;EUR;0", BookExchGridTests.FceTabulka(stTAB))
                         End Sub)
     End Sub
 
