@@ -820,8 +820,8 @@ Public Class frmMDIcurr
     ''' Replaces every box with the contents of a CURR text file: stVstupSoub_CURR names it
     ''' directly, boCURR_MDB forces Curr_MDB.TXT, and with no name boPRAZDNY_NACTI decides whether
     ''' to show an open dialog. With neither, nothing is read and the form is just cleared. The
-    ''' boxes are cleared before any read, so an early exit leaves them empty and boFormNaplnen
-    ''' False, and later edits then do not set boZmenaCurr.
+    ''' boxes are cleared before any read, so an early exit leaves them empty, with boFormNaplnen
+    ''' set True again so that later edits still set boZmenaCurr.
     ''' </summary>
     Public Sub SubNactiCurr_Click(ByVal stVstupSoub_CURR As String, ByVal boPRAZDNY_NACTI As Boolean, ByVal boCURR_MDB As Boolean)
         Dim inRADEK As Integer
@@ -852,10 +852,14 @@ Public Class frmMDIcurr
                 stSUBOR_RETURN = stVstupSoub_CURR
                 If Not FceFileToStr(stSUBOR_RETURN, stRADEK_ALL) Then
                     MsgBox(FceTextJA("NAČTENÍ") & " " & stTitleCurr & " " & FceTextJA("z textového souboru") & " " & FceTextJA("BYLO NEÚSPĚŠNÉ !!!") & ControlChars.NewLine & stSUBOR_RETURN, MsgBoxStyle.Critical, stTitleCurr)
+                    boFormNaplnen = True
                     Exit Sub
                 End If
             Else
-                If Not FceFileToStrOpenDial(stRADEK_ALL, stAdr_Curr, stSUBOR_RETURN, FceTextJA("NAČTENÍ") & " " & stTitleCurr & " " & FceTextJA("z textového souboru"), enFileTyp.enFileTxt) Then Exit Sub
+                If Not FceFileToStrOpenDial(stRADEK_ALL, stAdr_Curr, stSUBOR_RETURN, FceTextJA("NAČTENÍ") & " " & stTitleCurr & " " & FceTextJA("z textového souboru"), enFileTyp.enFileTxt) Then
+                    boFormNaplnen = True
+                    Exit Sub
+                End If
             End If
             ' Splits off the first line; ControlChars.NewLine is CR LF, hence the skip of two
             ' characters. The header must read CURR in any letter case, otherwise loading stops.
@@ -869,6 +873,7 @@ Public Class frmMDIcurr
             End If
             If stREAD02.ToUpper <> "CURR" Then
                 MsgBox(FceTextJA("NEJDE O VSTUPNÍ SOUBOR") & " " & FceTextJA("pro") & " " & stTitleCurr & " !!!" & ControlChars.NewLine & stSUBOR_RETURN, MsgBoxStyle.Critical, stTitleCurr)
+                boFormNaplnen = True
                 Exit Sub
             End If
         End If
@@ -1022,12 +1027,15 @@ Public Class frmMDIcurr
         Next
     End Sub
     ''' <summary>
-    ''' FceZapisCurrOK clears boZmenaCurr, so the close that follows does not ask; database errors
-    ''' inside it do not stop the close.
+    ''' FceZapisCurrOK clears boZmenaCurr, so the close that follows does not ask; when a database
+    ''' row cannot be written the form stays open with its edits.
     ''' </summary>
     Private Sub butOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butOK.Click
-        Call FceZapisCurrOK()
-        Me.Close()
+        If FceZapisCurrOK() Then
+            Me.Close()
+        Else
+            MsgBox(FceTextJA("NEúspěšný zápis") & " " & stTitleCurr & " !!!", MsgBoxStyle.Critical, stTitleCurr)
+        End If
     End Sub
     ''' <summary>
     ''' Writes the four rate rows through taCurr.UpdateQuery, passing the radio state, the code, the
@@ -1039,6 +1047,7 @@ Public Class frmMDIcurr
         Dim dbKurz_USD As Double
         Dim dbKurz_GBP As Double
         Dim dbKurz_CU4 As Double
+        Dim boZapisOK As Boolean = True
 
         ' The third argument is 1 for the rate from EUR and 0 for the other rates. Only the EUR
         ' row has three further rates; the other rows send 0 in the fourth rate slot.
@@ -1049,6 +1058,7 @@ Public Class frmMDIcurr
         Try
             taCurr.UpdateQuery(optEUR.Checked, "EUR", CDec(dbKurz_EUR), CDec(dbKurz_USD), CDec(dbKurz_GBP), CDec(dbKurz_CU4), 1)
         Catch ex As Exception
+            boZapisOK = False
             If boVyvojProstr Then Stop
         End Try
         ' The four Double variables are reused by position, not by currency: for the USD row
@@ -1060,6 +1070,7 @@ Public Class frmMDIcurr
         Try
             taCurr.UpdateQuery(optUSD.Checked, "USD", CDec(dbKurz_EUR), CDec(dbKurz_USD), CDec(dbKurz_GBP), CDec(0), 2)
         Catch ex As Exception
+            boZapisOK = False
             If boVyvojProstr Then Stop
         End Try
 
@@ -1069,6 +1080,7 @@ Public Class frmMDIcurr
         Try
             taCurr.UpdateQuery(optGBP.Checked, "GBP", CDec(dbKurz_EUR), CDec(dbKurz_USD), CDec(dbKurz_GBP), CDec(0), 3)
         Catch ex As Exception
+            boZapisOK = False
             If boVyvojProstr Then Stop
         End Try
 
@@ -1080,9 +1092,11 @@ Public Class frmMDIcurr
             ' always store fixed codes.
             taCurr.UpdateQuery(optCU4.Checked, txtBoxCu4.Text, CDec(dbKurz_EUR), CDec(dbKurz_USD), CDec(dbKurz_GBP), CDec(0), 4)
         Catch ex As Exception
+            boZapisOK = False
             If boVyvojProstr Then Stop
         End Try
 
-        boZmenaCurr = False
+        If boZapisOK Then boZmenaCurr = False
+        FceZapisCurrOK = boZapisOK
     End Function
 End Class

@@ -100,6 +100,40 @@ Public Class SettingsTests
         End Try
     End Sub
 
+    ''' <summary>After a file without the CURR header is refused, a rate typed in the form still counts: closing asks.</summary>
+    <Fact>
+    Public Sub MenyRefusedFileThenTypedRateAsksBeforeClose()
+        Dim hlidac = StartTests.Watchdog(120)
+        Dim stZpravy As New List(Of String)
+        Dim tmr As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler tmr.Tick, Sub()
+                                 For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
+                                     stZpravy.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                                     f.Close()
+                                 Next
+                             End Sub
+        Try
+            MyProject.Forms.frmMDIparent.Show()
+            TestProgram.FceNovaTestDB()
+            SubMenu("MenuCurr")
+            Dim frm = MyProject.Forms.frmMDIcurr
+            Dim stPath = Path.Combine(Path.GetTempPath(), "Curr_notcurr.TXT")
+            File.WriteAllText(stPath, "BOOK" & vbCrLf & "PINA;PinnacleSports;EUR;0;Y;Y" & vbCrLf)
+            tmr.Start()
+            frm.SubNactiCurr_Click(stPath, False, False)
+            frm.txtKurzUSDtoEUR.Focus()
+            frm.txtKurzUSDtoEUR.Text = "0.8"
+            frm.Close()
+            Application.DoEvents()
+            tmr.Stop()
+            Assert.Contains(FceTextJA("Opustit formulář bez zápisu dat ?") & "??", stZpravy)
+        Finally
+            tmr.Dispose()
+            SubZavriOkna()
+            hlidac.Cancel()
+        End Try
+    End Sub
+
     ''' <summary>
     ''' Bookmakers and exchanges share one pattern: Načti replaces the table from a text file, removing
     ''' a grid row deletes only that row, an edited cell is saved by OK, and closing keeps the rows.
