@@ -276,10 +276,12 @@ Partial Public Class frmMDIeviSazek
     Private Sub butDetailKombSazek_Click(sender As Object, e As System.EventArgs) Handles butDetailKombSazek.Click
         ' Opens the details of the row holding the cell cursor, keyed by its idAut value;
         ' double-clicking the grid takes the same path.
+        If (DataGridViewEVIS.CurrentRow Is Nothing) Then Exit Sub
         SubDetailKombSazek(CInt(DataGridViewEVIS.CurrentRow.Cells("idAut").Value))
     End Sub
 
     Private Sub DataGridViewEVIS_DoubleClick(sender As Object, e As System.EventArgs) Handles DataGridViewEVIS.DoubleClick
+        If (DataGridViewEVIS.CurrentRow Is Nothing) Then Exit Sub
         SubDetailKombSazek(CInt(DataGridViewEVIS.CurrentRow.Cells("idAut").Value))
     End Sub
 

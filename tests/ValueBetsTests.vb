@@ -181,6 +181,20 @@ Public Class ValueBetsTests
             End Sub)
     End Sub
 
+    ''' <summary>Register of bet combinations: Detail and a double click on the empty list open nothing.</summary>
+    <Fact>
+    Public Sub EvidenceKombinaciSazekDetailOnEmptyListOpensNothing()
+        SubUloha(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikSLOW, False,
+            Sub()
+                SubMenu("MenuEviKombinacíSazek")
+                Dim frm = MyProject.Forms.frmMDIeviSazek
+                Assert.Equal(0, frm.DataGridViewEVIS.Rows.Count)
+                frm.butDetailKombSazek.PerformClick()
+                GetType(frmMDIeviSazek).GetMethod("DataGridViewEVIS_DoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, {frm.DataGridViewEVIS, EventArgs.Empty})
+                Assert.Empty(MyProject.Forms.frmMDIparent.MdiChildren.OfType(Of frmMDIsureBets)())
+            End Sub)
+    End Sub
+
     <Fact>
     Public Sub KurzyProZapasTurboRereadsCompetitionIntoOddsTab()
         SubUloha(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikTURBO, False,
