@@ -52,10 +52,18 @@ Partial Public Class frmMDIeviSazek
         Catch ex As Exception
             stLeague50_ES = ""
         End Try
-        ' Unlike the neighbouring reads, the two match descriptions have no Try. A null value or a
-        ' missing row here ends the method before the calculator is opened.
-        stMatchDescr_ES = rowAUT.Item("stMatchDescr")
-        stMatchDescr3_ES = rowAUT.Item("stMatchDescr3")
+        ' Like the neighbouring reads, the two match descriptions fall back to an empty string on
+        ' a null value or a missing row.
+        Try
+            stMatchDescr_ES = rowAUT.Item("stMatchDescr")
+        Catch ex As Exception
+            stMatchDescr_ES = ""
+        End Try
+        Try
+            stMatchDescr3_ES = rowAUT.Item("stMatchDescr3")
+        Catch ex As Exception
+            stMatchDescr3_ES = ""
+        End Try
         Try
             reKoefSum_ES = rowAUT.Item("reKoefSum")
         Catch ex As Exception
@@ -333,9 +341,12 @@ Partial Public Class frmMDIeviSazek
             Catch ex As Exception
                 inTypKurNumAktD_ES = 0
             End Try
-            ' This read has no Try, unlike the matching lines for A to C. A null side column on an
-            ' active leg D ends the method here.
-            stBacLay3AktD_ES = rowAUT.Item("stBacLay3AktD")
+            ' As for A to C, a null side column on an active leg D falls back to an empty string.
+            Try
+                stBacLay3AktD_ES = rowAUT.Item("stBacLay3AktD")
+            Catch ex As Exception
+                stBacLay3AktD_ES = ""
+            End Try
             Try
                 reOddTickD_ES = rowAUT.Item("reOddTickD")
             Catch ex As Exception
