@@ -90,7 +90,7 @@ Partial Public Class frmMDIeviSureBets
                 ' Any height shortfall that moving the form could not absorb is removed by
                 ' shrinking the form, as long as the result stays above 33. For example, Height
                 ' 800 with a margin of -200 becomes 600.
-                If Math.Abs(inDiffHeMax) < (Me.Height - 33) Then ' minimalni vyska pro samotny panel A
+                If inDiffHeMax < 0 AndAlso Math.Abs(inDiffHeMax) < (Me.Height - 33) Then ' minimalni vyska pro samotny panel A
                     Me.Height = Me.Height + inDiffHeMax
                     inDiffHeMax = 0
                 End If
