@@ -479,6 +479,7 @@ Partial Public Class frmMDIeviSureBets
     Private Sub DataGridViewSureBetsB_DoubleClick(sender As Object, e As EventArgs) Handles DataGridViewSureBetsB.DoubleClick
         Dim boRezimBookAkt As Boolean, lgIdAutSureBetsA As Long, stEvent_ID, stTypeKurTexA, stTypeKurTexB, stTypeKurTexC, stTypeKurTexD, st_BL_01nA, st_BL_abcd As String
         With DataGridViewSureBetsB
+            If .CurrentRow Is Nothing Then Exit Sub
             ' In book mode this parses the looked-up original id, not the book id shown in grid A.
             If FceLongTryParseOK(stIdAutSureBetsSavAorig, lgIdAutSureBetsA, 0) = False Then If boVyvojProstr Then Stop
             stEvent_ID = CStr(.CurrentRow.Cells("COLstEvent_IDb").Value)

@@ -253,6 +253,19 @@ Public Class SureBetsFixTests
     End Sub
 
     <Fact>
+    Public Sub EvidenceDoubleClickOnEmptyCombinationGridOpensNothing()
+        SubTest(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikSLOW,
+            Sub()
+                SubMenu("MenuEvidenceJistychSazek")
+                Dim frm = MyProject.Forms.frmMDIeviSureBets
+                Assert.Equal(0, frm.DataGridViewSureBetsB.Rows.Count)
+                GetType(frmMDIeviSureBets).GetMethod("DataGridViewSureBetsB_DoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, {frm.DataGridViewSureBetsB, EventArgs.Empty})
+                Application.DoEvents()
+                Assert.DoesNotContain(MyProject.Forms.frmMDIparent.MdiChildren, Function(f) f.Name.StartsWith("frmMDIsureBets"))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub JisteSazkyProZapasTURBOShowsCombinationsAndRecordedBatchOpensInOpti()
         SubTest(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikTURBO,
             Sub()
