@@ -272,9 +272,8 @@ Public Class frmMDIkoefNavr
         FceTxtBox_ValidatingOK = True
 
         stTXT = txtKURZ.Text
-        ' An empty box returns True here, before SubNulujZobrKoefNavr is reached, so the result
-        ' label is not cleared for it.
-        If stTXT = "" Then Exit Function
+        ' An empty box returns True here, after the result label is cleared.
+        If stTXT = "" Then SubNulujZobrKoefNavr() : Exit Function
         If Not FceSingleTryParseOK(stTXT, inTXT, 0) Then
             'nedovedu prevest text na cislo
             MsgBox(FceTextJA("Nenumerická hodnota") & " !!!", vbCritical + vbOKOnly, stTitleKoefNavr)
@@ -685,8 +684,8 @@ Public Class frmMDIkoefNavr
         '-- scitam provizi
         Dim stPOPL_KOMI As String = cmbPOPL_KOMI.Text
         ' Fee token examples: "4% komis.poplatek" gives "4%", and a typed "3.5 x" gives "3.5%". A
-        ' typed "3.5" with no percent sign and no space gives an empty token, which loads back as
-        ' 0.
+        ' typed "3.5" with no percent sign and no space gives "3.5%"; an empty text stays empty
+        ' and loads back as 0.
         inINSTR = InStr(stPOPL_KOMI, "%")
         If inINSTR > 0 Then
             stPOPL_KOMI = Mid(stPOPL_KOMI, 1, inINSTR)
@@ -695,7 +694,7 @@ Public Class frmMDIkoefNavr
             If inINSTR > 0 Then
                 stPOPL_KOMI = Mid(stPOPL_KOMI, 1, inINSTR - 1) & "%"
             Else
-                stPOPL_KOMI = ""
+                If stPOPL_KOMI <> "" Then stPOPL_KOMI = stPOPL_KOMI & "%"
             End If
         End If
 
@@ -830,15 +829,18 @@ Public Class frmMDIkoefNavr
 
     ''' <summary>
     ''' Returns a row to an empty bookmaker state before loading. Setting the selector's
-    ''' SelectedIndex in code does not raise DropDownClosed, so the row's panels and the fee combo's
-    ''' item list are not rebuilt here. Only the first fee entry is selected, which needs the list
-    ''' filled during Load.
+    ''' SelectedIndex in code does not raise DropDownClosed, so the row's L and P panels are reset
+    ''' here and the fee combo's item list is rebuilt for a bookmaker with no fee.
     ''' </summary>
     Private Sub SubInitRadFrmMDIkoefNavr(ByVal txtKURZ_ As TextBox, ByVal cmbBOOK_EXCH As ComboBox, ByVal cmbPOPL_KOMI As ComboBox)
 
         txtKURZ_.Text = ""
         cmbBOOK_EXCH.SelectedIndex = 0
         cmbPOPL_KOMI.SelectedIndex = 0
+        Dim ctlRAD As Control = cmbBOOK_EXCH.Parent
+        ctlRAD.Controls(ctlRAD.Name & "L").BackColor = Color.WhiteSmoke
+        ctlRAD.Controls(ctlRAD.Name & "P").BackColor = Color.WhiteSmoke
+        SubInitCmbPoplKomi(0, cmbPOPL_KOMI, "0")
     End Sub
     ''' <summary>
     ''' Writes one parsed line into row inIND, finding the row's controls by Name inside
@@ -1101,6 +1103,7 @@ Public Class frmMDIkoefNavr
         ' Setting Text in code does not raise Validating, so no message can appear from this
         ' write.
         txtHOD_KURZU.Text = FceNumToStr3N(sgVALUE_IN)
+        Call SubNulujZobrKoefNavr()
 
     End Sub
 

@@ -38,6 +38,29 @@ Public Class ToolsTests
         End Try
     End Sub
 
+    ''' <summary>JUIC: a row switched to BAC and left out of a loaded file is a plain bookmaker row again, with no fee.</summary>
+    <Fact>
+    Public Sub KoefNavrLoadResetsExchangeRowToBookmaker()
+        Dim hlidac = StartTests.Watchdog(120)
+        Try
+            MyProject.Forms.frmMDIparent.Show()
+            SubMenu("MenuKoefNavrat")
+            Dim frm = MyProject.Forms.frmMDIkoefNavr
+            frm.cmbBookExch_1.SelectedIndex = 1
+            GetType(frmMDIkoefNavr).GetMethod("cmbBookExch_1_DropDownClosed", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, {frm.cmbBookExch_1, EventArgs.Empty})
+            Dim stPath = Path.Combine(Path.GetTempPath(), "Juic_test1.1X2")
+            File.WriteAllText(stPath, "'JUIC'" & vbNewLine & "1.9;BOOK;0%" & vbNewLine)
+            GetType(frmMDIkoefNavr).GetMethod("SubNacti_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, {stPath, False})
+            frm.txtKurz_1.Text = "2.1"
+            frm.butVypocti.PerformClick()
+            ' 100/1.9 + 100/2.1 = 100.25 -> 10000/100.25
+            Assert.Equal(D("99.75") & " %", frm.labVysledek.Text)
+            frm.Dispose()
+        Finally
+            hlidac.Cancel()
+        End Try
+    End Sub
+
     ''' <summary>EXCH: the form's default commission (5,00) gives net back 1 + 2*0.95 and net lay 1 + 0.95/2 for gross odds 3.</summary>
     <Fact>
     Public Sub PrepExchCommissionTable()
