@@ -231,30 +231,30 @@ Public Class frmMDIoddsZobrExch
                 End If
             End If
             Try
-                stCellValue = Trim(.Rows(e.RowIndex).Cells(1).Value) = ""
+                stCellValue = Trim(.Rows(e.RowIndex).Cells(1).Value)
             Catch ex As Exception
                 stCellValue = ""
             End Try
             ' Fills the cell from the row above, which needs e.RowIndex to be at least 1.
-            If stCellValue = "" Then .Rows(e.RowIndex).Cells(1).Value = Trim(.Rows(e.RowIndex - 1).Cells(1).Value)
+            If stCellValue = "" AndAlso e.RowIndex > 0 Then .Rows(e.RowIndex).Cells(1).Value = Trim(.Rows(e.RowIndex - 1).Cells(1).Value)
             Try
-                stCellValue = Trim(.Rows(e.RowIndex).Cells(2).Value) = ""
+                stCellValue = Trim(.Rows(e.RowIndex).Cells(2).Value)
             Catch ex As Exception
                 stCellValue = ""
             End Try
-            If stCellValue = "" Then .Rows(e.RowIndex).Cells(2).Value = Trim(.Rows(e.RowIndex - 1).Cells(2).Value)
+            If stCellValue = "" AndAlso e.RowIndex > 0 Then .Rows(e.RowIndex).Cells(2).Value = Trim(.Rows(e.RowIndex - 1).Cells(2).Value)
             Try
-                stCellValue = Trim(.Rows(e.RowIndex).Cells(3).Value) = ""
+                stCellValue = Trim(.Rows(e.RowIndex).Cells(3).Value)
             Catch ex As Exception
                 stCellValue = ""
             End Try
-            If stCellValue = "" Then .Rows(e.RowIndex).Cells(3).Value = Trim(.Rows(e.RowIndex - 1).Cells(3).Value)
+            If stCellValue = "" AndAlso e.RowIndex > 0 Then .Rows(e.RowIndex).Cells(3).Value = Trim(.Rows(e.RowIndex - 1).Cells(3).Value)
             Try
-                stCellValue = Trim(.Rows(e.RowIndex).Cells(4).Value) = ""
+                stCellValue = Trim(.Rows(e.RowIndex).Cells(4).Value)
             Catch ex As Exception
                 stCellValue = ""
             End Try
-            If stCellValue = "" Then .Rows(e.RowIndex).Cells(4).Value = Trim(.Rows(e.RowIndex - 1).Cells(4).Value)
+            If stCellValue = "" AndAlso e.RowIndex > 0 Then .Rows(e.RowIndex).Cells(4).Value = Trim(.Rows(e.RowIndex - 1).Cells(4).Value)
         End With
 
     End Sub
