@@ -60,9 +60,9 @@ Partial Public Class frmMDIparent
         Dim re As Double
         Dim stFrmCapsO, stFrmCapsStart As String
         ' Double.TryParse without a culture argument uses the current culture. chOddelDMok gets
-        ' the separator that parses, and chOddelDMer gets the other one. If neither "." nor "," is
-        ' accepted, the process stops.
-        If Double.TryParse("123.4", re) Then
+        ' the separator that parses as the decimal point, and chOddelDMer gets the other one. If
+        ' neither "." nor "," is accepted, the process stops.
+        If Double.TryParse("123.4", re) AndAlso re = 123.4 Then
             chOddelDMok = "."c
             chOddelDMer = ","c
         Else
@@ -362,11 +362,11 @@ Partial Public Class frmMDIparent
         SubInitNnExBo()
 
 ChybaCurr:
-        ' This is a retry loop. After each answer control jumps back to ChybaCurr, so it ends only
-        ' when FceInitCtiCurr succeeds. A Yes first opens the currency entry form modally, and a
-        ' No simply asks again.
+        ' This is a retry loop. After a Yes or No answer control jumps back to ChybaCurr, so it ends
+        ' only when FceInitCtiCurr succeeds or Cancel ends the process. A Yes first opens the
+        ' currency entry form modally, and a No simply asks again.
         If FceInitCtiCurr() = False Then
-            msgBoxRes = MsgBox(FceTextJA("NEúspěšné načtení").ToUpper & " " & FceTextJA("směnných kurzů") & " !!!" & vbCrLf & FceTextJA("Vyvolat formulář pro pořízení ?"), MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.Question, stFrmCapsStart)
+            msgBoxRes = MsgBox(FceTextJA("NEúspěšné načtení").ToUpper & " " & FceTextJA("směnných kurzů") & " !!!" & vbCrLf & FceTextJA("Vyvolat formulář pro pořízení ?"), MsgBoxStyle.Critical + MsgBoxStyle.YesNoCancel + MsgBoxStyle.Question, stFrmCapsStart)
             If msgBoxRes <> MsgBoxResult.No Then
                 If msgBoxRes = MsgBoxResult.Cancel Then End
 
@@ -377,7 +377,7 @@ ChybaCurr:
 
 InitExch:
         If FceInitCtiExch(stSeznExchAktMain) = False Then
-            msgBoxRes = MsgBox(FceTextJA("NEúspěšné načtení").ToUpper & " " & FceTextJA("sázkařských burz") & " !!!" & vbCrLf & FceTextJA("Vyvolat formulář pro pořízení ?"), MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.Question, stFrmCapsStart)
+            msgBoxRes = MsgBox(FceTextJA("NEúspěšné načtení").ToUpper & " " & FceTextJA("sázkařských burz") & " !!!" & vbCrLf & FceTextJA("Vyvolat formulář pro pořízení ?"), MsgBoxStyle.Critical + MsgBoxStyle.YesNoCancel + MsgBoxStyle.Question, stFrmCapsStart)
             If msgBoxRes <> MsgBoxResult.No Then
                 If msgBoxRes = MsgBoxResult.Cancel Then End
 
@@ -394,7 +394,7 @@ InitExch:
 
 InitBook:
         If FceInitCtiBook(stSeznBookAktMain) = False Then
-            msgBoxRes = MsgBox(FceTextJA("NEúspěšné načtení").ToUpper & " " & FceTextJA("sázkových kanceláří") & " !!!" & vbCrLf & FceTextJA("Vyvolat formulář pro pořízení ?"), MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.Question, stFrmCapsStart)
+            msgBoxRes = MsgBox(FceTextJA("NEúspěšné načtení").ToUpper & " " & FceTextJA("sázkových kanceláří") & " !!!" & vbCrLf & FceTextJA("Vyvolat formulář pro pořízení ?"), MsgBoxStyle.Critical + MsgBoxStyle.YesNoCancel + MsgBoxStyle.Question, stFrmCapsStart)
             If msgBoxRes <> MsgBoxResult.No Then
                 If msgBoxRes = MsgBoxResult.Cancel Then End
 
