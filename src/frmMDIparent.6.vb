@@ -274,7 +274,7 @@ Partial Public Class frmMDIparent
             Case 1 'zalteVikTURBO
                 MenuHelp.Text = "Help  (ZalteVik.example)"
             Case 2 'sportsPunter
-                MenuHelp.Text = CStr("Help  (SportsPunter.com)" & IIf(True, "S", ""))
+                MenuHelp.Text = "Help  (SportsPunter.com)"
             Case Else
                 ' An unknown number changes no caption. When boVyvojProstr is set, Stop breaks
                 ' into the debugger here.
