@@ -231,8 +231,9 @@ Public Class frmMDIruznForm
 #Region "  COMBOBOX  "
 
     ''' <summary>
-    ''' The format is taken from the new selection, and an existing entry is checked against that
-    ''' format; if it fails, the text box is cleared after the error message.
+    ''' The format is taken from the new selection and the output rows are relabelled for it; an
+    ''' existing entry is checked against that format; if it fails, the text box is cleared after
+    ''' the error message.
     ''' </summary>
     Private Sub cmbFormatIN_DropDownClosed(sender As Object, e As EventArgs) Handles cmbFormatIN.DropDownClosed
         'kontrola textBoxu
@@ -244,6 +245,8 @@ Public Class frmMDIruznForm
             Case 4 : enFormKurzuAkt = enFormKurzu.enFormKurzuHK
             Case 5 : enFormKurzuAkt = enFormKurzu.enFormKurzuIN
         End Select
+
+        Call SubNulujZobrRuznForm(enFormKurzuAkt)
 
         If Trim(txtKurzIN.Text) <> "" Then
             'ok uz je na vstupu nejaka hodnota, která se nasledne prekontroluje

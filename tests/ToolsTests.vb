@@ -98,6 +98,30 @@ Public Class ToolsTests
         End Try
     End Sub
 
+    ''' <summary>FORM: 2.5 entered as European, then the input format switched to Hong Kong in the dropdown: each
+    ''' output row's caption names the format of the value beside it (European 3.5 first, no Hong Kong row).</summary>
+    <Fact>
+    Public Sub RuznFormFormatChangeRelabelsOutputRows()
+        Dim hlidac = StartTests.Watchdog(120)
+        Try
+            MyProject.Forms.frmMDIparent.Show()
+            SubMenu("MenuPrepKurzuRuznForm")
+            Dim frm = MyProject.Forms.frmMDIruznForm
+            frm.txtKurzIN.Text = D("2.5")
+            frm.butPrepocti.PerformClick()
+            frm.cmbFormatIN.SelectedIndex = 4
+            GetType(ComboBox).GetMethod("OnDropDownClosed", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm.cmbFormatIN, {EventArgs.Empty})
+            Dim arPopis = Enumerable.Range(0, 5).Select(Function(i) frm.GroupBoxOUT.Controls("labKurzOut" & i).Text).ToArray()
+            Dim arFormaty = {enFormKurzu.enFormKurzuEU, enFormKurzu.enFormKurzuGB, enFormKurzu.enFormKurzuUS, enFormKurzu.enFormKurzuMA, enFormKurzu.enFormKurzuIN}
+            Assert.Equal(arFormaty.Select(Function(en) FceTextJA("Formát") & " " & FceFormKurzuNazev(en)).ToArray(), arPopis)
+            Dim arVys = Enumerable.Range(0, 5).Select(Function(i) frm.GroupBoxOUT.Controls("txtKurzOut" & i).Text).ToArray()
+            Assert.Equal({D("3.5"), "5/2"}, arVys.Take(2).ToArray())
+            frm.Dispose()
+        Finally
+            hlidac.Cancel()
+        End Try
+    End Sub
+
     ''' <summary>ASIA: home -0.75 at odds 2, stake 100, score 1:0: half wins on -0.5, half is refunded on -1.</summary>
     <Fact>
     Public Sub AsiaHandQuarterLineSplitsStake()
