@@ -137,7 +137,7 @@ Partial Public Class frmMDIseznZapa
                 End If
 
                 '3) move HEIGHT = down  - (TOP = 0) 
-                If Abs(deHeiSpaHlav) < Me.Height - 33 Then
+                If deHeiSpaHlav < 0 And Abs(deHeiSpaHlav) < Me.Height - 33 Then
                     Me.Height = Me.Height + deHeiSpaHlav
 
                     deHeiSpaHlav = 0
