@@ -479,7 +479,7 @@ Public Class frmMDIslovnik
                 stTEXT_RAZ = Trim(stTEXT_SUM)
                 stTEXT_SUM = ""
             Else
-                stTEXT_RAZ = Mid(stTEXT_SUM, 1, inIND_ZARADKA - 1)
+                stTEXT_RAZ = Trim(Mid(stTEXT_SUM, 1, inIND_ZARADKA - 1))
                 stTEXT_SUM = Trim(Mid(stTEXT_SUM, inIND_ZARADKA + 1))
             End If
 
