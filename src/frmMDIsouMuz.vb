@@ -106,7 +106,7 @@ Public Class frmMDIsouMuz
                     ' The window shrinks only while the overrun is below the height minus 33, with
                     ' byRez3 taken off as well; an overrun that is still left maximizes the
                     ' window.
-                    If Math.Abs(byH) < (Me.Height - 33) Then
+                    If byH <= 0 AndAlso Math.Abs(byH) < (Me.Height - 33) Then
                         Me.Height = Me.Height + byH - byRez3
                         byH = 0
                     End If
