@@ -422,12 +422,13 @@ Loop2Leag:          stOneSta = StringTo(i3, st, "#")        'BOHE,BALH
     End Sub
 
     Private Sub optSPOfoo_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optSPOfoo.CheckedChanged
-        ' Only the newly checked button reloads the data. If loading fails, checking hockey runs
-        ' its handler while boFrmLoaded is still True, and then the form closes.
+        ' Only the newly checked button reloads the data. If loading fails, boFrmLoaded is cleared
+        ' before hockey is checked, so its handler does nothing, and then the form closes.
         If Not boFrmLoaded Then Exit Sub
         If Me.optSPOfoo.Checked Then
             If Not FceInitNames_StatesLeaguesTeams(False, enJazykAkt) Then
                 SubInitNames_StatesLeaguesTeamsERR(False, enJazykAkt)
+                boFrmLoaded = False
                 Me.optSPOhoc.Checked = True : Me.Close() : Exit Sub
             End If
             Me.SubShowSouMuzDet()
@@ -442,6 +443,7 @@ Loop2Leag:          stOneSta = StringTo(i3, st, "#")        'BOHE,BALH
         If Me.optSPOhoc.Checked Then
             If Not FceInitNames_StatesLeaguesTeams(True, enJazykAkt) Then
                 SubInitNames_StatesLeaguesTeamsERR(True, enJazykAkt)
+                boFrmLoaded = False
                 Me.optSPOfoo.Checked = True : Me.Close() : Exit Sub
             End If
             Me.SubShowSouMuzDet()
