@@ -105,7 +105,7 @@ Public Class frmMDIstates
 						End If
 					End If
 
-					If Math.Abs(ByOverflow) < (Me.Height - 33) Then
+					If ByOverflow <= 0 And Math.Abs(ByOverflow) < (Me.Height - 33) Then
 						Me.Height = Me.Height + ByOverflow - byRez3
 						ByOverflow = 0
 					End If

@@ -222,6 +222,33 @@ Public Class SettingsTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Státy moved past the right edge of a main window made taller after it opened: the window goes back
+    ''' left and keeps its height (only the first fit at Load grows it into the free room below).
+    ''' </summary>
+    <Fact>
+    Public Sub StatyPresPravyOkrajSeVratiDolevaAVyskuNemeni()
+        Dim hlidac = StartTests.Watchdog(120)
+        Dim frmP = MyProject.Forms.frmMDIparent
+        Dim velP As Size = frmP.Size
+        Try
+            frmP.Show()
+            SubMenu("MenuStatyEUR")
+            Dim frm = MyProject.Forms.frmMDIstates
+            frmP.Height = velP.Height + 200
+            Application.DoEvents()
+            Dim inVyska = frm.Height
+            frm.Left = frmP.Width
+            Application.DoEvents()
+            Assert.Equal(frmP.Width - 550 - 20, frm.Left)
+            Assert.Equal(inVyska, frm.Height)
+        Finally
+            SubZavriOkna()
+            frmP.Size = velP
+            hlidac.Cancel()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub SouteMuzstvaHokejAndFotbalListCompetitionsAndDetailListsTeams()
         Dim hlidac = StartTests.Watchdog(120)
