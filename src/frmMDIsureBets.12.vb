@@ -325,6 +325,7 @@ Partial Public Class frmMDIsureBets
 
                 Try
 
+                    If reSklici_Akt_DVE = 0 Then Throw New DivideByZeroException()
                     .Cells(6, sh_indAkt_03) =
                         reVsazVsaz_Akt_DVE / reSklici_Akt_DVE
 
@@ -375,6 +376,7 @@ Partial Public Class frmMDIsureBets
 
                         Try
 
+                            If reSklici_Akt_DVE = 0 Then Throw New DivideByZeroException()
                             .Cells(6, shIndTK) =
                                 reVsazVsaz_Akt_DVE / reSklici_Akt_DVE
 
