@@ -64,9 +64,9 @@ Partial Public Class frmMDIsureBets
                     reVyhOs = 0
                     'odecitani priput vyher OSTATNI
                     For shINZ = 0 To 3
-                        If shINX < shTabTipPocRad Then
+                        If shINZ < shTabTipPocRad Then
                             ' The row's own reCOMBIpripVyhrT is added, while every other slot
-                            ' contributes its reCOMBIpripVyhrO.
+                            ' in use contributes its reCOMBIpripVyhrO.
                             If shINZ = shINX Then
                                 reVyhOs = CSng(reVyhOs + reCOMBIpripVyhrT(shINZ))
                             Else
