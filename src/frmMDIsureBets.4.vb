@@ -420,9 +420,10 @@ Partial Public Class frmMDIsureBets
         boFormNaplnen = True
 
         ' The form is cascaded from the parent's bottom-right corner by the suffix of its Name.
-        ' Suffixes "-1" to "3" give margins from 21 to 101 in steps of 20, and both Left and Top
-        ' use iMargin. Any other suffix leaves the margin at 0. Example: parent Left 0 and Width
-        ' 1300 with form Width 1004 and suffix "1" gives Left = 1300 - 1004 - 61 = 235.
+        ' Suffixes "-1" to "3" give margins from 21 to 101 in steps of 20, used by Left, and
+        ' height margins from 133 to 213, used by Top. Any other suffix leaves both margins at 0.
+        ' Example: parent Left 0 and Width 1300 with form Width 1004 and suffix "1" gives
+        ' Left = 1300 - 1004 - 61 = 235.
         Me.WindowState = FormWindowState.Normal
         Dim stTmp As String
         Dim iMargin As Integer
@@ -446,7 +447,7 @@ Partial Public Class frmMDIsureBets
                 iMarginH = 213
         End Select
         Me.Left = frmMDIparent.Left + frmMDIparent.Width - Me.Width - iMargin
-        Me.Top = frmMDIparent.Top + frmMDIparent.Height - Me.Height - iMargin
+        Me.Top = frmMDIparent.Top + frmMDIparent.Height - Me.Height - iMarginH
     End Sub
 
     ''' <summary>

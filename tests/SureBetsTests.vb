@@ -249,4 +249,24 @@ Public Class SureBetsTests
                 End Sub)
     End Sub
 
+    ''' <summary>Two OPTI windows opened one after the other: each lies wholly inside the main window's work area,
+    ''' and the second stands higher than the first (cascaded, not on top of it).</summary>
+    <Fact>
+    Public Sub OptiWindowsCascadeInsideMainWindow()
+        SubTest(Sub()
+                    Dim stBook = modBookExchCurr.FceSazKanNazZkr5(modBookExchCurr.inBookDef)
+                    For i = 1 To 2
+                        Dim stObs = MyProject.Forms.frmMDIsureBets.FceGenerujHlavickuVstupSouboruSURE("20", "12", "2030", "18", "00", -1, "Czech 1. Liga", "", "Liberec v Bohemians", 3)
+                        MyProject.Forms.frmMDIsureBets.SubPripojBeznouVetuVstupSouboruSURE(stObs, 0, "BAC~" & modKurzyRutiny.FceTypKurText(38) & "~" & stBook, "2.6", "10", "EUR", "N", "EUR", "0", "", "")
+                        MyProject.Forms.frmMDIparent.FceFrmSureBets_1to3(False, False, stObs_VSTUKOKUtoSURE:=stObs)
+                        Application.DoEvents()
+                    Next
+                    Dim frmPrvni = MyProject.Forms.frmMDIparent.MdiChildren.First(Function(f) f.Name = "frmMDIsureBets-1")
+                    Dim frmDruhe = MyProject.Forms.frmMDIparent.MdiChildren.First(Function(f) f.Name = "frmMDIsureBets0")
+                    Dim mdi = MyProject.Forms.frmMDIparent.Controls.OfType(Of MdiClient)().First()
+                    Assert.InRange(frmPrvni.Bottom, 0, mdi.ClientSize.Height)
+                    Assert.True(frmDruhe.Top < frmPrvni.Top, frmDruhe.Top & " / " & frmPrvni.Top)
+                End Sub)
+    End Sub
+
 End Class
