@@ -268,7 +268,7 @@ LB1:
 
                         If vsptrnIndSaKa_enTKshow <> "" Then
                             Dim loIndNewBACK As Long
-                            SubAddItemBookExch(shIND_03, enTK_BASE, sgKurzHA_HBpravyMIN, shIND_SaKa, enTK_typDopl, "->B,", loIndNewBACK)
+                            SubAddItemBookExch(shIND_03, enTK_BASE, sgKurzHA_HBpravyMIN, shIND_SaKa, enTK_typDopl, "->B", loIndNewBACK)
                             stRetIndSaKa_enTKshow_IndRad &= Mid(vsptrnIndSaKa_enTKshow, 2) & loIndNewBACK & "|"
                         End If
 
