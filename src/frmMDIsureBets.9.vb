@@ -86,6 +86,13 @@ Partial Public Class frmMDIsureBets
                     txtVsaz_VTO.Text = sivsaz_VtoSav
                 End If
 
+                Call SubZpracujVyhT_VTO(inIND_03, enERR_VTO)
+                txtVyhT_VTO.Text = wcTabTip(13, inIND_03)
+                Call SubZpracujVyhO_VTO(inIND_03, enERR_VTO)
+                txtVyhO_VTO.Text = wcTabTip(14, inIND_03)
+                lblVYHRA_VtoT.Text = FceZobrVyhraVTO_T(inIND_03)
+                lblVYHRA_VtoO.Text = FceZobrVyhraVTO_O(inIND_03)
+
                 ' Conversion and status are run again so the totals reflect the corrected stake.
                 Call SubKorigujVsazMeToEur(True)
 
@@ -145,7 +152,7 @@ Partial Public Class frmMDIsureBets
 
         If FceSingleTryParseOK(txtVsazVto0.Text, reCOMBIpripVsazV(0), 0) = False Then
 
-            txtVsazMe0.Focus()
+            txtVsazVto0.Focus()
             e.Cancel = True
 
         Else
@@ -161,7 +168,7 @@ Partial Public Class frmMDIsureBets
 
         If FceSingleTryParseOK(txtVsazVto1.Text, reCOMBIpripVsazV(1), 0) = False Then
 
-            txtVsazMe0.Focus()
+            txtVsazVto1.Focus()
             e.Cancel = True
 
         Else
@@ -177,7 +184,7 @@ Partial Public Class frmMDIsureBets
 
         If FceSingleTryParseOK(txtVsazVto2.Text, reCOMBIpripVsazV(2), 0) = False Then
 
-            txtVsazMe0.Focus()
+            txtVsazVto2.Focus()
             e.Cancel = True
 
         Else
@@ -193,7 +200,7 @@ Partial Public Class frmMDIsureBets
 
         If FceSingleTryParseOK(txtVsazVto3.Text, reCOMBIpripVsazV(3), 0) = False Then
 
-            txtVsazMe0.Focus()
+            txtVsazVto3.Focus()
             e.Cancel = True
 
         Else
@@ -213,7 +220,7 @@ Partial Public Class frmMDIsureBets
 
         If FceSingleTryParseOK(txtVsazVto0.Text, reCOMBIpripVsazV(0), 0) = False Then
 
-            txtVsazMe0.Focus()
+            txtVsazVto0.Focus()
             e.Cancel = True
 
         Else
@@ -229,7 +236,7 @@ Partial Public Class frmMDIsureBets
 
         If FceSingleTryParseOK(txtVsazVto1.Text, reCOMBIpripVsazV(1), 0) = False Then
 
-            txtVsazMe0.Focus()
+            txtVsazVto1.Focus()
             e.Cancel = True
 
         Else
@@ -245,7 +252,7 @@ Partial Public Class frmMDIsureBets
 
         If FceSingleTryParseOK(txtVsazVto2.Text, reCOMBIpripVsazV(2), 0) = False Then
 
-            txtVsazMe0.Focus()
+            txtVsazVto2.Focus()
             e.Cancel = True
 
         Else
@@ -261,7 +268,7 @@ Partial Public Class frmMDIsureBets
 
         If FceSingleTryParseOK(txtVsazVto3.Text, reCOMBIpripVsazV(3), 0) = False Then
 
-            txtVsazMe0.Focus()
+            txtVsazVto3.Focus()
             e.Cancel = True
 
         Else

@@ -220,6 +220,26 @@ Public Class SureBetsFixTests
     End Sub
 
     <Fact>
+    Public Sub OptiVtoStakeCutToTheLimitCutsItsWinToo()
+        SubTest(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikSLOW,
+            Sub()
+                Dim frmO = FceOptiPina("0;38;2.6;EUR;0;", "1;39;3.3;EUR;0;x2", "2;40;3.4;EUR;0;")
+                Dim stVyhra = FceText(frmO, "txtVyhrEur1")
+                Dim txtVto = frmO.Controls.Find("txtVsazVto1", True)(0)
+                ' 10 more on the 60 staked: the limit of 60 for an unregistered user cuts it back to
+                ' 0 (its message box answered), and with it its win "x2".
+                Using tmr As New Timer With {.Interval = 100}
+                    AddHandler tmr.Tick, Sub() Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList().ForEach(Sub(f) f.Close())
+                    tmr.Start()
+                    txtVto.Text = "10"
+                    GetType(frmMDIsureBets).GetMethod("txtVsazVto1_LostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frmO, {txtVto, EventArgs.Empty})
+                End Using
+                Assert.Equal("0.00", txtVto.Text)
+                Assert.Equal(stVyhra, FceText(frmO, "txtVyhrEur1"))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub EvidenceDoubleClickOnMatchDownloadsItAndDialogCloses()
         SubTest(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikSLOW,
             Sub()
