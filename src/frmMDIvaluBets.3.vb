@@ -5,7 +5,7 @@ Partial Public Class frmMDIvaluBets
         ' boZaklTypKurDom is False only when the new type text ends in "2". Further down it
         ' decides whether the types parsed from each matching table row are reordered before they
         ' are shown.
-        boZaklTypKurDom = Not (Mid(stZaklTypKurzuNEW, Len(stZaklTypKurzuNEW), 1) = "2")
+        boZaklTypKurDom = Not (Strings.Right(stZaklTypKurzuNEW, 1) = "2")
 
         Dim arTyp() As Integer
         Dim boBAC, boLAY As Boolean
@@ -104,6 +104,7 @@ Partial Public Class frmMDIvaluBets
         For lnR = 0 To wcTab.CountSR() - 1
             If FceIntegerTryParseOK(Mid(wcTab(0, lnR), 1, 3), inTyp, 0) AndAlso inTyp = enTkAkt Then
                 inIndex = 0
+                ReDim arTyp(9)
                 stZbytek = wcTab(1, lnR)
                 ' The list is cut at each comma in turn. A piece that does not parse is skipped
                 ' without advancing inIndex. Example: "12,x,15" gives arTyp(0)=12 and arTyp(1)=15.

@@ -117,6 +117,21 @@ Public Class ValueBetsFixTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub VyhodneSazkyObecneNulujBeforeBaseTypeIsChosen()
+        SubUloha(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikSLOW,
+            Sub()
+                SubMenu("MenuVyhodneSazkyObecne")
+                Dim frm = MyProject.Forms.frmMDIparent.MdiChildren.OfType(Of frmMDIvaluBets)().Single()
+                Assert.Null(frm.cmbZaklTypKurzu.SelectedItem)
+                frm.butNuluj.PerformClick()
+                Assert.Equal("", frm.txtZaklHodnKurzu.Text)
+                ' The base type can still be picked afterwards.
+                SubZaklTip1(frm)
+                Assert.Equal("tipX", frm.labTyKu0a1.Text)
+            End Sub)
+    End Sub
+
     Private Shared Function FceTlacitka(ctl As Control) As IEnumerable(Of Button)
         Return ctl.Controls.OfType(Of Button)().Concat(ctl.Controls.Cast(Of Control)().SelectMany(Function(c) FceTlacitka(c)))
     End Function
