@@ -192,7 +192,7 @@ Public Class frmMDIvstuKoKu
           End If
           ' Whatever shortfall is left is taken from the height when the form stays taller than 33
           ' px. Example: -100 on a 700 px form gives 600.
-          If Math.Abs(intAddHeForm) < Me.Height - 33 Then
+          If intAddHeForm < 0 AndAlso Math.Abs(intAddHeForm) < Me.Height - 33 Then
             Me.Height += intAddHeForm
             intAddHeForm = 0
           End If
