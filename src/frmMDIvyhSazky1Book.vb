@@ -737,7 +737,12 @@ Public Class frmMDIvyhSazky1Book
             Else
                 boEventAllTry = False
                 ' A Stop pressed while the list was being built ends the click here at once.
-                If modDataZalteVik.boStopGlobal Then Exit Sub
+                If modDataZalteVik.boStopGlobal Then
+                    labCekejteProsim.Text = ""
+                    modDataZalteVik.boStopGlobal = False
+                    butStop.Enabled = False
+                    Exit Sub
+                End If
                 '
                 loRad = 1
                 shDilekZav = 0
