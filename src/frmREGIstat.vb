@@ -480,10 +480,11 @@ Public Class frmRegiStat
     Private Sub txtRegSta0_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRegSta0.DoubleClick
 
         stKodSta3pom = dgStaty.CurrentRow.Cells(0).Value
-        If FceDuplic(stKodSta3pom) Then Exit Sub
-        SubUlozRegSta(0, stKodSta3pom)
-        frmMDIseznZapa.SubUlozRegStaSEZA(0, stKodSta3pom)
-        frmMDIseznZapa.Refresh()
+        If Not FceDuplic(stKodSta3pom) Then
+            SubUlozRegSta(0, stKodSta3pom)
+            frmMDIseznZapa.SubUlozRegStaSEZA(0, stKodSta3pom)
+            frmMDIseznZapa.Refresh()
+        End If
         Me.Close()
 
     End Sub

@@ -155,6 +155,47 @@ Public Class SeznZapaTests
             End Sub)
     End Sub
 
+    ''' <summary>
+    ''' The region/state dialog (button "+"): a double click on a slot places the state chosen in the
+    ''' dialog's list there and closes the dialog.
+    ''' </summary>
+    <Theory>
+    <InlineData(0)>
+    Public Sub RegStaDoubleClickOnSlotPlacesStateAndClosesDialog(inSLOT As Integer)
+        SubSeznam(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikTURBO, "MenuSeznamZapasu",
+            Sub(frm, loId1, loId2)
+                Dim stKod As String = ""
+                Dim inTik As Integer = 0
+                Dim tmr As New Timer With {.Interval = 100}
+                AddHandler tmr.Tick, Sub()
+                                         Dim dlg = Application.OpenForms.OfType(Of frmRegiStat)().FirstOrDefault()
+                                         If dlg Is Nothing OrElse Not dlg.Visible Then Return
+                                         inTik += 1
+                                         If inTik > 1 Then
+                                             dlg.Close()
+                                             Return
+                                         End If
+                                         dlg.dgStaty.CurrentCell = dlg.dgStaty.Rows(2).Cells(0)
+                                         stKod = CStr(dlg.dgStaty.CurrentRow.Cells(0).Value)
+                                         ' A double click raises Click, then DoubleClick.
+                                         Dim txt = CType(dlg.Controls.Find("txtRegSta" & inSLOT, True)(0), TextBox)
+                                         For Each stMetoda In {"OnClick", "OnDoubleClick"}
+                                             GetType(Control).GetMethod(stMetoda, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(txt, {EventArgs.Empty})
+                                         Next
+                                     End Sub
+                tmr.Start()
+                Try
+                    frm.butRegStaPlus.PerformClick()
+                Finally
+                    tmr.Dispose()
+                End Try
+                Assert.NotEqual("", stKod)
+                Assert.Equal(stKod, frm.FceDejRegStaSEZA(CShort(inSLOT)))
+                ' The dialog was gone before the next tick.
+                Assert.Equal(1, inTik)
+            End Sub)
+    End Sub
+
     <Fact>
     Public Sub PopupMenuDeletesOddsOfMatchThenOfCompetition()
         SubSeznam(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikSLOW, "MenuSeznamZapasu",
