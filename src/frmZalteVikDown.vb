@@ -361,6 +361,8 @@ Public Class frmZalteVikDown
             ProgressBar1.Maximum = loCountLISTmatchVybrSLOW
 
             ProgressBar1.Value = 0
+            boStopGlobal = False
+            butStop.Enabled = True
             For Each rowZapasSLOW As ZalteVikSQLiDataSet.ListMatchRow In taListMATCHvyber
                 loVybZapasSLOW += 1
                 ProgressBar1.Value = Min(loVybZapasSLOW, loCountLISTmatchVybrSLOW)
@@ -398,6 +400,8 @@ Public Class frmZalteVikDown
                     Next lop
                 End If
             Next rowZapasSLOW '<-- vybrané zápasy
+            boStopGlobal = False
+            butStop.Enabled = False
             ProgressBar1.Value = 0
             labProbiha.Text = FceTextJA("Download") & " " & FceTextJA("kurzů") & " " & _
                               FceTextJA("ze serveru") & " www.ZalteVik.example ... " & _
@@ -569,6 +573,7 @@ test3:
             ' A time earlier than now but within the last 30 minutes is treated as now, and an
             ' older one means the same time tomorrow. At 14:10: 13:50 gives now, 13:00 gives
             ' tomorrow 13:00, and 15:00 gives today 15:00.
+            staCasOd = Format(shHH1, "00") & ":" & Format(shMM1, "00")
             If staCasOd < staCasAkt Then
                 Try
                     staDATumCAS = Format(Now, "dd.MM.yyyy") & " " & staCasOd
@@ -893,14 +898,14 @@ dat3:
                         wcTabSeZa.SUffic_PR(8, loDelWcTabZa) = staAwayNewName
                     End If
 
-                    ' These lists are overwritten, not appended, so after the loop they name only
-                    ' the last match read, and the cleanup works on that match alone.
-                    staSeznInSQL_zapNalezOK = "|" & staStEventID & "|" : staSeznNemSQL_zapNalez = "|" & CStr(loID_Aut_List_Match_DOWN) & "|"
                     ' A match with no id, outside the window or reached after a stop ends here,
                     ' and its odds lines are skipped.
                     If loID_Aut_List_Match_DOWN <= 0 Or boPRIS_ZAPasEND Or boStopGlobal Then
                         Continue For
                     Else
+                        ' These lists are overwritten, not appended, so after the loop they name only
+                        ' the last accepted match, and the cleanup works on that match alone.
+                        staSeznInSQL_zapNalezOK = "|" & staStEventID & "|" : staSeznNemSQL_zapNalez = "|" & CStr(loID_Aut_List_Match_DOWN) & "|"
                         ' Accepted matches are reported back to the caller as "eventID,idAut|".
                         stSEZN_stEventID_idAutBACK &= staStEventID & "," & CStr(loID_Aut_List_Match_DOWN) & "|"
                         If boPRIS_ZAPASY Then
@@ -1174,7 +1179,7 @@ dat3:
             'vymazání záznamů:
             'ListOdds:
             staSeznInSQL_zapNalezOK = Mid(staSeznInSQL_zapNalezOK, 2)
-            ' The first entry of the one-item list is the last match read. Its ListOdds rows
+            ' The first entry of the one-item list is the last match accepted. Its ListOdds rows
             ' returned by the fill query for that event and the current time are deleted when
             ' their bookmaker was not in this download.
             If staSeznInSQL_zapNalezOK <> "" Then
@@ -1202,8 +1207,8 @@ dat3:
 
             'OddsExch:
             staSeznNemSQL_zapNalez = Mid(staSeznNemSQL_zapNalez, 2)
-            ' The same cleanup for OddsExch, keyed by the last match's idAut; exchanges missing
-            ' from this download lose their stored rows.
+            ' The same cleanup for OddsExch, keyed by the last accepted match's idAut; exchanges
+            ' missing from this download lose their stored rows.
             If staSeznNemSQL_zapNalez <> "" Then
                 inPosPipe = InStr(staSeznNemSQL_zapNalez, "|")
                 If inPosPipe = 0 Then

@@ -87,6 +87,33 @@ Public Class OddsDownloadFixTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub DownloadKurzuProZapasKeepsOddsOfMatchListedAfterIt()
+        Dim hlidac = StartTests.Watchdog(180)
+        Dim enPuvodni = MyProject.Forms.frmZalteVikDown.enKurzyDowSlowTurboAkt
+        Try
+            MyProject.Forms.frmMDIparent.Show()
+            TestProgram.FceNovaTestDB()
+            MyProject.Forms.frmZalteVikDown.enKurzyDowSlowTurboAkt = frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikSLOW
+            FceZapasPremierLeague("E201", "Arsenal v Chelsea", 8)
+            FceZapasPremierLeague("E202", "Liverpool v Manchester City", 31)
+            SubMenu("MenuSeznamZapasu")
+            SubDialog(Sub() SubDownProZapas(1), Sub(f) f.butDownload.PerformClick())
+            Assert.Equal(1, FceKurzuPINA("E202"))
+
+            ' The odds file lists Liverpool v Manchester City after Arsenal v Chelsea; the odds of
+            ' the first match leave the stored odds of the later one.
+            ta_Ver.UpdateQuerySETstInfoProgram_ZapaWHEREidAutEQ("1234567890", 1)
+            SubDialog(Sub() SubDownProZapas(0), Sub(f) f.butDownload.PerformClick())
+            Assert.Equal(1, FceKurzuPINA("E201"))
+            Assert.Equal(1, FceKurzuPINA("E202"))
+        Finally
+            TestProgram.SubZavriOkna()
+            MyProject.Forms.frmZalteVikDown.enKurzyDowSlowTurboAkt = enPuvodni
+            hlidac.Cancel()
+        End Try
+    End Sub
+
     <Theory>
     <InlineData(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikSLOW)>
     <InlineData(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikTURBO)>

@@ -109,6 +109,29 @@ Public Class SureBetsTests
     End Sub
 
     <Fact>
+    Public Sub DownloadKurzuProPristiZapasyEndsOnStop()
+        SubTest(Sub()
+                    TestProgram.FceNovaTestDB()
+                    SubZdroj(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikSLOW)
+                    SubZapas("F101", Now.ToUniversalTime().AddHours(4.5))
+                    ' Stop is pressed as soon as the download reports its progress, before any match
+                    ' of the odds file is read.
+                    OddsDownloadFixTests.SubDialog(Sub() SubMenu("MenuJenDownSuBeProPristiZapasy"),
+                        Sub(frm)
+                            Dim hStop As EventHandler = Sub() frm.butStop.PerformClick()
+                            Dim daOd = Now.ToUniversalTime().AddHours(3) + tsTimeSpanGMTtoUserCZkla
+                            frm.txtDownZapasyOdHH.Text = daOd.ToString("HH")
+                            frm.txtDownZapasyOdMM.Text = daOd.ToString("mm")
+                            frm.cmbPristiZapasy.SelectedIndex = frm.cmbPristiZapasy.Items.Count - 1
+                            AddHandler frm.labProbiha.TextChanged, hStop
+                            frm.butDownload.PerformClick()
+                            RemoveHandler frm.labProbiha.TextChanged, hStop
+                        End Sub)
+                    Assert.Equal(0, FceTab("SELECT * FROM ListOdds").Rows.Count)
+                End Sub)
+    End Sub
+
+    <Fact>
     Public Sub DownloadJisteSazkyProSoutezFindsTheExchangeSureBet()
         SubTest(Sub()
                     TestProgram.FceNovaTestDB()
