@@ -150,6 +150,7 @@ Partial Public Class frmZalteVikDownSuBe
                     , "", stParVypoSloTUR, inDAVKA_Komb, 0, 0, 0, 0, daCasNow)
             Catch PomExc As Exception
                 If boVyvojProstr Then Stop
+                GoTo okOpakListMatchQFin
             End Try
 
 
@@ -158,10 +159,11 @@ Partial Public Class frmZalteVikDownSuBe
             Try
                 ' The largest auto id is taken as the id of the row just inserted. That holds only
                 ' while nothing else inserts into SureBetsA between the insert and this query. If
-                ' the query throws, lnID_AutMAXiC keeps 0.
+                ' the query throws, the B and C rows are not written.
                 lnID_AutMAXiC = CLng(taSureBetsA.ScalarQueryMAX_idAut())
             Catch PomExc As Exception
                 If boVyvojProstr Then Stop
+                GoTo okOpakListMatchQFin
             End Try
 
 
@@ -335,6 +337,7 @@ okOpakListMatchQFin:
                             daDatCasGMT = CDate(wcTabSeZaAkt(5, lnID_AutSeZa))
                         Catch PomExc As Exception
                             If boVyvojProstr Then Stop
+                            GoTo okDalsiZapasTURBO
                         End Try
                         stID_NabIDENT = wcTabSeZaAkt(0, lnID_AutSeZa)
 
@@ -425,6 +428,7 @@ okOpakListMatchQFin:
                                         , "", stParVypoSloTUR, inDAVKA_Komb, 0, 0, 0, 0, daCasNow)
                                 Catch PomExc As Exception
                                     If boVyvojProstr Then Stop
+                                    GoTo okDalsiZapasTURBO
                                 End Try
 
 
@@ -434,6 +438,7 @@ okOpakListMatchQFin:
                                     lnID_AutMAXiC = CLng(taSureBetsA.ScalarQueryMAX_idAut())
                                 Catch PomExc As Exception
                                     If boVyvojProstr Then Stop
+                                    GoTo okDalsiZapasTURBO
                                 End Try
 
 
@@ -455,6 +460,7 @@ okOpakListMatchQFin:
                         End If
 
 
+okDalsiZapasTURBO:
                         ' The per-match table is released after every match, including matches
                         ' skipped by the time window, because each pass creates a new one.
                         Try
