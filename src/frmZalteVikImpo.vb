@@ -293,7 +293,7 @@ Public Class frmZalteVikImpo
 
         ' The dialog starts in the folder of the current text. A cancelled dialog returns an empty
         ' result and keeps the old path, but import is disabled either way.
-        stNEWinDIR = FceOpenDialFile(System.IO.Path.GetDirectoryName(txtVstupIMPkurzu.Text), stTitleImpoKurzVolbaFile, enFileTyp.enFileIM_IMP)
+        stNEWinDIR = FceOpenDialFile(If(Trim(txtVstupIMPkurzu.Text) = "", "", System.IO.Path.GetDirectoryName(txtVstupIMPkurzu.Text)), stTitleImpoKurzVolbaFile, enFileTyp.enFileIM_IMP)
 
         If stNEWinDIR <> "" Then
             txtVstupIMPkurzu.Text = stNEWinDIR
@@ -317,7 +317,7 @@ Public Class frmZalteVikImpo
         Dim boOK As Boolean
 
         ' A wildcard means a search pattern, not a single file, so such a name fails at once.
-        If InStr(stSpecVstupIMP_KURZU, "?") <> 0 OrElse InStr(stSpecVstupIMP_KURZU, "*") <> 0 Then
+        If InStr(stSpecVstupIMP_KURZU, "?") <> 0 OrElse InStr(stSpecVstupIMP_KURZU, "*") <> 0 OrElse Trim(stSpecVstupIMP_KURZU) = "" Then
             boOK = False
         Else
             boOK = True
@@ -771,7 +771,7 @@ Public Class frmZalteVikImpo
         ' Zakladni smycka nacteni vet 
         loPosicImpoKurz = 1
 
-        Do While True
+        Do While loPosicImpoKurz > 0
 
             ' StringTo returns the text from the current position up to the next CRLF. The loop
             ' relies on it moving loPosicImpoKurz forward and stops once that position has dropped
@@ -1336,7 +1336,7 @@ Public Class frmZalteVikImpo
                         shIgnoSout = shIgnoSout + 1
                         stTextChyby = "{--- " & FceTextJA("Soutěž IGNOROVÁNA") & " ---}" & stChybyVety2
                     Else
-                        stTextChyby = "  " & stChybyVety2 & "{--- " & FceTextJA("Soutěž IGNOROVÁNA") & " ---}" & stChybyVety2
+                        stTextChyby = "  " & stChybyVety2 & "{--- " & FceTextJA("Soutěž IGNOROVÁNA") & " ---}"
                     End If
                 ElseIf boIGNOzapa Then
                     If stTypVety = "1" Then
@@ -1508,8 +1508,8 @@ Public Class frmZalteVikImpo
         txtVstupIMPkurzu.Text = stNewFileSpec
         txtVstupIM_kurzu.Text = stNewFileSpec
 
-        ' Checking a .IM_ again overwrites it in place. Checking a .IMP deletes the .IMP first and
-        ' then writes the .IM_.
+        ' Checking a .IM_ again overwrites it in place. Checking a .IMP writes the .IM_ first and
+        ' deletes the .IMP only after a successful write.
         If stNewFileSpec.ToUpper = stSPEC_IMPkurzu.ToUpper Then
             boDelOK = True
             boZapisOK = FceStrToFile(stNewFileSpec, stOBSAH_IMPkurzu)
@@ -1518,13 +1518,13 @@ Public Class frmZalteVikImpo
             End If
         Else
             boDelOK = True
-            Try
-                System.IO.File.Delete(stSPEC_IMPkurzu)
-            Catch ex As Exception
-                boDelOK = False
-            End Try
             boZapisOK = FceStrToFile(stNewFileSpec, stOBSAH_IMPkurzu)
             If boZapisOK Then
+                Try
+                    System.IO.File.Delete(stSPEC_IMPkurzu)
+                Catch ex As Exception
+                    boDelOK = False
+                End Try
                 stSPEC_IMPkurzu = stNewFileSpec
             End If
         End If
