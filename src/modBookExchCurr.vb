@@ -224,9 +224,9 @@ Module modBookExchCurr
                 inIndNnBookMax = inIndNnBookMax + 1
                 inIndNnBookMin = inIndNnBookMin + 1
                 inIndNnExchMax = inIndNnExchMax + 1
-                ' The argument is stored as passed, not as the trimmed four-letter code compared
-                ' above.
-                arNnExBoNazZkr(inIndNnExchMax) = st_EXCH
+                ' The trimmed four-letter code compared above is stored, without the leading
+                ' minus.
+                arNnExBoNazZkr(inIndNnExchMax) = st_Ucase4
 
                 ' The full name comes from the caller or wcTabBookExch when boBreak is set, and
                 ' otherwise from the database query.
@@ -944,13 +944,13 @@ Module modBookExchCurr
                     Case 5
                         stSaKOATPismena = "135"
                     Case 6
-                        stSaKOATPismena = "125"
+                        stSaKOATPismena = "145"
                     Case Else
 
                         ' On the second pass spaces are removed from the uppercased copy and a
-                        ' 26-letter tail is appended. This only lengthens it, so the length test
-                        ' below admits more patterns; the letters themselves are still read from
-                        ' stNAZ_SaKa.
+                        ' 26-letter tail is appended. This lengthens it, so the length test
+                        ' below admits more patterns; the letters are read from this copy
+                        ' as well.
                         If boJizPokusil = False Then
                             ' vyřadím z long SaKa mezery
                             stNAZ_SaKa_UCase = Replace(stNAZ_SaKa_UCase, " ", "") & "XYZABCDEFGHIJKLMNOPQRSTUVW"
@@ -981,12 +981,12 @@ Module modBookExchCurr
                     '  Případ gde uţ jsou zkratky 4 A ve stSEZNczStrcAktBO_4 Nepouţity
                 Else
                     ' Index 3 je v (<) pokusím se uhádnout
-                    stSaKOATPismena = "|" & UCase(Mid(stNAZ_SaKa, inIndexStr_stNAZ_SaKOAUp01, 1) & Mid(stNAZ_SaKa, inIndexStr_stNAZ_SaKOAUp02, 1) & Mid(stNAZ_SaKa, inIndexStr_stNAZ_SaKOAUp03, 1))
+                    stSaKOATPismena = "|" & UCase(Mid(stNAZ_SaKa_UCase, inIndexStr_stNAZ_SaKOAUp01, 1) & Mid(stNAZ_SaKa_UCase, inIndexStr_stNAZ_SaKOAUp02, 1) & Mid(stNAZ_SaKa_UCase, inIndexStr_stNAZ_SaKOAUp03, 1))
 
                     ' The fourth letter is searched from just after the third position to the end
                     ' of the name.
                     For inIndexStr_stNAZ_SaKOAUp04 = inIndexStr_stNAZ_SaKOAUp03 + 1 To inDelkaNAZ_SaKOAUpl
-                        stSazKanJakNazev = stSaKOATPismena & Mid(stNAZ_SaKa, inIndexStr_stNAZ_SaKOAUp04, 1).ToUpper & "|"
+                        stSazKanJakNazev = stSaKOATPismena & Mid(stNAZ_SaKa_UCase, inIndexStr_stNAZ_SaKOAUp04, 1).ToUpper & "|"
 
                         ' The comparison ignores case, and the surrounding pipes keep a candidate
                         ' from matching across two neighbouring codes.

@@ -240,6 +240,26 @@ Public Class SureBetsTests
     End Sub
 
     <Fact>
+    Public Sub OptiSavesBetOnUnlistedExchangeUnderItsCode()
+        SubTest(Sub()
+                    TestProgram.FceNovaTestDB()
+                    Dim stBook = modBookExchCurr.FceSazKanNazZkr5(modBookExchCurr.inBookDef)
+                    Dim frmS = MyProject.Forms.frmMDIsureBets
+                    Dim stObs = frmS.FceGenerujHlavickuVstupSouboruSURE("20", "12", "2030", "18", "00", -1, "Czech 1. Liga", "", "Liberec v Bohemians", 3)
+                    ' Bet A is on an exchange that is not in the list of exchanges.
+                    For Each stRad In {"0;38;2.6;-ZZZZ", "1;39;3.3;" & stBook, "2;40;3.4;" & stBook}
+                        Dim ar = stRad.Split(";"c)
+                        frmS.SubPripojBeznouVetuVstupSouboruSURE(stObs, CInt(ar(0)), "BAC~" & modKurzyRutiny.FceTypKurText(CShort(ar(1))) & "~" & ar(3), ar(2), "10", "EUR", "N", "EUR", "0", "", "")
+                    Next
+                    MyProject.Forms.frmMDIparent.FceFrmSureBets_1to3(False, False, stObs_VSTUKOKUtoSURE:=stObs)
+                    Application.DoEvents()
+                    Dim frm = MyProject.Forms.frmMDIparent.MdiChildren.First(Function(f) f.Name = "frmMDIsureBets-1")
+                    CType(frm.Controls.Find("butUlozJakoEVIS", True)(0), Button).PerformClick()
+                    Assert.Equal("-ZZZZ", CStr(FceTab("SELECT stSaKa5A FROM BetCombin").Rows(0)(0)))
+                End Sub)
+    End Sub
+
+    <Fact>
     Public Sub OptiEqualisesStakesAndSavesToRegister()
         SubTest(Sub()
                     TestProgram.FceNovaTestDB()
