@@ -619,6 +619,7 @@ Module modClipDownImpo
                             ' typKur 3 az 35
                             taOddsExch.DeleteQuery_idAutListMatchEQ_Exch4_LIKE_inTypKurNum_OdDo _
                                 (idAutBfa1Zap, stTypKurNumExch4, 3, 35)
+                            stSEZNexch4_TypKurNum_idAut_Pro1ZAPAS = FceVyradTypKurZoSezn(stSEZNexch4_TypKurNum_idAut_Pro1ZAPAS, stTypKurNumExch4, 3, 35)
                         Catch ex As Exception
                             If boVyvojProstr Then Stop
                         End Try
@@ -627,6 +628,7 @@ Module modClipDownImpo
                             ' typKur 36 az 43
                             taOddsExch.DeleteQuery_idAutListMatchEQ_Exch4_LIKE_inTypKurNum_OdDo _
                                 (idAutBfa1Zap, stTypKurNumExch4, 36, 43)
+                            stSEZNexch4_TypKurNum_idAut_Pro1ZAPAS = FceVyradTypKurZoSezn(stSEZNexch4_TypKurNum_idAut_Pro1ZAPAS, stTypKurNumExch4, 36, 43)
 
                         Catch ex As Exception
                             If boVyvojProstr Then Stop
@@ -636,6 +638,7 @@ Module modClipDownImpo
                             ' typKur 116 az 177
                             taOddsExch.DeleteQuery_idAutListMatchEQ_Exch4_LIKE_inTypKurNum_OdDo _
                                 (idAutBfa1Zap, stTypKurNumExch4, 116, 177)
+                            stSEZNexch4_TypKurNum_idAut_Pro1ZAPAS = FceVyradTypKurZoSezn(stSEZNexch4_TypKurNum_idAut_Pro1ZAPAS, stTypKurNumExch4, 116, 177)
                         Catch ex As Exception
                             If boVyvojProstr Then Stop
                         End Try
@@ -644,6 +647,7 @@ Module modClipDownImpo
                             ' typKur 44 az 115
                             taOddsExch.DeleteQuery_idAutListMatchEQ_Exch4_LIKE_inTypKurNum_OdDo _
                                 (idAutBfa1Zap, stTypKurNumExch4, 44, 115)
+                            stSEZNexch4_TypKurNum_idAut_Pro1ZAPAS = FceVyradTypKurZoSezn(stSEZNexch4_TypKurNum_idAut_Pro1ZAPAS, stTypKurNumExch4, 44, 115)
 
                         Catch ex As Exception
                             If boVyvojProstr Then Stop
@@ -653,6 +657,7 @@ Module modClipDownImpo
                             ' typKur 178 az 262
                             taOddsExch.DeleteQuery_idAutListMatchEQ_Exch4_LIKE_inTypKurNum_OdDo _
                                 (idAutBfa1Zap, stTypKurNumExch4, 178, 262)
+                            stSEZNexch4_TypKurNum_idAut_Pro1ZAPAS = FceVyradTypKurZoSezn(stSEZNexch4_TypKurNum_idAut_Pro1ZAPAS, stTypKurNumExch4, 178, 262)
                         Catch ex As Exception
                             If boVyvojProstr Then Stop
                         End Try
@@ -803,6 +808,24 @@ Module modClipDownImpo
             End If
         Loop
     End Sub
+
+    Private Function FceVyradTypKurZoSezn(ByVal stSezn As String, ByVal stExch4 As String, ByVal shOd As Short, ByVal shDo As Short) As String
+        Dim shTyp As Short
+        Dim inPoz As Integer
+        Dim inKon As Integer
+        Dim stHlad As String
+        For shTyp = shOd To shDo
+            stHlad = "|" & stExch4 & ";" & CStr(shTyp) & ","
+            inPoz = InStr(stSezn, stHlad, CompareMethod.Text)
+            Do While inPoz > 0
+                inKon = InStr(inPoz + stHlad.Length, stSezn, "|")
+                If inKon = 0 Then Exit Do
+                stSezn = Mid(stSezn, 1, inPoz) & Mid(stSezn, inKon + 1)
+                inPoz = InStr(stSezn, stHlad, CompareMethod.Text)
+            Loop
+        Next
+        Return stSezn
+    End Function
 
     ''' <summary>
     ''' Members take the values 0 to 4 in declaration order, so inserting or reordering members
