@@ -210,9 +210,10 @@ FCEback:
     End Function
     ''' <summary>
     ''' Downloads a page as text into stRET and returns the same code it stores in byERR_Back: 0
-    ''' means success, 7 means the download failed, and 5 means the unzip copy or the text read
-    ''' failed. An empty stAcceptEncoding selects a direct DownloadString with no temporary files.
-    ''' Any other value sends that header and routes the bytes through FceGZIPdekomp.
+    ''' means success, 7 means the download failed, and 5 means the unzip (copy or decompression)
+    ''' or the text read failed. An empty stAcceptEncoding selects a direct DownloadString with no
+    ''' temporary files. Any other value sends that header and routes the bytes through
+    ''' FceGZIPdekomp.
     ''' </summary>
     Function FceDownLoadObecX(ByVal stHTTP_Addr As String, ByRef stRET As String, ByRef byERR_Back As Byte, ByVal stAcceptEncoding As String) As Byte
         Dim WebClientObj As Net.WebClient = New Net.WebClient()
@@ -247,7 +248,11 @@ FCEback:
         If byERR_Back = 0 Then
             ' FceGZIPdekomp decompresses or copies the raw file into the second temp file. Its
             ' code replaces the download code, so a copy failure reports 5 instead of 7.
-            byERR_Back = FceGZIPdekomp(stTEMP_ZIP, stTEMP_UnZIP)
+            Try
+                byERR_Back = FceGZIPdekomp(stTEMP_ZIP, stTEMP_UnZIP)
+            Catch ex As Exception
+                byERR_Back = 5
+            End Try
             If byERR_Back = 0 Then
                 ' stRET was cleared above, so after any failure the caller receives an empty
                 ' string.
@@ -274,8 +279,9 @@ FCEback:
 
     ''' <summary>
     ''' Saves the resource at stHTTP_Addr to stSPEC_FILE and returns 0 on success, 1 when the
-    ''' download fails, or 5 when the unzip copy fails. With a non-empty stAcceptEncoding the
-    ''' response is first stored in a temp file, then decompressed or copied into the target.
+    ''' download fails, or 5 when the unzip (copy or decompression) fails. With a non-empty
+    ''' stAcceptEncoding the response is first stored in a temp file, then decompressed or copied
+    ''' into the target.
     ''' </summary>
     Function FceDownLoadFileObec(ByVal stHTTP_Addr As String, ByRef stSPEC_FILE As String, ByVal stAcceptEncoding As String) As Byte
         Dim WebClientObj As Net.WebClient = New Net.WebClient()
@@ -303,7 +309,13 @@ FCEback:
             End Try
 
             '   Unzip 
-            If byRet = 0 Then byRet = FceGZIPdekomp(stTEMP_ZIP, stSPEC_FILE)
+            If byRet = 0 Then
+                Try
+                    byRet = FceGZIPdekomp(stTEMP_ZIP, stSPEC_FILE)
+                Catch ex As Exception
+                    byRet = 5
+                End Try
+            End If
             ' On any failure the target is removed, so a partly written or stale file is not left
             ' for the caller to open.
             If byRet > 0 Then
@@ -489,7 +501,7 @@ FCEback:
                 Try
                     stPATH_FileNameExt = .FileName          'vrací n.s.: MSS-21.1X2
                     Dim byTES() As Byte = System.IO.File.ReadAllBytes(stPATH_FileNameExt)
-                    stFileStr = byTES.ToString
+                    stFileStr = System.Text.Encoding.Default.GetString(byTES)
                     Return True
                 Catch
                     stPATH_FileNameExt = ""
@@ -917,7 +929,7 @@ FCEback:
                 chZnak = Mid(stVAR, shX, 1)
                 If chZnak < "0" Or chZnak > "9" Then
                     boBACK = False
-                    stVAR = Mid(stVAR, 1, shX - 1) & Mid(stVAR, shX + 1, 99)
+                    stVAR = Mid(stVAR, 1, shX - 1) & Mid(stVAR, shX + 1)
                 End If
             Next
             If boBACK = False Then MsgBox(FceTextJA("Nenumerická hodnota") & " !!!", MsgBoxStyle.Critical, stTITLE)
