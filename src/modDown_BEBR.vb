@@ -427,8 +427,9 @@ Module modDown_BEBR
                   stHANDvalue = stHANDvalue_Predch
                   Continue While
 
-               ' An H4 replaces the applied group and handicap with its own, even when its text
-               ' matches no keyword. enTYPkur_Aktualni and stNADPIS from the H3 are kept.
+               ' An H4 replaces the applied handicap with its own, and the applied group too
+               ' unless its text matches no keyword. enTYPkur_Aktualni and stNADPIS from the H3
+               ' are kept.
                Case 2      'nalezeno <H4>
                   loI = 0
                   stKurHLAVNIH_H4 = ""
@@ -444,7 +445,7 @@ Module modDown_BEBR
                   ' branches skip the prices under it.
                   stHANDvalue_H4 = StringBetween12(loPozic, stKurHLAVNIH_H4, """PARAM"">", "</SPAN>")
 
-                  enTYPkur_Pouzity = enTYPkur_Predch
+                  If enTYPkur_Predch = enSkupTypKur.enSTK_Neznama Then enTYPkur_Pouzity = enTYPkur_Aktualni Else enTYPkur_Pouzity = enTYPkur_Predch
                   stHANDvalue = stHANDvalue_H4
                   Continue While
 
