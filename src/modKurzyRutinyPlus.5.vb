@@ -33,7 +33,7 @@ Partial Module modKurzyRutinyPlus
                     loSumaPrio += FceEnTkToPrio(Math.Min(enTKsVsp, Math.Min(enTKsMax, arEnTksav(inIDX))))
                     inPOCnal += 1 : End If : inIDX += 1 : Loop : End If
         If inPOCnal < snPOCpom Then Exit Sub
-        If (inPOC > 2) And (loSumaPrio > 3) Then loSumaPrio += 200 * (inPOC - 2)
+        If (snPOCpom > 2) And (loSumaPrio > 3) Then loSumaPrio += 200 * (snPOCpom - 2)
         Dim stKey As String = "|" & Format(CInt(enTKsum1), "000") & "_" & FceNatrid(stSeznTIP) & "|"
         If InStr(stSeznKombBaseVaBe, stKey, vbTextCompare) > 0 Then Exit Sub 'vynechavame identicke rady
         stSeznKombBaseVaBe = stSeznKombBaseVaBe & Mid(stKey, 2)

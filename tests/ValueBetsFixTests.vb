@@ -63,6 +63,19 @@ Public Class ValueBetsFixTests
     End Sub
 
     <Fact>
+    Public Sub VyhodneSazkyObecneTwoBetCombinationsComeBeforeThreeBetOnes()
+        SubUloha(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikSLOW,
+            Sub()
+                SubMenu("MenuVyhodneSazkyObecne")
+                Dim frm = MyProject.Forms.frmMDIparent.MdiChildren.OfType(Of frmMDIvaluBets)().Single()
+                frm.cmbZaklTypKurzu.SelectedIndex = frm.cmbZaklTypKurzu.Items.Cast(Of Object)().ToList().FindIndex(Function(o) Trim(CStr(o)) = "han0:1 &X2")
+                GetType(frmMDIvaluBets).GetMethod("cmbZaklTypKurzu_DropDownClosed", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, {frm, EventArgs.Empty})
+                ' Combination 0 is the two bets han0:1 &X and asi0:1 _2; the three-bet ones follow.
+                Assert.Equal({"han0:1 &X", "asi0:1 _2", ""}, {frm.labTyKu0a1.Text, frm.labTyKu0b1.Text, frm.labTyKu0c1.Text})
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub VyhodneSazkyObecneCommissionOfLegGivesNetPriceAndNetOddsToOpti()
         SubUloha(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikSLOW,
             Sub()
