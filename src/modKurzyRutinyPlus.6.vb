@@ -670,7 +670,7 @@ Partial Module modKurzyRutinyPlus
 
                 SubRadSuBe("", ENtk.enKonH0b_1, ENtk.enKonH010, ENtk.enKonH012)
                 SubRadVaBe(2, ENtk.enKon1)
-                SubRadVaBe(-2, ENtk.enKonH0202)
+                SubRadVaBe(-2, ENtk.enKonH022)
                 SubRadVaBe(2, ENtk.enKonH01_1)
 
                 ' This row ends in plain enKon02 instead of enKonH012. Compared with the row
@@ -1162,7 +1162,6 @@ Partial Module modKurzyRutinyPlus
                 SubRadVaBe(2, ENtk.enKon1)
                 SubRadVaBe(-2, ENtk.enKonH022)
                 SubRadVaBe(-2, ENtk.enKonH01_2)
-                SubRadVaBe(2, ENtk.enKonH10_1)
 
                 SubRadSuBe("2", ENtk.enKonHr0_1, ENtk.enKonH100, ENtk.enKonH102)
                 SubRadVaBe(2, ENtk.enKonH201)
@@ -2067,7 +2066,7 @@ Partial Module modKurzyRutinyPlus
                 SubRadVaBe(3, ENtk.enKonH011)
                 SubRadVaBe(-3, ENtk.enKonH042)
                 SubRadVaBe(-3, ENtk.enKonH03_2)
-                SubRadVaBe(3, ENtk.enKonH20_1)
+                SubRadVaBe(3, ENtk.enKonH02_1)
 
                 SubRadSuBe("23", ENtk.enKonH20_1, ENtk.enKonH200, ENtk.enKonH300, ENtk.enKonHu0_2)
                 SubRadVaBe(2, ENtk.enKonH301)
