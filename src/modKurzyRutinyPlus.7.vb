@@ -160,13 +160,15 @@ Partial Module modKurzyRutinyPlus
                         ' then 44–115, giving the same group order as the fixed lists.
                         SubZpracRadPomVaBe(0, 43, stTypKur3_OLD, stTypKu, cmbZAKL_TypKurzu)
                     Next
+                    stTypKur3_OLD = ""
                     For lgRad = 0 To .CountSR() - 1
                         stTypKu = Mid(.Sa(0, lgRad), 1, 3)
-                        ' stTypKur3_OLD is passed by reference across all passes, so at the start
-                        ' of this pass it still holds the last row's code from the previous pass.
+                        ' stTypKur3_OLD is passed by reference and is cleared before each pass,
+                        ' so the first row of this pass is always handled.
                         SubZpracRadPomVaBe(116, 177, stTypKur3_OLD, stTypKu, cmbZAKL_TypKurzu)
                     Next
                     ' object 1 - 4 hodiny
+                    stTypKur3_OLD = ""
                     For lgRad = 0 To .CountSR() - 1
                         stTypKu = Mid(.Sa(0, lgRad), 1, 3)
                         SubZpracRadPomVaBe(44, 115, stTypKur3_OLD, stTypKu, cmbZAKL_TypKurzu)
