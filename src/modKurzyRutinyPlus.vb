@@ -301,6 +301,7 @@ Partial Module modKurzyRutinyPlus
             arKurBookmaMAXprvNEujetyByInd(shRad) = 0
             For byBook = 0 To 9
                 arKurBookma(shRad, byBook) = 0
+                arKurBookmaSgCis(shRad, byBook) = 0
                 arKurBookmaStBook4(shRad, byBook) = ""
                 arKurBookmaShInBook(shRad, byBook) = -999                                  'aby bylo jasne ze tam neco neni
             Next byBook
