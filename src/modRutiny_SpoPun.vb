@@ -115,6 +115,7 @@ Module modRutiny_SpoPun
                 stSEZ_WO_AO_SHO_NADA = ""
                 stActXmlNodeName = ""
 
+                Try
                 Do While boRdr_OK 'Budu prohledavat strukturu ve smycce
 
                     Select Case xmlRdr.NodeType
@@ -329,6 +330,7 @@ Module modRutiny_SpoPun
 
                         Case System.Xml.XmlNodeType.Text
                             boRdr_OK = xmlRdr.Read()
+                            Continue Do
 
                         Case System.Xml.XmlNodeType.EndElement     ' XmlNodeType.EndElement 
                             Select Case UCase(xmlRdr.Name())
@@ -352,7 +354,12 @@ Module modRutiny_SpoPun
 
                 Loop
 
+                Catch excp As Exception
+                    If boVyvojProstr Then Stop
+                    byERR_BACK = byERR_BACK Or 8 : byRetERR_ZPRAC = byRetERR_ZPRAC Or 8
+                Finally
                 xmlRdr.Close()
+                End Try
 
             End If 'Pokud neni Chyba, tak downloaduj: 
         End If
@@ -864,7 +871,7 @@ Module modRutiny_SpoPun
                         enToKON = ENtk.enKon0
 
                     Else
-                        shNahNum = CShort(InStr(1, stSELECTION, "BY", vbTextCompare))
+                        shNahNum = CShort(InStrRev(stSELECTION, " BY ", -1, vbTextCompare))
                         If shNahNum = 0 Then
                             If boVyvojProstr Then Stop
 
