@@ -436,11 +436,11 @@ Module modSearchCom
                 For i = 0 To iUBoundPole
                     arrRADKY(i) = Replace(arrRADKY(i), Chr(10), "")
                     arrMeziRadky = (Trim(arrRADKY(i))).Replace("\;", stNul4).Split(";")
+                    If UBound(arrMeziRadky) < 1 Then Continue For
                     ' A field is read only when one more piece follows it, so rows are expected to
                     ' end with ";". Example: "AB;Name;X;" gives four pieces, iUBoundSOUPR is 2 and
                     ' X becomes the group; "AB;Name;X" gives 1 and the group stays empty. A row
-                    ' with no ";" makes UBound - 1 negative, which a Byte cannot hold, and the
-                    ' exception is not caught here.
+                    ' with no ";", such as a blank line, is skipped.
                     iUBoundSOUPR = UBound(arrMeziRadky) - 1
                     stZkr4 = Trim(arrMeziRadky(0))
                     stPrefix = Trim(arrMeziRadky(1))
@@ -920,7 +920,7 @@ Module modSearchCom
         ' Reads the requested sport's match list with byPosunListMatch. The decoded text, minus
         ' its trailer, is returned without parsing.
         boRES = FceFileToBinStr("http://lists.example/LM/ListMatches" & IIf(boHOC, "Hoc", "Foo") & ".BIN", stObsahTxt, byPOSUN, boERR_DownLoad)
-        boERR_DownLoad_BACK = boRES
+        boERR_DownLoad_BACK = boERR_DownLoad
         ' Text shorter than 16 characters is returned whole, with an empty trailer.
         If stObsahTxt.Length < 16 Then
             stListMatchDATCASback = ""
@@ -1162,11 +1162,17 @@ lbl_konec:
                     ' The POP text after the key reads: name, "\", two priority characters, the
                     ' women code, and optionally "|" with a sum code. Example: "Bb\c3M|K1" gives
                     ' name "Bb", priority "c3", women code "M" and sum code "K1".
-                    stKod_CSNprio_BACK = Mid(stResPop_BACK, iPozdel + 1, 2)
-                    stKod_WOM3_BACK = Mid(stResPop_BACK, iPozdel + 3)
-                    stResPop_BACK = Mid(stResPop_BACK, 1, iPozdel - 1)
-                    iPozdel = InStr(stKod_WOM3_BACK, "|")
-                    If iPozdel > 0 Then stKodDOW_Sum_BACK = Trim(Mid(stKod_WOM3_BACK, iPozdel + 1)) : stKod_WOM3_BACK = Trim(Mid(stKod_WOM3_BACK, 1, iPozdel - 1))
+                    If iPozdel = 0 Then
+                        stKod_CSNprio_BACK = "4"
+                        stKod_WOM3_BACK = "M"
+                        stResPop_BACK = "???"
+                    Else
+                        stKod_CSNprio_BACK = Mid(stResPop_BACK, iPozdel + 1, 2)
+                        stKod_WOM3_BACK = Mid(stResPop_BACK, iPozdel + 3)
+                        stResPop_BACK = Mid(stResPop_BACK, 1, iPozdel - 1)
+                        iPozdel = InStr(stKod_WOM3_BACK, "|")
+                        If iPozdel > 0 Then stKodDOW_Sum_BACK = Trim(Mid(stKod_WOM3_BACK, iPozdel + 1)) : stKod_WOM3_BACK = Trim(Mid(stKod_WOM3_BACK, 1, iPozdel - 1))
+                    End If
                     '_____________________________________________________________________________________________________________________
                     If boVyvojProstr And (iPOS = 0) Then Stop
                     stResZkr35_BACK = stU_Stat3 + "," + stU_Sout5
@@ -1194,11 +1200,17 @@ lbl_konec:
                                 stResPop_BACK = StringBetween12(iPOS, stHLEDleaguesPOP_akt, "#" & stZkrSOU5 + "\", "#", False)
                                 iPozdel = InStr(stResPop_BACK, "\")
                                 If boVyvojProstr And (iPozdel = 0) Then Stop
-                                stKod_CSNprio_BACK = Mid(stResPop_BACK, iPozdel + 1, 2)
-                                stKod_WOM3_BACK = Mid(stResPop_BACK, iPozdel + 3)
-                                stResPop_BACK = Mid(stResPop_BACK, 1, iPozdel - 1)
-                                iPozdel = InStr(stKod_WOM3_BACK, "|")
-                                If iPozdel > 0 Then stKodDOW_Sum_BACK = Trim(Mid(stKod_WOM3_BACK, iPozdel + 1)) : stKod_WOM3_BACK = Trim(Mid(stKod_WOM3_BACK, 1, iPozdel - 1))
+                                If iPozdel = 0 Then
+                                    stKod_CSNprio_BACK = "4"
+                                    stKod_WOM3_BACK = "M"
+                                    stResPop_BACK = "???"
+                                Else
+                                    stKod_CSNprio_BACK = Mid(stResPop_BACK, iPozdel + 1, 2)
+                                    stKod_WOM3_BACK = Mid(stResPop_BACK, iPozdel + 3)
+                                    stResPop_BACK = Mid(stResPop_BACK, 1, iPozdel - 1)
+                                    iPozdel = InStr(stKod_WOM3_BACK, "|")
+                                    If iPozdel > 0 Then stKodDOW_Sum_BACK = Trim(Mid(stKod_WOM3_BACK, iPozdel + 1)) : stKod_WOM3_BACK = Trim(Mid(stKod_WOM3_BACK, 1, iPozdel - 1))
+                                End If
                                 If boVyvojProstr And (iPOS = 0) Then Stop
                                 stResZkr35_BACK = stZkrSOU5
                                 FceSpoStaSouLeagToStaSouZkr35 = True
@@ -1962,6 +1974,7 @@ lbl_VYSLEDEK:
         stRES = ""
         Dim stWOM_Kod As String
         Dim stSTA_PREFER As String
+        Dim boCUPstat As Boolean = False
 
         ' An empty women code means "M". The key "#STA,SOU\" is searched in the full POP string of
         ' the requested sport, not in the _akt copies.
@@ -2009,7 +2022,8 @@ lbl_VYSLEDEK:
             If Mid(stALIAS_sou5, 1, 3) = "FRI" Then
                 ' When nothing was found, the search is widened. Friendly codes retry as FRICL and
                 ' then under WOR. The cup branch, chosen by the original competition code,
-                ' switches the alias to a state-specific cup code for ENG or EUR, or to plain CUP.
+                ' switches the alias to a state-specific cup code for ENG or EUR (once per state),
+                ' then to plain CUP, before the state moves on to EUR and then WOR.
                 ' CH and OG codes shrink to two characters and then move to WOR.
                 If stALIAS_sou5 <> "FRICL" Then
                     stALIAS_sou5 = "FRICL"
@@ -2018,17 +2032,17 @@ lbl_VYSLEDEK:
                     stSTA_PREFER = "WOR"
                 End If
             ElseIf Mid(stSOU5, 1, 3) = "CUP" Then
-                If (stSTA_PREFER = "ENG") And Not (stALIAS_sou5 = "CUPFA") Then
-                    stALIAS_sou5 = "CUPFA"
-                ElseIf (stSTA_PREFER = "EUR") And Not (stALIAS_sou5 = "CUPCH") Then
-                    stALIAS_sou5 = "CUPCH"
-                ElseIf stSTA_PREFER <> "CUP" Then
+                If (stSTA_PREFER = "ENG") And Not (stALIAS_sou5 = "CUPFA") And Not boCUPstat Then
+                    stALIAS_sou5 = "CUPFA" : boCUPstat = True
+                ElseIf (stSTA_PREFER = "EUR") And Not (stALIAS_sou5 = "CUPCH") And Not boCUPstat Then
+                    stALIAS_sou5 = "CUPCH" : boCUPstat = True
+                ElseIf stALIAS_sou5 <> "CUP" Then
                     stALIAS_sou5 = "CUP"
                 ElseIf Not (stSTA_PREFER = "WOR") And Not (stSTA_PREFER = "EUR") Then
-                    stSTA_PREFER = "EUR"
+                    stSTA_PREFER = "EUR" : boCUPstat = False
                 Else
                     If stSTA_PREFER = "WOR" Then Exit Do
-                    stSTA_PREFER = "WOR"
+                    stSTA_PREFER = "WOR" : boCUPstat = False
                 End If
             ElseIf Mid(stALIAS_sou5, 1, 2) = "CH" Or Mid(stALIAS_sou5, 1, 2) = "OG" Then
                 If stALIAS_sou5.Length <> 2 Then
@@ -2202,7 +2216,7 @@ lbl_VYSLEDEK:
                     Case "ASI"
                         stREG_STAT = stREG_STAT + ", " + FceText("Mistrovství Asie", "Asian Championship", "Asienmeisterschaft")
                 End Select
-                If Mid(stREG3_STA, 3, 1) = "W" Then
+                If Mid(stSoutez_x2, 3, 1) = "W" Then
                     stREG_STAT = stREG_STAT + " " + FceText("- Ženy", "- Women", "- Frauen")
                 End If
             ElseIf Mid(stSoutez_x2, 1, 3) = "FRI" Then
@@ -2358,6 +2372,7 @@ lbl_VYSLEDEK:
                         End If
                     End If
 
+                    stText_KOD_dow = ""
                     iPosC = InStrRev(stRESstring, "|")
                     If iPosC > 0 Then
                         stText_KOD_dow = Trim(Mid(stRESstring, iPosC + 1))

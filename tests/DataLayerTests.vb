@@ -95,4 +95,30 @@ Public Class DataLayerTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The bookmaker/exchange name list as the start reads it (Names_BookExch.TXT), here with a blank line
+    ''' after its first row: it is read whole, as without the blank line.
+    ''' </summary>
+    <Fact>
+    Public Sub BookExchNameListWithBlankLineIsReadWhole()
+        Dim hlidac = StartTests.Watchdog(120)
+        MyProject.Forms.frmMDIparent.Show()
+        Dim stPuvodni = stSpecNames_BookExch
+        Dim stSoub = Path.Combine(Path.GetTempPath(), "Names_BookExch_" & Guid.NewGuid().ToString("N") & ".TXT")
+        Dim stDatCas As String = "", stZkr4 As String = ""
+        Try
+            Dim stObsah = File.ReadAllText(stPuvodni)
+            File.WriteAllText(stSoub, stObsah.Insert(stObsah.IndexOf(vbCrLf) + 2, vbCrLf))
+            stSpecNames_BookExch = stSoub
+            Assert.True(FceInitCtiNames_BookExch(stDatCas, stZkr4))
+            Assert.Equal(stHLEDseznZkr4_BookExch, stZkr4)
+            Assert.Equal(stHLEDbookExchDATCAS, stDatCas)
+        Finally
+            stSpecNames_BookExch = stPuvodni
+            FceInitCtiNames_BookExch(stDatCas, stZkr4)
+            File.Delete(stSoub)
+            hlidac.Cancel()
+        End Try
+    End Sub
+
 End Class

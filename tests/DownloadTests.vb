@@ -63,4 +63,33 @@ Public Class DownloadTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' A women's world championship in the stand-in's index is labelled as a women's one in the download
+    ''' window's competition list.
+    ''' </summary>
+    <Fact>
+    Public Sub CompetitionListLabelsWomensChampionship()
+        Dim hlidac = StartTests.Watchdog(120)
+        ' the stand-in of tests/run serves stubs/bin/Debug/data; its index gets the championship for this test
+        Dim stIndex = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "stubs", "bin", "Debug", "data", "lists.example", "LM", "__IndexDown.TXT")
+        Dim stPuvodni = File.ReadAllText(stIndex)
+        Try
+            File.WriteAllText(stIndex, stPuvodni & "FOO|WOR|CHW  |W|~|{H+72}|~|FOO/WOR_CHW.TXT|~|Women's World Cup|1" & vbCrLf)
+            MyProject.Forms.frmMDIparent.Show()
+            Dim frm As New frmZalteVikDown
+            frm.stBOD_Spo3Sta3Sou5Wom3 = "FOO|WOR|CHW  |W"
+            frm.loBOD_idAut = -1
+            frm.stBOD_Event_ID = ""
+            frm.enBOD_RezimZapSout = frmZalteVikDown.enBOD_RezimZapSoutTyp.enBOD_DownZapasySouteze
+            frm.Show()
+            Application.DoEvents()
+            Dim stPopis = CStr(frm.cmbPopisSouteze.SelectedItem)
+            frm.Close()
+            Assert.EndsWith(", " & FceText("Mistrovství světa", "Worldchampionship", "Weltmeisterschaft") & " " & FceText("- Ženy", "- Women", "- Frauen"), stPopis)
+        Finally
+            File.WriteAllText(stIndex, stPuvodni)
+            hlidac.Cancel()
+        End Try
+    End Sub
+
 End Class
