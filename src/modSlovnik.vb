@@ -1121,7 +1121,7 @@ Module modSlovnik
             ' yellow-card entry below follows the same pattern in all three key columns.
             .Sl_bySlovA_Val(bySlovnikSlo4stKliceEN, loBase) = "red card, card red"
             .Sl_bySlovA_Val(bySlovnikSlo5stDE, loBase) = "rote Karte"
-            .Sl_bySlovA_Val(bySlovnikSlo6stKliceDE, loBase) = "rote Karte, rote Karte rote"
+            .Sl_bySlovA_Val(bySlovnikSlo6stKliceDE, loBase) = "rote Karte, Karte rote"
             .Sl_bySlovA_Val(bySlovnikSlo7stCZ, loBase) = "červená karta"
             .Sl_bySlovA_Val(bySlovnikSlo8stKliceCZ, loBase) = "červená karta, karta červená"
 
