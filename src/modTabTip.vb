@@ -816,9 +816,9 @@ Module modTabTip
         End If
 
         'zpracovani banko-banko
-        If inIND_03 = 1 Then
-            ' When row 1 wins, row 0 is checked as an asian row against it; rows are only ever
-            ' paired with their direct neighbours.
+        If inIND_03 >= 1 Then
+            ' When any row after the first wins, the row before it is checked as an asian row
+            ' against it; rows are only ever paired with their direct neighbours.
             byBackAsi = FceBackAsi(inIND_03 - 1, inIND_03)
             ' Code 3 adds half the neighbour's stake at its column-10 odds, and every non-zero
             ' code then adds the refunded part: all of the stake for code 2 and half of it for
@@ -1002,8 +1002,8 @@ Module modTabTip
                             Else
                                 arTabTipVsazEurSkut(inTipVyhratJEN_VKLAD_03 - 1) = arTabTipVsazEurSkut(inTipVyhratJEN_VKLAD_03 - 1) + reCeleckPom
                             End If
-                            reVsazEurSkutNoviMENS = reVsazEurSkutNoviMENS - arTabTipVsazEurSkut(inTipVyhratJEN_VKLAD_03)
                         End If
+                        reVsazEurSkutNoviMENS = reVsazEurSkutNoviMENS - arTabTipVsazEurSkut(inTipVyhratJEN_VKLAD_03)
 
                         reCo = (reVsaz_SUM - arTabTipVsazEurSkut(inTipVyhratJEN_VKLAD_03)) / reVsazEurSkutNoviMENS
                         FceSingleTryParseOK(wcTabTip(11, inTipVyhratJEN_VKLAD_03), reKurzBANnhru, 0)

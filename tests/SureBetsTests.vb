@@ -292,6 +292,27 @@ Public Class SureBetsTests
                 End Sub)
     End Sub
 
+    <Fact>
+    Public Sub OptiDrawWinRefundsDrawNoBetOfRowBefore()
+        SubTest(Sub()
+                    TestProgram.FceNovaTestDB()
+                    Dim stBook = modBookExchCurr.FceSazKanNazZkr5(modBookExchCurr.inBookDef)
+                    Dim frmS = MyProject.Forms.frmMDIsureBets
+                    Dim stObs = frmS.FceGenerujHlavickuVstupSouboruSURE("20", "12", "2030", "18", "00", -1, "Czech 1. Liga", "", "Liberec v Bohemians", 3)
+                    ' Bet B is the away side with the draw refunded (asi0:0 _2), bet C the draw.
+                    For Each stRad In {"0;38;2.6", "1;117;1.8", "2;39;3.3"}
+                        Dim ar = stRad.Split(";"c)
+                        frmS.SubPripojBeznouVetuVstupSouboruSURE(stObs, CInt(ar(0)), "BAC~" & modKurzyRutiny.FceTypKurText(CShort(ar(1))) & "~" & stBook, ar(2), "10", "EUR", "N", "EUR", "0", "", "")
+                    Next
+                    MyProject.Forms.frmMDIparent.FceFrmSureBets_1to3(False, False, stObs_VSTUKOKUtoSURE:=stObs)
+                    Application.DoEvents()
+                    Dim frm = MyProject.Forms.frmMDIparent.MdiChildren.First(Function(f) f.Name = "frmMDIsureBets-1")
+                    Dim fce = Function(st As String) CDbl(frm.Controls.Find(st, True)(0).Text)
+                    ' A draw pays C's stake at 3.3 and gives back B's whole stake.
+                    Assert.Equal(fce("txtVsazMe2") * 3.3 + fce("txtVsazMe1"), fce("txtVyhrEur2"), 1)
+                End Sub)
+    End Sub
+
     ''' <summary>Two OPTI windows opened one after the other: each lies wholly inside the main window's work area,
     ''' and the second stands higher than the first (cascaded, not on top of it).</summary>
     <Fact>
