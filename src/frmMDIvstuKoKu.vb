@@ -1456,15 +1456,17 @@ Handles optSkupKurGol.CheckedChanged
                                           , Now)
     Catch ex As Exception
       If boVyvojProstr Then Stop
+      Exit Sub
     End Try
 
     Dim loIdAutSureBetsA As Long
     Try
-      ' The highest idAut is taken as the header just inserted. If the query throws, the variable
-      ' keeps its default 0.
+      ' The highest idAut is taken as the header just inserted. If the query throws, no B, C or D
+      ' rows are written.
       loIdAutSureBetsA = CLng(modDatabase.taSureBetsA.ScalarQueryMAX_idAut())
     Catch ex As Exception
       If boVyvojProstr Then Stop
+      Exit Sub
     End Try
 
 #End Region
