@@ -618,7 +618,7 @@ Namespace ZalteVikSQLiDataSetTableAdapters
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")> _
-        Public Overridable Function ZZZScalarQuery_PocVet_daDateTimeGmtODDO_stSEZNdvoj(ByVal daDateTimeGmtOD As Global.System.Nullable(Of Date), ByVal daDateTimeGmtDO As Global.System.Nullable(Of Date), ByVal stSEZNdvoj As Date) As Object
+        Public Overridable Function ZZZScalarQuery_PocVet_daDateTimeGmtODDO_stSEZNdvoj(ByVal daDateTimeGmtOD As Global.System.Nullable(Of Date), ByVal daDateTimeGmtDO As Global.System.Nullable(Of Date), ByVal stSEZNdvoj As String) As Object
             Dim command As Global.System.Data.SQLite.SQLiteCommand = Me.CommandCollection(23)
             If (daDateTimeGmtOD.HasValue = True) Then
                 command.Parameters(0).Value = CType(daDateTimeGmtOD.Value, Date)
@@ -630,7 +630,7 @@ Namespace ZalteVikSQLiDataSetTableAdapters
             Else
                 command.Parameters(1).Value = Global.System.DBNull.Value
             End If
-            command.Parameters(2).Value = CType(stSEZNdvoj, Date)
+            command.Parameters(2).Value = CType(stSEZNdvoj, String)
             Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
             If ((command.Connection.State And Global.System.Data.ConnectionState.Open) _
                         <> Global.System.Data.ConnectionState.Open) Then
