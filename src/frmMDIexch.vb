@@ -786,9 +786,11 @@ Public Class frmMDIexch
         stCURR3 = ""
 
 
-        ' When a field cannot be read, such as a DBNull, the text and flag variables keep the
-        ' previous row's value, while the tax falls back to 0.
+        ' When a field cannot be read, such as a DBNull, the text stays empty, the flags False and
+        ' the tax falls back to 0.
         For Each radEXCH As ZalteVikSQLiDataSet.ExchRow In tabEXCH.Rows
+
+            stEXCH4 = "" : stNAZEV = "" : stCURR3 = "" : boExchAkt = False : boExchDef = False
 
             Try
                 stEXCH4 = radEXCH("stExch4")
@@ -925,6 +927,7 @@ Public Class frmMDIexch
                            stAdr_STARY, _
                            MsgBoxStyle.Critical, stTitleExch)
 
+                    boFormNaplnen = True
                     Exit Function 'ODCHOD, NetOpen
 
                 End If
@@ -936,6 +939,7 @@ Public Class frmMDIexch
                                         stAdr_STARY, _
                                         FceTextJA("NAČTENÍ") & " " & stTitleExch & " " & FceTextJA("z textového souboru"), _
                                         enFileTyp.enFileAll) = False Then
+                    boFormNaplnen = True
                     Exit Function 'ODCHOD, NetOpen
                 End If
 
@@ -944,12 +948,14 @@ Public Class frmMDIexch
             ' The text before the first CRLF must be "EXCH", ignoring case. The rest of the text
             ' is the data lines.
             inPOZ = InStr(stREADTXT, vbCrLf)
+            If inPOZ = 0 Then inPOZ = Len(stREADTXT) + 1
             stHEAD = Trim(Mid(stREADTXT, 1, inPOZ - 1))
             stREADTXT = Mid(stREADTXT, inPOZ + 2)
             If stHEAD.ToUpper <> "EXCH" Then
                 MsgBox(FceTextJA("NEJDE O VSTUPNÍ SOUBOR") & " " & _
                       FceTextJA("pro") & " " & stTitleExch & " !!!" _
                       & vbCrLf & stAdr_STARY, MsgBoxStyle.Critical, stTitleExch)
+                boFormNaplnen = True
                 Exit Function 'ODCHOD, NEL FORMAT.
             End If
 
@@ -1152,7 +1158,7 @@ Public Class frmMDIexch
                     ' inserted.
                     stExchFromDB = StringBetween12(inPOZ_SEZN, stExchListDB, "|" & UCase(stExch4DB) & ",", "|", False)
 
-                    stExchNameDB = CType(.Rows(inRADEK).Cells(byColExchName).Value, String)
+                    stExchNameDB = Convert.ToString(.Rows(inRADEK).Cells(byColExchName).Value)
                     stExchCurDB = CType(.Rows(inRADEK).Cells(byColCurr3ch).Value, String)
 
                     stHodnotaDB = CType(.Rows(inRADEK).Cells(byColExchTax).Value, String)

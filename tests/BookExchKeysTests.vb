@@ -145,6 +145,7 @@ Public Class BookExchKeysTests
     ''' <summary>A row given only a code (no name) is stored by OK with an empty name.</summary>
     <Theory>
     <InlineData("Book")>
+    <InlineData("Exch")>
     Public Sub OkStoresRowWithCodeButNoName(stTAB As String)
         SubUloha(stTAB, Sub(frm, dg)
                             BookExchGridTests.SubNapis(dg, 1, 1, "ZETA")
