@@ -521,11 +521,11 @@ Public Class frmRegiStat
     Private Sub txtRegSta1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRegSta1.DoubleClick
 
         stKodSta3pom = dgStaty.CurrentRow.Cells(0).Value
-        If FceDuplic(stKodSta3pom) Then Exit Sub
-        SubUlozRegSta(1, stKodSta3pom)
-        frmMDIseznZapa.SubUlozRegStaSEZA(1, stKodSta3pom)
-        frmMDIseznZapa.Refresh()
-
+        If Not FceDuplic(stKodSta3pom) Then
+            SubUlozRegSta(1, stKodSta3pom)
+            frmMDIseznZapa.SubUlozRegStaSEZA(1, stKodSta3pom)
+            frmMDIseznZapa.Refresh()
+        End If
         Me.Close()
 
     End Sub
@@ -556,11 +556,11 @@ Public Class frmRegiStat
     Private Sub txtRegSta2_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRegSta2.DoubleClick
 
         stKodSta3pom = dgStaty.CurrentRow.Cells(0).Value
-        If FceDuplic(stKodSta3pom) Then Exit Sub
-        SubUlozRegSta(2, stKodSta3pom)
-        frmMDIseznZapa.SubUlozRegStaSEZA(2, stKodSta3pom)
-        frmMDIseznZapa.Refresh()
-
+        If Not FceDuplic(stKodSta3pom) Then
+            SubUlozRegSta(2, stKodSta3pom)
+            frmMDIseznZapa.SubUlozRegStaSEZA(2, stKodSta3pom)
+            frmMDIseznZapa.Refresh()
+        End If
         Me.Close()
 
     End Sub
@@ -590,11 +590,11 @@ Public Class frmRegiStat
     Private Sub txtRegSta3_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRegSta3.DoubleClick
 
         stKodSta3pom = dgStaty.CurrentRow.Cells(0).Value
-        If FceDuplic(stKodSta3pom) Then Exit Sub
-        SubUlozRegSta(3, stKodSta3pom)
-        frmMDIseznZapa.SubUlozRegStaSEZA(3, stKodSta3pom)
-        frmMDIseznZapa.Refresh()
-
+        If Not FceDuplic(stKodSta3pom) Then
+            SubUlozRegSta(3, stKodSta3pom)
+            frmMDIseznZapa.SubUlozRegStaSEZA(3, stKodSta3pom)
+            frmMDIseznZapa.Refresh()
+        End If
         Me.Close()
 
     End Sub
@@ -622,11 +622,11 @@ Public Class frmRegiStat
     Private Sub txtRegSta4_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRegSta4.DoubleClick
 
         stKodSta3pom = dgStaty.CurrentRow.Cells(0).Value
-        If FceDuplic(stKodSta3pom) Then Exit Sub
-        SubUlozRegSta(4, stKodSta3pom)
-        frmMDIseznZapa.SubUlozRegStaSEZA(4, stKodSta3pom)
-        frmMDIseznZapa.Refresh()
-
+        If Not FceDuplic(stKodSta3pom) Then
+            SubUlozRegSta(4, stKodSta3pom)
+            frmMDIseznZapa.SubUlozRegStaSEZA(4, stKodSta3pom)
+            frmMDIseznZapa.Refresh()
+        End If
         Me.Close()
 
     End Sub
@@ -656,11 +656,11 @@ Public Class frmRegiStat
     Private Sub txtRegSta5_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRegSta5.DoubleClick
 
         stKodSta3pom = dgStaty.CurrentRow.Cells(0).Value
-        If FceDuplic(stKodSta3pom) Then Exit Sub
-        SubUlozRegSta(5, stKodSta3pom)
-        frmMDIseznZapa.SubUlozRegStaSEZA(5, stKodSta3pom)
-        frmMDIseznZapa.Refresh()
-
+        If Not FceDuplic(stKodSta3pom) Then
+            SubUlozRegSta(5, stKodSta3pom)
+            frmMDIseznZapa.SubUlozRegStaSEZA(5, stKodSta3pom)
+            frmMDIseznZapa.Refresh()
+        End If
         Me.Close()
 
     End Sub
@@ -690,11 +690,11 @@ Public Class frmRegiStat
     Private Sub txtRegSta6_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRegSta6.DoubleClick
 
         stKodSta3pom = dgStaty.CurrentRow.Cells(0).Value
-        If FceDuplic(stKodSta3pom) Then Exit Sub
-        SubUlozRegSta(6, stKodSta3pom)
-        frmMDIseznZapa.SubUlozRegStaSEZA(6, stKodSta3pom)
-        frmMDIseznZapa.Refresh()
-
+        If Not FceDuplic(stKodSta3pom) Then
+            SubUlozRegSta(6, stKodSta3pom)
+            frmMDIseznZapa.SubUlozRegStaSEZA(6, stKodSta3pom)
+            frmMDIseznZapa.Refresh()
+        End If
         Me.Close()
 
     End Sub
@@ -723,11 +723,11 @@ Public Class frmRegiStat
     Private Sub txtRegSta7_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRegSta7.DoubleClick
 
         stKodSta3pom = dgStaty.CurrentRow.Cells(0).Value
-        If FceDuplic(stKodSta3pom) Then Exit Sub
-        SubUlozRegSta(7, stKodSta3pom)
-        frmMDIseznZapa.SubUlozRegStaSEZA(7, stKodSta3pom)
-        frmMDIseznZapa.Refresh()
-
+        If Not FceDuplic(stKodSta3pom) Then
+            SubUlozRegSta(7, stKodSta3pom)
+            frmMDIseznZapa.SubUlozRegStaSEZA(7, stKodSta3pom)
+            frmMDIseznZapa.Refresh()
+        End If
         Me.Close()
 
     End Sub
@@ -756,11 +756,11 @@ Public Class frmRegiStat
     Private Sub txtRegSta8_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRegSta8.DoubleClick
 
         stKodSta3pom = dgStaty.CurrentRow.Cells(0).Value
-        If FceDuplic(stKodSta3pom) Then Exit Sub
-        SubUlozRegSta(8, stKodSta3pom)
-        frmMDIseznZapa.SubUlozRegStaSEZA(8, stKodSta3pom)
-        frmMDIseznZapa.Refresh()
-
+        If Not FceDuplic(stKodSta3pom) Then
+            SubUlozRegSta(8, stKodSta3pom)
+            frmMDIseznZapa.SubUlozRegStaSEZA(8, stKodSta3pom)
+            frmMDIseznZapa.Refresh()
+        End If
         Me.Close()
 
     End Sub

@@ -161,6 +161,7 @@ Public Class SeznZapaTests
     ''' </summary>
     <Theory>
     <InlineData(0)>
+    <InlineData(8)>
     Public Sub RegStaDoubleClickOnSlotPlacesStateAndClosesDialog(inSLOT As Integer)
         SubSeznam(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikTURBO, "MenuSeznamZapasu",
             Sub(frm, loId1, loId2)
