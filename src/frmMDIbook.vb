@@ -636,8 +636,10 @@ Public Class frmMDIbook
  '-----------------------------------
  Private Sub butOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butOK.Click
   ' OK saves the grid rows to the database through SubZachranaRowsBook, clears the dirty flag and
-  ' closes, so FormClosing does not ask.
+  ' closes, so FormClosing does not ask; when a row cannot be written the form stays open with its
+  ' edits.
   Dim inRows As Integer
+  Dim boZapisOK As Boolean = True
   '----------------
   ' Mono never raises RowValidating, so its checks run here on every row before the save.
   For inRows = 0 To DataGridViewBOOK.Rows.Count - 1
@@ -645,7 +647,11 @@ Public Class frmMDIbook
    If Not DataGridViewBOOK.Rows(inRows).IsNewRow Then DataGridViewBOOK_RowValidating(DataGridViewBOOK, eRadek)
    If eRadek.Cancel Then Exit Sub
   Next
-  Call SubZachranaRowsBook()
+  Call SubZachranaRowsBook(boZapisOK)
+  If Not boZapisOK Then
+   MsgBox(FceTextJA("NEúspěšný zápis") & " " & stTitleBook & " !!!", MsgBoxStyle.Critical, stTitleBook)
+   Exit Sub
+  End If
   '-------------------------------
   boZmenaBook = False
   Me.Close()
@@ -975,9 +981,10 @@ Public Class frmMDIbook
   '-------------------
  End Sub
  '-----------------------------------
- Private Sub SubZachranaRowsBook()
+ Private Sub SubZachranaRowsBook(Optional ByRef boZapisOK As Boolean = True)
   ' Writes the grid rows to the database. A row whose code is already stored is updated by its id;
-  ' any other row is inserted. Rows with a blank or "????" code are not written.
+  ' any other row is inserted. Rows with a blank or "????" code are not written. A write that fails
+  ' sets boZapisOK False and leaves boZmenaBook set.
   Dim dbBookTax As Double
   Dim stRADEK_MAX, stRADEK_NEW, stRadek As String
   Dim boBookAkt, boBookDef, boOK As Boolean
@@ -1025,6 +1032,7 @@ Public Class frmMDIbook
        ' A new code is inserted, and a failed insert is skipped.
        taBook.InsertQuery(stBook4, stBookName, stBookCur, " ", CDec(dbBookTax), boBookAkt, boBookDef, CDec(0), CLng(0))
       Catch ex As Exception
+       boZapisOK = False
        If modDatabase.boVyvojProstr Then Stop
       End Try
      Else
@@ -1041,6 +1049,7 @@ Public Class frmMDIbook
         ' with the same code then finds no entry and is inserted as a new row.
         stRADEK_MAX = Replace(stRADEK_MAX, "|" & stBook4 & "," & stRADEK_NEW & "|", "|", , , vbTextCompare)
        Catch ex As Exception
+        boZapisOK = False
         If modDatabase.boVyvojProstr Then Stop
        End Try
       End If
@@ -1063,13 +1072,14 @@ Public Class frmMDIbook
     Try
      taBook.DeleteQueryWHERE_idAut(lnID_ODB_777)
     Catch ex As Exception
+     boZapisOK = False
      If modDatabase.boVyvojProstr Then Stop
     End Try
    End If
    '------------------------
   Loop
   '------------------
-  boZmenaBook = False
+  If boZapisOK Then boZmenaBook = False
   '--------------------
  End Sub
  '=========================
