@@ -717,13 +717,19 @@ Public Class frmMDIexch
     Private Sub butOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butOK.Click
 
         ' The grid is written to the database before closing. boZmenaExch is cleared so
-        ' FormClosing does not ask. Mono never raises RowValidating, so its checks run here first.
+        ' FormClosing does not ask; when a row cannot be written the form stays open with its
+        ' edits. Mono never raises RowValidating, so its checks run here first.
+        Dim boZapisOK As Boolean = True
         For inRADEK As Integer = 0 To DataGridViewEXCH.Rows.Count - 1
             Dim eRadek As New DataGridViewCellCancelEventArgs(byColExchName, inRADEK)
             If Not DataGridViewEXCH.Rows(inRADEK).IsNewRow Then DataGridViewExch_RowValidating(DataGridViewEXCH, eRadek)
             If eRadek.Cancel Then Exit Sub
         Next
-        SubZachranaRowsExch()
+        SubZachranaRowsExch(boZapisOK)
+        If Not boZapisOK Then
+            MsgBox(FceTextJA("NEúspěšný zápis") & " " & stTitleExch & " !!!", MsgBoxStyle.Critical, stTitleExch)
+            Exit Sub
+        End If
 
         boZmenaExch = False 'NECHCEME pak dotaz UKLADANI EXCHANGE pri closing Front Form
 
@@ -1104,9 +1110,9 @@ Public Class frmMDIexch
     ''' Writes the grid to the database. Existing rows are matched by uppercased code: matched rows
     ''' are updated by id and unmatched ones are inserted. Database entries that no grid row claimed
     ''' are then handled by the delete loop. Every write failure breaks into the debugger only when
-    ''' boVyvojProstr is set.
+    ''' boVyvojProstr is set, sets boZapisOK False and leaves boZmenaExch set.
     ''' </summary>
-    Private Sub SubZachranaRowsExch()
+    Private Sub SubZachranaRowsExch(Optional ByRef boZapisOK As Boolean = True)
 
         Dim boExchAkt, boExchDef As Boolean
         Dim dbTax As Double
@@ -1187,6 +1193,7 @@ Public Class frmMDIexch
                                                0)
 
                         Catch ex As Exception
+                            boZapisOK = False
                             If boVyvojProstr Then
                                 System.Diagnostics.Debugger.Break()
                             End If
@@ -1221,6 +1228,7 @@ Public Class frmMDIexch
                                     stExchListDB = Replace(stExchListDB, "|" & stExch4DB & "," & stExchFromDB & "|", "|", 1, -1, CompareMethod.Text)
 
                                 Catch ex As Exception
+                                    boZapisOK = False
                                     If boVyvojProstr Then
                                         System.Diagnostics.Debugger.Break()
                                     End If
@@ -1252,6 +1260,7 @@ Public Class frmMDIexch
                     Try
                         taExch.DeleteQueryWHERE_idAut(inExchIdDb, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
                     Catch ex As Exception
+                        boZapisOK = False
                         If boVyvojProstr Then
                             System.Diagnostics.Debugger.Break()
                         End If
@@ -1263,8 +1272,9 @@ Public Class frmMDIexch
 
         End With
 
-        ' The database has just been written from the grid, so no unsaved change remains.
-        boZmenaExch = False
+        ' The database has just been written from the grid, so no unsaved change remains, unless a
+        ' write failed.
+        If boZapisOK Then boZmenaExch = False
 
     End Sub
 
