@@ -128,11 +128,10 @@ Public Class frmMDIbook
       End If
      End If
      '------------------------------------
-     If Math.Abs(inHeightFromGrid) < (Me.Height - 33) Then
+     If inHeightFromGrid < 0 And Math.Abs(inHeightFromGrid) < (Me.Height - 33) Then
       ' Any shortfall still left is taken out of Height, provided Height stays above 33. For
       ' example, with Top 30 and a −64 shortfall, no move is possible and Height goes from 600 to
-      ' 536. If only the width was short, inHeightFromGrid is positive here and the form grows by
-      ' that much.
+      ' 536. If only the width was short, inHeightFromGrid is positive here and Height stays.
       Me.Height = Me.Height + inHeightFromGrid
       inHeightFromGrid = 0
      End If
