@@ -105,9 +105,9 @@ Partial Public Class frmMDIeviSazek
                             iBuffMoveTop = iBuffMoveTop + iBuffMoveHe
                         End If
                     End If
-                    ' Whatever is left in iBuffMoveHe is added to the height when its size is
+                    ' A shortfall left in iBuffMoveHe is added to the height when its size is
                     ' below Height - 33. Example: Height 900 with -120 left gives 780.
-                    If Math.Abs(iBuffMoveHe) < (Me.Height - 33) Then
+                    If iBuffMoveHe < 0 And Math.Abs(iBuffMoveHe) < (Me.Height - 33) Then
                         Me.Height = Me.Height + iBuffMoveHe : iBuffMoveHe = 0
                     End If
                     ' The form falls back to Maximized when the width overflow could not be
