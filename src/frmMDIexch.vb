@@ -174,7 +174,7 @@ Public Class frmMDIexch
 
                     ' This is a last attempt to shrink the height, provided the form keeps more
                     ' than 33 pixels.
-                    If Math.Abs(inPosunonHe) < Me.Height - 33 Then
+                    If inPosunonHe < 0 And Math.Abs(inPosunonHe) < Me.Height - 33 Then
                         Me.Height = Me.Height + inPosunonHe
                         inPosunonHe = 0
                     End If
