@@ -82,10 +82,10 @@ Public Class frmMDIprepExch
                             iPULHeightnew = iPULHeightnew + iHeightDif
                         End If
                     End If
-                    ' This applies whatever iHeightDif remains, as long as the form stays taller
-                    ' than 33. When only the width was short, a positive iHeightDif also passes
-                    ' here and makes the form taller.
-                    If Math.Abs(iHeightDif) < (Me.Height - 33) Then ' rozsireni OK
+                    ' This applies a shortfall that iHeightDif still holds, as long as the form
+                    ' stays taller than 33. When only the width was short, a positive iHeightDif
+                    ' is left alone, so the form does not grow.
+                    If iHeightDif < 0 And Math.Abs(iHeightDif) < (Me.Height - 33) Then ' rozsireni OK
                         Me.Height = Me.Height + iHeightDif
                         iHeightDif = 0 ' Me.Height je radu desitek a to zmenit muzu...
                     End If
