@@ -134,7 +134,7 @@ Partial Public Class frmMDIsouMuzDet
                     End If
                     ' Shrinks the height by the remaining overflow when the form would keep more
                     ' than 33 pixels. byRez3 is subtracted even when e2 is already 0.
-                    If System.Math.Abs(e2) < Me.Height - 33 Then
+                    If e2 <= 0 And System.Math.Abs(e2) < Me.Height - 33 Then
                         Me.Height = Me.Height + e2 - byRez3
                         e2 = 0
                     End If
