@@ -119,7 +119,7 @@ Partial Public Class frmMDIoddsZobZal
             End If
             ' Example: Height 800 and overrun -100 give 100 < 450, so Height becomes 700; an
             ' overrun of 450 or more is left as it is.
-            If Math.Abs(inVerVodor) < Me.Height - 350 Then
+            If inVerVodor < 0 And Math.Abs(inVerVodor) < Me.Height - 350 Then
                Me.Height = Me.Height + inVerVodor
                inVerVodor = 0
             End If
