@@ -122,7 +122,7 @@ Public Class frmMDIoddsZobrExch
                     ' Any overhang left is taken off the height while it is less than Height-350.
                     ' Example: parent Height 560, form Height 500, Top 20 gives inDifH = -24; Top
                     ' cannot absorb it, so Height becomes 476.
-                    If Math.Abs(inDifH) < (Me.Height - 350) Then
+                    If inDifH < 0 And Math.Abs(inDifH) < (Me.Height - 350) Then
                         Me.Height = Me.Height + inDifH
                         inDifH = 0
                     End If
