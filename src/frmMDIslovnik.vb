@@ -141,7 +141,7 @@ Public Class frmMDIslovnik
                 ' Any remaining bottom overflow is taken from the height while the form stays
                 ' taller than 651. Example: a parent 750 high, a form 700 high and Top 30 give
                 ' -44. Moving up would pass 0, but 44 < 49, so the height becomes 656.
-                If Math.Abs(inRozdY) < Me.Height - 651 Then
+                If inRozdY < 0 And Math.Abs(inRozdY) < Me.Height - 651 Then
                     Me.Height = Me.Height + inRozdY
                     inRozdY = 0
                 End If
