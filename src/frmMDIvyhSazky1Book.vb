@@ -175,7 +175,7 @@ Public Class frmMDIvyhSazky1Book
                     End If
                 End If
                 ' Je málo místa a okno stále lze ještě zmenšit ? 
-                If Math.Abs(inDifHe) < Me.Height - 350 Then
+                If inDifHe < 0 And Math.Abs(inDifHe) < Me.Height - 350 Then
                     Me.Height = Me.Height + inDifHe
                     inDifHe = 0
                 End If
