@@ -451,6 +451,7 @@ Partial Public Class frmMDIsureBets
 
                 Try
 
+                    If reCelkSAZ_EUR_TipBezArb = 0 Then Throw New DivideByZeroException()
                     .Cells(7, shIndTK) =
                         reCelk_VYHR_EUR_COM / reCelkSAZ_EUR_TipBezArb
 

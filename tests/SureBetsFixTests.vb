@@ -240,6 +240,18 @@ Public Class SureBetsFixTests
     End Sub
 
     <Fact>
+    Public Sub OptiBetsInCurrencyWithoutRateCountNoEuros()
+        SubTest(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikSLOW,
+            Sub()
+                ' CZK is no currency with a rate here (no fourth currency set).
+                Assert.False(boMenaCU4_Akt)
+                Dim frmO = FceOptiPina("0;38;2.6;CZK;0;", "1;39;3.3;CZK;0;")
+                Assert.Equal("0.00", FceText(frmO, "txtCelkVsazEurCom"))
+                Assert.Equal("0.00", FceText(frmO, "txtKoeZloSaKa0"))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub EvidenceDoubleClickOnMatchDownloadsItAndDialogCloses()
         SubTest(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikSLOW,
             Sub()
