@@ -564,7 +564,10 @@ Partial Public Class frmMDIsureBets
                     wcTabTip.Item(12, inIND_03) = sgVSAZ_VTOold
                     txtVSAZ_VTO.Text = sgVSAZ_VTOold
                 End If
-                ' Totals are recomputed after the trim or restore, and focus goes back to the box.
+                ' The row's wins are evaluated again on the trimmed or restored stake, then totals
+                ' are recomputed, and focus goes back to the box.
+                enVTO = enErrVTO.enErrVTOnone : SubZpracujVyhT_VTO(inIND_03, enVTO)
+                enVTO = enErrVTO.enErrVTOnone : SubZpracujVyhO_VTO(inIND_03, enVTO)
                 SubKorigujVsazMeToEur(True)
                 SubZobAktSta()
 
