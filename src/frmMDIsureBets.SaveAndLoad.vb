@@ -472,7 +472,7 @@ Partial Public Class frmMDIsureBets
     ''' setting "-1".
     ''' </summary>
     Private Sub SubNullHlavGrBoFrmSureBets()
-        Call SubFillHlavFrmSureBets(CStr("01"), CStr("01"), CStr("2001"), CStr("00"), CStr("00"), CStr(""), "Home vs. Away", CStr(""), CStr(0), CStr("-1"))
+        Call SubFillHlavFrmSureBets("01", "01", "2001", "00", "00", "", "Home vs. Away", "", "0", "-1")
     End Sub
 
     ''' <summary>

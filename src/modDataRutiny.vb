@@ -866,19 +866,17 @@ FCEback:
 
         Select Case stOK
             Case "ASIA"
-                ' IIf is given a constant True, so every recognised prefix in this Select returns
-                ' its OK member.
-                Return IIf(True, en1X2soub.en1X2asiaOK, en1X2soub.en1X2asiaErr)
+                Return en1X2soub.en1X2asiaOK
             Case "DICT"
-                Return IIf(True, en1X2soub.en1X2dictOK, en1X2soub.en1X2dictErr)
+                Return en1X2soub.en1X2dictOK
             Case "EXCH"
-                Return IIf(True, en1X2soub.en1X2exchOK, en1X2soub.en1X2exchErr)
+                Return en1X2soub.en1X2exchOK
             Case "FORM"
-                Return IIf(True, en1X2soub.en1X2formOK, en1X2soub.en1X2formErr)
+                Return en1X2soub.en1X2formOK
             Case "MULT"
-                Return IIf(True, en1X2soub.en1X2multOK, en1X2soub.en1X2multErr)
+                Return en1X2soub.en1X2multOK
             Case "SYST"
-                Return IIf(True, en1X2soub.en1X2systOK, en1X2soub.en1X2systErr)
+                Return en1X2soub.en1X2systOK
             Case Else
                 Return en1X2soub.en1X2neznamy
         End Select
@@ -895,15 +893,15 @@ FCEback:
         Select Case stOK
             '################################################################################              JUIC STA - delka 6
             Case "'JUIC'"
-                Return IIf(True, en1X2soub.en1X2juicOK, en1X2soub.en1X2juicErr)
+                Return en1X2soub.en1X2juicOK
 
                 '################################################################################      SURE STA - delka 6
             Case "'SURE'"
-                Return IIf(True, en1X2soub.en1X2sureOK, en1X2soub.en1X2sureErr)
+                Return en1X2soub.en1X2sureOK
 
                 '################################################################################      VALU STA - delka 6
             Case "'VALU'"
-                Return IIf(True, en1X2soub.en1X2valuOK, en1X2soub.en1X2valuErr)
+                Return en1X2soub.en1X2valuOK
 
             Case Else
                 Return en1X2soub.en1X2neznamy
