@@ -53,12 +53,12 @@ SemJdiNajloop1:
         ' The colon splits the entry into a left part and a right part.
         inZnakPipe = CShort(InStr(stPodminkaJedna, ":"))
         If inZnakPipe = 0 Then
-            ' When boVyvojProstr is set, a malformed entry halts at Stop in the debugger and is
-            ' then skipped by jumping back to the label.
+            ' A malformed entry is skipped by jumping back to the label; when boVyvojProstr is
+            ' set, it first halts at Stop in the debugger.
             If boVyvojProstr Then
                 Stop
-                GoTo SemJdiNajloop1
             End If
+            GoTo SemJdiNajloop1
         End If
         ' The left part goes to stPodmintakD and the right part to stPodmintakP, both trimmed.
         stPodmintakD = Trim(Mid(stPodminkaJedna, 1, inZnakPipe - 1)) 'Not Trim|StrConv(),VbProperCase
@@ -66,16 +66,16 @@ SemJdiNajloop1:
         If stPodmintakD = "" Or stPodmintakP = "" Then
             If boVyvojProstr Then
                 Stop
-                GoTo SemJdiNajloop1
             End If
+            GoTo SemJdiNajloop1
         End If
         ' Each part must have ">=" at characters 2 and 3, behind a single code letter, as in
         ' "D>=1.0".
         If Mid(stPodmintakD, 2, 2) <> ">=" Or Mid(stPodmintakP, 2, 2) <> ">=" Then
             If boVyvojProstr Then
                 Stop
-                GoTo SemJdiNajloop1
             End If
+            GoTo SemJdiNajloop1
         End If
 
         ' The first character of each part is its code letter, which is compared below against "D"
@@ -86,8 +86,8 @@ SemJdiNajloop1:
         If chI <> "D" And chJ <> "D" Then
             If boVyvojProstr Then
                 Stop
-                GoTo SemJdiNajloop1
             End If
+            GoTo SemJdiNajloop1
         End If
         ' An entry that names chPROG_KOD on neither side is skipped quietly, with no Stop, even
         ' when boVyvojProstr is set.
@@ -100,13 +100,13 @@ SemJdiNajloop1:
         If boPGMtoMDB And chJ <> "D" Then
             If boVyvojProstr Then
                 Stop
-                GoTo SemJdiNajloop1
             End If
+            GoTo SemJdiNajloop1
         ElseIf Not boPGMtoMDB And chI <> "D" Then
             If boVyvojProstr Then
                 Stop
-                GoTo SemJdiNajloop1
             End If
+            GoTo SemJdiNajloop1
         End If
         ' The version text starts at character 4, after the letter and ">=". Trim removes spaces,
         ' so "P>= 3.4" gives "3.4".
@@ -116,8 +116,8 @@ SemJdiNajloop1:
         If stVERZE_1 = "" Or stVERZE_2 = "" Then
             If boVyvojProstr Then
                 Stop
-                GoTo SemJdiNajloop1
             End If
+            GoTo SemJdiNajloop1
         End If
     End Sub
 

@@ -39,4 +39,18 @@ Public Class StartTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The version conditions the start reads: an entry without a colon, or with "D" on the wrong side for
+    ''' the direction asked, is skipped and the next entry is used.
+    ''' </summary>
+    <Fact>
+    Public Sub VersionConditionsSkipMalformedEntries()
+        Dim mi = GetType(frmMDIparent).GetMethod("DejUdaje1Podminky", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        For Each stChybna In {"B>=01.0.0", "D>=01.0.0:B>=02.0.0"}
+            Dim arg() As Object = {True, "B"c, stChybna & "|B>=01.5.0:D>=01.4.0", "", ""}
+            mi.Invoke(MyProject.Forms.frmMDIparent, arg)
+            Assert.Equal({"", "01.5.0", "01.4.0"}, {CStr(arg(2)), CStr(arg(3)), CStr(arg(4))})
+        Next
+    End Sub
+
 End Class
