@@ -41,11 +41,13 @@ Partial Public Class frmMDIsureBets
 
             'hledam nejdriv + a -, tim padem pak bude operace +- nejvic vpravo 
             stOPE = " "
-            ' The first + and the first - are compared, and the string is split at whichever lies
-            ' further right. Example: "2+3-1" splits at "-", giving (2+3)-1 = 4. "5-2+1" splits at
-            ' "+", giving (5-2)+1 = 4.
-            sh_Z1 = InStr(stVYH_VTO, "+"c)
-            sh_Z2 = InStr(stVYH_VTO, "-"c)
+            ' The last + and the last - are compared, and the string is split at whichever lies
+            ' further right. Example: "2+3-1" splits at "-", giving (2+3)-1 = 4. "5-2-1" splits at
+            ' the second "-", giving (5-2)-1 = 2. A sign right after + or - (a spliced negative
+            ' result, "5--2") is merged with it first, giving "5+2".
+            stVYH_VTO = Replace(Replace(Replace(stVYH_VTO, "--", "+"), "+-", "-"), "-+", "-")
+            sh_Z1 = InStrRev(stVYH_VTO, "+"c)
+            sh_Z2 = InStrRev(stVYH_VTO, "-"c)
             If sh_Z1 > 0 Or sh_Z2 > 0 Then
                 If sh_Z1 > sh_Z2 Then
                     sh_Z3 = sh_Z1
@@ -67,8 +69,8 @@ Partial Public Class frmMDIsureBets
 
                 ' Reached only when no + or - is left, which gives x and : the higher binding. The
                 ' split rule is the same: "6:2x3" splits at x, giving 3x3 = 9.
-                sh_Z1 = InStr(stVYH_VTO, "x"c)
-                sh_Z2 = InStr(stVYH_VTO, ":"c)
+                sh_Z1 = InStrRev(stVYH_VTO, "x"c)
+                sh_Z2 = InStrRev(stVYH_VTO, ":"c)
 
                 If sh_Z1 > 0 Or sh_Z2 > 0 Then 'x  :
                     If sh_Z1 > sh_Z2 Then

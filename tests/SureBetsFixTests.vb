@@ -368,4 +368,24 @@ Public Class SureBetsFixTests
         End Try
     End Sub
 
+    ''' <summary>The T win box of OPTI's first bet typed and left: the text its label shows.</summary>
+    Private Shared Function FceVyhraVto(frmO As Form, stVYRAZ As String) As String
+        Dim txtVyh = frmO.Controls.Find("txtVyhT_Vto0", True)(0)
+        txtVyh.Text = stVYRAZ
+        GetType(frmMDIsureBets).GetMethod("txtVyhT_Vto0_LostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frmO, {txtVyh, EventArgs.Empty})
+        Return FceText(frmO, "lblVyhraVtoT0")
+    End Function
+
+    <Fact>
+    Public Sub OptiVtoWinSubtractsAndDividesFromTheLeft()
+        SubTest(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikSLOW,
+            Sub()
+                Dim frmO = FceOptiPina("0;38;2.6;EUR;0;", "1;39;3.3;EUR;0;", "2;40;3.4;EUR;0;")
+                Assert.Equal("2 EUR", FceVyhraVto(frmO, "5-2-1"))
+                Assert.Equal("2 EUR", FceVyhraVto(frmO, "8/2/2"))
+                ' A group's negative result still subtracts: 5-(1-3) = 7.
+                Assert.Equal("7 EUR", FceVyhraVto(frmO, "5-(1-3)"))
+            End Sub)
+    End Sub
+
 End Class
