@@ -21,13 +21,13 @@ Partial Public Class frmMDIsureBets
         If enErrStrVyhToSng <> enErrVTO.enErrVTOnone Then Exit Function
 
         'zavorky
-        sh_Z1 = InStr(stVYH_VTO, "("c)
-        sh_Z2 = InStrRev(stVYH_VTO, ")"c) 'index posledni uzaviraci zavorky ')'
-        ' The first "(" pairs with the last ")". The inner text is evaluated and its result is
-        ' spliced back as text, then the whole string is evaluated again. Example: "(2+3)x4"
-        ' becomes "5x4", which gives 20.
+        sh_Z1 = InStrRev(stVYH_VTO, "("c)
+        sh_Z2 = InStr(Math.Max(sh_Z1, 1), stVYH_VTO, ")"c) 'index prvni uzaviraci zavorky ')' za ni
+        ' The last "(" pairs with the first ")" after it, the innermost group. The inner text is
+        ' evaluated and its result is spliced back as text, then the whole string is evaluated
+        ' again. Example: "(1+2)x(3+4)" becomes "(1+2)x7", then "3x7", which gives 21.
         If sh_Z1 > 0 Or sh_Z2 > 0 Then
-            ' Only one kind of bracket is present.
+            ' Only one kind of bracket is present, or no ")" follows the last "(".
             If sh_Z1 = shNUL0 Or sh_Z2 = shNUL0 Then
                 enErrStrVyhToSng = enErrVTO.enErrVTOzavo
                 Exit Function

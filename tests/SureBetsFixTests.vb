@@ -388,4 +388,16 @@ Public Class SureBetsFixTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub OptiVtoWinTakesTwoBracketGroups()
+        SubTest(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikSLOW,
+            Sub()
+                Dim frmO = FceOptiPina("0;38;2.6;EUR;0;", "1;39;3.3;EUR;0;", "2;40;3.4;EUR;0;")
+                Assert.Equal("21 EUR", FceVyhraVto(frmO, "(1+2)x(3+4)"))
+                Assert.Equal("9 EUR", FceVyhraVto(frmO, "((1+2)x(4-1))"))
+                ' Brackets in the wrong order are reported as such.
+                Assert.Contains("'()'", FceVyhraVto(frmO, ")1+2("))
+            End Sub)
+    End Sub
+
 End Class
