@@ -326,7 +326,8 @@ errNUMVAL:
                     MsgBox(FceTextJA("NEREGISTROVANÝ UŽIVATEL") & " - " & FceTextJA("povolen JEN CELKOVÝ VKLAD do MAX.") & " " & reNeregMax60Eur & " EUR !!!",
                            MsgBoxStyle.Exclamation)
                     ' The txtVsazVto stakes alone exceed the cap. The boxes, the reCOMBIpripVsazV
-                    ' entries and their total are cleared, and the loop runs again.
+                    ' entries and their total are cleared, and the loop runs again with the factor
+                    ' 1 as a new start, as the stakes are already scaled.
                     If reCelkVsazEurVTO > reNeregMax60Eur Then
                         For sh_VAL = 0 To 3
                             Select Case sh_VAL
@@ -342,6 +343,8 @@ errNUMVAL:
                             reCOMBIpripVsazV(sh_VAL) = reNUL0
                         Next
                         reCelkVsazEurVTO = reNUL0
+                        re_KOEF = 1
+                        re_KOEF_ORIG = re_KOEF
                     Else
                         ' On each over-cap pass after the first, the factor shrinks by 10%. The
                         ' next pass multiplies the already scaled stakes again.

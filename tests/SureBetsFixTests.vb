@@ -400,4 +400,31 @@ Public Class SureBetsFixTests
             End Sub)
     End Sub
 
+    ''' <summary>OPTI's Koeficient input given stKOEF, the message boxes of the limit answered.</summary>
+    Private Shared Sub SubKoeficient(frmO As Form, stKOEF As String)
+        Dim butKoef = CType(frmO.Controls.Find("cmdVsazCelkKOEF", True)(0), Button)
+        Using tmr As New Timer With {.Interval = 100}
+            AddHandler tmr.Tick, Sub() Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList().ForEach(Sub(f) f.Close())
+            tmr.Start()
+            butKoef.PerformClick()
+            frmO.Controls.Find("txtDesCislo", True)(0).Text = stKOEF
+            butKoef.PerformClick()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OptiKoeficientOverLimitByVtoStakeScalesStakesOnce()
+        SubTest(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikSLOW,
+            Sub()
+                ' 60 staked and 70 on the first bet's VTO stake.
+                Dim frmO = FceOptiPina("0;38;2.6;EUR;70;", "1;39;3.3;EUR;0;", "2;40;3.4;EUR;0;")
+                Assert.Equal("130.00", FceText(frmO, "txtCelkVsazEurCom"))
+                ' Halved the stakes make 30, but with the VTO stake 100: over the limit of 60 for an
+                ' unregistered user, the VTO stake alone too, so it is cleared and 30 stays staked
+                ' (each stake rounded to the cent).
+                SubKoeficient(frmO, "0.5")
+                Assert.Equal(30.0, CDbl(FceText(frmO, "txtCelkVsazEurCom")), 0.015)
+            End Sub)
+    End Sub
+
 End Class
