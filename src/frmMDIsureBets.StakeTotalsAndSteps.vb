@@ -346,10 +346,10 @@ errNUMVAL:
                         re_KOEF = 1
                         re_KOEF_ORIG = re_KOEF
                     Else
-                        ' On each over-cap pass after the first, the factor shrinks by 10%. The
-                        ' next pass multiplies the already scaled stakes again.
+                        ' On each over-cap pass after the first, the next pass cuts the already
+                        ' scaled stakes by 10%.
                         If re_KOEF <> re_KOEF_ORIG Then
-                            re_KOEF = 0.9 * re_KOEF
+                            re_KOEF = 0.9
                         Else
                             ' On the first over-cap pass, the factor is set to fit the remaining
                             ' room. Example: if the cap were 50, VTO 10 and the combined total 80,

@@ -427,4 +427,28 @@ Public Class SureBetsFixTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub OptiStakesOverLimitCutBelowItByTenPercent()
+        SubTest(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikSLOW,
+            Sub()
+                Dim frmS = MyProject.Forms.frmMDIsureBets
+                Dim stPina = FceSazKanNazZkr5(FceIndBooExc("PINA", ""))
+                Dim stObs = frmS.FceGenerujHlavickuVstupSouboruSURE("20", "12", "2030", "18", "00", -1, "Czech 1. Liga", "", "Liberec v Bohemians", 3)
+                For Each stRad In {"0;38;2.6;35", "1;39;3.3;20", "2;40;3.4;17"}
+                    Dim ar = stRad.Split(";"c)
+                    frmS.SubPripojBeznouVetuVstupSouboruSURE(stObs, CInt(ar(0)), "BAC~" & FceTypKurText(CShort(ar(1))) & "~" & stPina, ar(2), ar(3), "EUR", "N", "EUR", "0", "", "")
+                Next
+                ' 72 staked, over the limit of 60 for an unregistered user (its message box answered):
+                ' fitted to it by 60/72 they make 29.17 + 16.67 + 14.17 = 60.01, still over, so they
+                ' are cut by 10 % to 26.25 + 15.00 + 12.75.
+                Using tmr As New Timer With {.Interval = 100}
+                    AddHandler tmr.Tick, Sub() Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList().ForEach(Sub(f) f.Close())
+                    tmr.Start()
+                    MyProject.Forms.frmMDIparent.FceFrmSureBets_1to3(False, False, stObs_VSTUt1X2toSURE:=stObs)
+                    Application.DoEvents()
+                End Using
+                Assert.Equal("54.00", FceText(FceOpti(), "txtCelkVsazEurCom"))
+            End Sub)
+    End Sub
+
 End Class
