@@ -326,8 +326,9 @@ errNUMVAL:
                     MsgBox(FceTextJA("NEREGISTROVANÝ UŽIVATEL") & " - " & FceTextJA("povolen JEN CELKOVÝ VKLAD do MAX.") & " " & reNeregMax60Eur & " EUR !!!",
                            MsgBoxStyle.Exclamation)
                     ' The txtVsazVto stakes alone exceed the cap. The boxes, the reCOMBIpripVsazV
-                    ' entries and their total are cleared, and the loop runs again with the factor
-                    ' 1 as a new start, as the stakes are already scaled.
+                    ' entries, row 12 of wcTabTip (which the boxes are refilled from) and their
+                    ' total are cleared, and the loop runs again with the factor 1 as a new start,
+                    ' as the stakes are already scaled.
                     If reCelkVsazEurVTO > reNeregMax60Eur Then
                         For sh_VAL = 0 To 3
                             Select Case sh_VAL
@@ -341,6 +342,7 @@ errNUMVAL:
                                     txtVsazVto3.Text = ""
                             End Select
                             reCOMBIpripVsazV(sh_VAL) = reNUL0
+                            wcTabTip(12, sh_VAL) = reNUL0
                         Next
                         reCelkVsazEurVTO = reNUL0
                         re_KOEF = 1

@@ -451,4 +451,16 @@ Public Class SureBetsFixTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub OptiVtoStakeClearedOverLimitStaysCleared()
+        SubTest(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikSLOW,
+            Sub()
+                ' 70 on the first bet's VTO stake, over the limit of 60 for an unregistered user by
+                ' itself: any change of the stakes clears it, in its box too.
+                Dim frmO = FceOptiPina("0;38;2.6;EUR;70;", "1;39;3.3;EUR;0;", "2;40;3.4;EUR;0;")
+                SubKoeficient(frmO, "0.5")
+                Assert.Equal("0.00", FceText(frmO, "txtVsazVto0"))
+            End Sub)
+    End Sub
+
 End Class
