@@ -971,7 +971,7 @@ Partial Public Class frmMDIsureBets
     ''' <summary>
     ''' Reads day, month (combo index plus 1) and year from the boxes and moves the date by one day.
     ''' Month and year roll over as needed, e.g. the last day of a month becomes day 01 of the next.
-    ''' A date that cannot be built is replaced by Date.MinValue first.
+    ''' A date that cannot be built, e.g. day 31 with February, is reported and left unchanged.
     ''' </summary>
     Private Sub SubDatumAdd(ByVal boPLUS1 As Boolean)
         'prevzato z TEST.sln
@@ -992,7 +992,8 @@ Partial Public Class frmMDIsureBets
         If Not FceDDMMYYYYtoDateTimeOK(daDatum_AKT, inDenAkt _
                          , inDatumMesFROMcombo _
                          , inDatumLetFROMcombo) Then
-            daDatum_AKT = Date.MinValue
+            MsgBox(FceTextJA("Nesprávná hodnota") & " !!!", MsgBoxStyle.Critical, stTitleSureBets)
+            Exit Sub
         End If
 
         If boPLUS1 Then

@@ -333,4 +333,44 @@ Public Class SureBetsTests
                 End Sub)
     End Sub
 
+    ''' <summary>OPTI on the 20.12.2030 18:00 match of Czech 1. Liga with three bets of the default bookmaker.</summary>
+    Private Shared Function FceOpti() As Form
+        Dim stBook = modBookExchCurr.FceSazKanNazZkr5(modBookExchCurr.inBookDef)
+        Dim frmS = MyProject.Forms.frmMDIsureBets
+        Dim stObs = frmS.FceGenerujHlavickuVstupSouboruSURE("20", "12", "2030", "18", "00", -1, "Czech 1. Liga", "", "Liberec v Bohemians", 3)
+        For Each stRad In {"0;38;2.6", "1;39;3.3", "2;40;3.4"}
+            Dim ar = stRad.Split(";"c)
+            frmS.SubPripojBeznouVetuVstupSouboruSURE(stObs, CInt(ar(0)), "BAC~" & modKurzyRutiny.FceTypKurText(CShort(ar(1))) & "~" & stBook, ar(2), "10", "EUR", "N", "EUR", "0", "", "")
+        Next
+        MyProject.Forms.frmMDIparent.FceFrmSureBets_1to3(False, False, stObs_VSTUKOKUtoSURE:=stObs)
+        Application.DoEvents()
+        Return MyProject.Forms.frmMDIparent.MdiChildren.First(Function(f) f.Name = "frmMDIsureBets-1")
+    End Function
+
+    ''' <summary>Runs akce while a timer answers the message boxes that come up.</summary>
+    Private Shared Sub SubSeZavrenimZprav(akce As Action)
+        Using tmr As New Timer With {.Interval = 100}
+            AddHandler tmr.Tick, Sub() Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList().ForEach(Sub(f) f.Close())
+            tmr.Start()
+            akce()
+        End Using
+    End Sub
+
+    ''' <summary>Day 31 left in the day box after February is chosen: a step of the day spinner either way
+    ''' keeps the user's date (a message says the value is wrong) instead of failing or showing year 0001.</summary>
+    <Fact>
+    Public Sub OptiDaySpinnerKeepsDateThatIsNoDate()
+        SubTest(Sub()
+                    TestProgram.FceNovaTestDB()
+                    Dim frm = FceOpti()
+                    Dim fce = Function(st As String) frm.Controls.Find(st, True)(0)
+                    fce("txtMatchStartDatDD").Text = "31"
+                    CType(fce("cmbMatchStartDatMes"), ComboBox).SelectedIndex = 1
+                    SubSeZavrenimZprav(Sub() CType(fce("num1denUpDo"), NumericUpDown).Value = 2)
+                    SubSeZavrenimZprav(Sub() CType(fce("num1denUpDo"), NumericUpDown).Value = 0)
+                    Assert.Equal({"31", "2030"}, {fce("txtMatchStartDatDD").Text, fce("txtMatchStartDatYYYY").Text})
+                    Assert.Equal(1, CType(fce("cmbMatchStartDatMes"), ComboBox).SelectedIndex)
+                End Sub)
+    End Sub
+
 End Class
