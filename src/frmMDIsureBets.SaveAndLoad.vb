@@ -288,13 +288,19 @@ Partial Public Class frmMDIsureBets
     ''' Copies the form state into frmMDIeviSazek's _ES fields, then has that form store the
     ''' combination. It passes the current record key and gets back a key and a name. The returned
     ''' key replaces loIdAutExist_EVIS, so the next save passes it back as the existing record. The
-    ''' returned name is shown in txtMatchDescr3.
+    ''' returned name is shown in txtMatchDescr3. Date boxes that form no date are reported and
+    ''' nothing is stored.
     ''' </summary>
     Private Sub butUlozEVIS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butUlozEVIS.Click
         Dim loIdAut_Key As Long
         Dim stSaveAs As String = ""
 
-        Call SubUlozObsahSureBets_ToPromenneEVIS()
+        Try
+            Call SubUlozObsahSureBets_ToPromenneEVIS()
+        Catch ex As InvalidCastException
+            MsgBox(FceTextJA("Nesprávná hodnota") & " !!!", MsgBoxStyle.Critical, stTitleSureBets)
+            Exit Sub
+        End Try
 
         Call frmMDIeviSazek.SubAktuBETcombin(False, loIdAutExist_EVIS, loIdAut_Key, stSaveAs)
         loIdAutExist_EVIS = loIdAut_Key
@@ -314,7 +320,12 @@ Partial Public Class frmMDIsureBets
         Dim loIdAut_Key As Long
         Dim stSaveAs As String = ""
 
-        Call SubUlozObsahSureBets_ToPromenneEVIS()
+        Try
+            Call SubUlozObsahSureBets_ToPromenneEVIS()
+        Catch ex As InvalidCastException
+            MsgBox(FceTextJA("Nesprávná hodnota") & " !!!", MsgBoxStyle.Critical, stTitleSureBets)
+            Exit Sub
+        End Try
 
         Call frmMDIeviSazek.SubAktuBETcombin(True, loIdAutExist_EVIS, loIdAut_Key, stSaveAs)
         loIdAutExist_EVIS = loIdAut_Key
@@ -340,7 +351,8 @@ Partial Public Class frmMDIsureBets
         ' to two digits, so SelectedIndex 2 becomes "03".
         stMatchStartDatCasCELY = Me.txtMatchStartDatYYYY.Text & "-" & stMatchStartDatCasCELY & "-" & Me.txtMatchStartDatDD.Text _
                         & " " & Me.txtMatchStartCasHH.Text & ":" & Me.txtMatchStartCasMM.Text
-        ' CDate throws InvalidCastException if the assembled text is not a valid date.
+        ' CDate throws InvalidCastException if the assembled text is not a valid date; the save
+        ' buttons catch it and store nothing.
         frmMDIeviSazek.daMatchStart_ES = CDate(stMatchStartDatCasCELY)
         frmMDIeviSazek.stLeague50_ES = Me.txtLeague50.Text
         frmMDIeviSazek.stMatchDescr_ES = Me.txtMatchDescr.Text

@@ -373,4 +373,21 @@ Public Class SureBetsTests
                 End Sub)
     End Sub
 
+    ''' <summary>Saving a combination whose date boxes hold no date (31 February, or no day) stores nothing
+    ''' and says the value is wrong, instead of failing the click.</summary>
+    <Fact>
+    Public Sub OptiSaveOfDateThatIsNoDateStoresNothing()
+        SubTest(Sub()
+                    TestProgram.FceNovaTestDB()
+                    Dim frm = FceOpti()
+                    Dim fce = Function(st As String) frm.Controls.Find(st, True)(0)
+                    fce("txtMatchStartDatDD").Text = "31"
+                    CType(fce("cmbMatchStartDatMes"), ComboBox).SelectedIndex = 1
+                    SubSeZavrenimZprav(Sub() CType(fce("butUlozJakoEVIS"), Button).PerformClick())
+                    fce("txtMatchStartDatDD").Text = ""
+                    SubSeZavrenimZprav(Sub() CType(fce("butUlozEVIS"), Button).PerformClick())
+                    Assert.Equal(0, FceTab("SELECT * FROM BetCombin").Rows.Count)
+                End Sub)
+    End Sub
+
 End Class
