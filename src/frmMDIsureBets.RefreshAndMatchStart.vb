@@ -1031,7 +1031,8 @@ Partial Public Class frmMDIsureBets
 
     ''' <summary>
     ''' Moves the start time by inDIF_MIN minutes and shifts the date when midnight is crossed. With
-    ''' ±15 and validated hours and minutes, at most one day is ever added or taken.
+    ''' ±15 and validated hours and minutes, at most one day is ever added or taken. A date that
+    ''' cannot be built is reported and date and time are left unchanged.
     ''' </summary>
     Private Sub SubCasAdd(ByVal inDIF_MIN As Integer)
         'prevzato z TEST.sln
@@ -1056,9 +1057,12 @@ Partial Public Class frmMDIsureBets
 
         inDatumMesFROMcombo = cmbMatchStartDatMes.SelectedIndex + 1
 
-        boDOST = FceDDMMYYYYtoDateTimeOK(daDatum_AKT, inDenAkt _
+        If Not FceDDMMYYYYtoDateTimeOK(daDatum_AKT, inDenAkt _
                          , inDatumMesFROMcombo _
-                         , inDatumLetFROMcombo)
+                         , inDatumLetFROMcombo) Then
+            MsgBox(FceTextJA("Nesprávná hodnota") & " !!!", MsgBoxStyle.Critical, stTitleSureBets)
+            Exit Sub
+        End If
 
         ' Time as minutes since midnight plus the step. For example, 23:50 + 15 = 1445, and 00:10
         ' - 15 = -5.

@@ -373,6 +373,22 @@ Public Class SureBetsTests
                 End Sub)
     End Sub
 
+    ''' <summary>Day 31 left in the day box after February is chosen: a step of the 15-minute spinner keeps the
+    ''' user's date and time (a message says the value is wrong) instead of writing 01.01.0001 over them.</summary>
+    <Fact>
+    Public Sub Opti15MinSpinnerKeepsDateThatIsNoDate()
+        SubTest(Sub()
+                    TestProgram.FceNovaTestDB()
+                    Dim frm = FceOpti()
+                    Dim fce = Function(st As String) frm.Controls.Find(st, True)(0)
+                    fce("txtMatchStartDatDD").Text = "31"
+                    CType(fce("cmbMatchStartDatMes"), ComboBox).SelectedIndex = 1
+                    SubSeZavrenimZprav(Sub() CType(fce("num15minUpDo"), NumericUpDown).Value = 2)
+                    Assert.Equal({"31", "2030", "18", "00"}, {"txtMatchStartDatDD", "txtMatchStartDatYYYY", "txtMatchStartCasHH", "txtMatchStartCasMM"}.Select(Function(n) fce(n).Text).ToArray())
+                    Assert.Equal(1, CType(fce("cmbMatchStartDatMes"), ComboBox).SelectedIndex)
+                End Sub)
+    End Sub
+
     ''' <summary>Saving a combination whose date boxes hold no date (31 February, or no day) stores nothing
     ''' and says the value is wrong, instead of failing the click.</summary>
     <Fact>
