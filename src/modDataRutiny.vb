@@ -1025,10 +1025,9 @@ Konec:
 
 
     ''' <summary>
-    ''' Pads the parts to "#dd/mm/yyyy#" and parses that string with Date.TryParse under the current
-    ''' culture, so the culture decides how the two leading fields are read. On failure the result
-    ''' is Nothing and False is returned. For example, day 5 and month 3 are written as "05" and
-    ''' "03".
+    ''' Pads the parts to "#dd/mm/yyyy#" and parses that string in exactly that layout, whatever the
+    ''' current culture. On failure the result is Nothing and False is returned. For example, day 5
+    ''' and month 3 are written as "05" and "03".
     ''' </summary>
     Public Function FceDDMMYYYYtoDateTimeOK(ByRef dtDateTimeBACK As Date _
                       , ByVal inDD As Integer _
@@ -1039,7 +1038,7 @@ Konec:
         Dim daBACK As Date
         Dim stVAR As String = "#" & Format(inDD, "00") & "/" & Format(inMM, "00") & "/" & Format(inYYYY, "0000") & "#"
         Try
-            If Date.TryParse(stVAR, daBACK) = False Then
+            If Date.TryParseExact(stVAR, "\#dd/MM/yyyy\#", System.Globalization.CultureInfo.InvariantCulture, System.Globalization.DateTimeStyles.None, daBACK) = False Then
                 daBACK = Nothing
                 boVE_MEZICH_OK = False
             End If

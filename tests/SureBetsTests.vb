@@ -406,4 +406,25 @@ Public Class SureBetsTests
                 End Sub)
     End Sub
 
+    ''' <summary>The day spinner steps 05.03.2030 to 06.03.2030, and the 15-minute spinner 20.12.2030 18:00 to
+    ''' 17:45 of the same day, whatever the machine's culture reads first in a date.</summary>
+    <Fact>
+    Public Sub OptiDaySpinnerStepsTheDayNotTheMonth()
+        SubTest(Sub()
+                    TestProgram.FceNovaTestDB()
+                    Dim frm = FceOpti()
+                    Dim fce = Function(st As String) frm.Controls.Find(st, True)(0)
+                    fce("txtMatchStartDatDD").Text = "05"
+                    CType(fce("cmbMatchStartDatMes"), ComboBox).SelectedIndex = 2
+                    SubSeZavrenimZprav(Sub() CType(fce("num1denUpDo"), NumericUpDown).Value = 2)
+                    Assert.Equal({"06", "2030"}, {fce("txtMatchStartDatDD").Text, fce("txtMatchStartDatYYYY").Text})
+                    Assert.Equal(2, CType(fce("cmbMatchStartDatMes"), ComboBox).SelectedIndex)
+                    fce("txtMatchStartDatDD").Text = "20"
+                    CType(fce("cmbMatchStartDatMes"), ComboBox).SelectedIndex = 11
+                    SubSeZavrenimZprav(Sub() CType(fce("num15minUpDo"), NumericUpDown).Value = 0)
+                    Assert.Equal({"20", "17", "45"}, {"txtMatchStartDatDD", "txtMatchStartCasHH", "txtMatchStartCasMM"}.Select(Function(n) fce(n).Text).ToArray())
+                    Assert.Equal(11, CType(fce("cmbMatchStartDatMes"), ComboBox).SelectedIndex)
+                End Sub)
+    End Sub
+
 End Class
