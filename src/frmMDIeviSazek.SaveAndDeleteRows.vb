@@ -121,6 +121,8 @@ Partial Public Class frmMDIeviSazek
                 daBETcombin.UpdateQuery_Where_IdAutX(loIdAutListMatch_ES, daMatchStart_ES, stLeague50_ES, stMatchDescr_ES, stMatchDescr3_ES, reKoefSum_ES, reVkladCelk_ES, reKoefMax_ES, reKoefMin_ES, stSaKa5A_ES, inTypKurNumZaklA_ES, inTypKurNumAktA_ES, stBacLay3AktA_ES, reOddTickA_ES, dbAmountCurTickA_ES, byCheckUpDoA_ES, stCodeCurTickA_ES, dbVsazVTOA_ES, dbPrAfVTOA_ES, stVyhT_VTOA_ES, stVyhO_VTOA_ES, stCodeCurVTOA_ES, stSaKa5B_ES, inTypKurNumZaklB_ES, inTypKurNumAktB_ES, stBacLay3AktB_ES, reOddTickB_ES, dbAmountCurTickB_ES, byCheckUpDoB_ES, stCodeCurTickB_ES, dbVsazVTOB_ES, dbPrAfVTOB_ES, stVyhT_VTOB_ES, stVyhO_VTOB_ES, stCodeCurVTOB_ES, stSaKa5C_ES, inTypKurNumZaklC_ES, inTypKurNumAktC_ES, stBacLay3AktC_ES, reOddTickC_ES, dbAmountCurTickC_ES, byCheckUpDoC_ES, stCodeCurTickC_ES, dbVsazVTOC_ES, dbPrAfVTOC_ES, stVyhT_VTOC_ES, stVyhO_VTOC_ES, stCodeCurVTOC_ES, stSaKa5D_ES, inTypKurNumZaklD_ES, inTypKurNumAktD_ES, stBacLay3AktD_ES, reOddTickD_ES, dbAmountCurTickD_ES, byCheckUpDoD_ES, stCodeCurTickD_ES, dbVsazVTOD_ES, dbPrAfVTOD_ES, stVyhT_VTOD_ES, stVyhO_VTOD_ES, stCodeCurVTOD_ES, idAutMatch_ES, inTipVyhratJenVklad_03_ES, idAutEXIST)
             Catch ex As Exception
                 If boVyvojProstr = True Then Stop
+                ' A refused update returns id 0, as a failed insert does.
+                idAut_BACK = 0
             End Try
 
         Else

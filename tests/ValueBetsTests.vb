@@ -181,6 +181,33 @@ Public Class ValueBetsTests
             End Sub)
     End Sub
 
+    ''' <summary>Register of bet combinations: an update of a stored record that the database refuses returns id 0, as a failed insert does, not the record's id.</summary>
+    <Fact>
+    Public Sub EvidenceKombinaciSazekFailedUpdateReturnsNoId()
+        SubUloha(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikSLOW, False,
+            Sub()
+                SubMenu("MenuEviKombinacíSazek")
+                Dim frm = MyProject.Forms.frmMDIeviSazek
+                frm.butGenNovaKombSazek.PerformClick()
+                GetType(frmMDIeviSazek).GetMethod("DataGridViewVSTUKO_CellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm,
+                    {frm.DataGridViewVSTUKO, New DataGridViewCellEventArgs(0, 0)})
+                CType(MyProject.Forms.frmMDIparent.MdiChildren.OfType(Of frmMDIsureBets)().Single().Controls.Find("butUlozJakoEVIS", True)(0), Button).PerformClick()
+                MyProject.Forms.frmMDIparent.MdiChildren.OfType(Of frmMDIsureBets)().Single().Dispose()
+                ' Detail loads the stored record into the form's fields, the input of a save.
+                frm.DataGridViewEVIS.CurrentCell = frm.DataGridViewEVIS.Rows(0).Cells(0)
+                frm.butDetailKombSazek.PerformClick()
+                MyProject.Forms.frmMDIparent.MdiChildren.OfType(Of frmMDIsureBets)().Single().Dispose()
+                Dim loId = CLng(frm.DataGridViewEVIS.Rows(0).Cells("idAut").Value)
+                Using con As New System.Data.SQLite.SQLiteConnection(stConnectionString_ZalteVikSQLiAktualni)
+                    con.Open()
+                    Call New System.Data.SQLite.SQLiteCommand("CREATE TRIGGER tZakaz BEFORE UPDATE ON BetCombin BEGIN SELECT RAISE(ABORT, 'refused'); END", con).ExecuteNonQuery()
+                End Using
+                Dim loZpet As Long = -1, stCislo As String = ""
+                frm.SubAktuBETcombin(False, loId, loZpet, stCislo)
+                Assert.Equal(0L, loZpet)
+            End Sub)
+    End Sub
+
     ''' <summary>Register of bet combinations: Detail and a double click on the empty list open nothing.</summary>
     <Fact>
     Public Sub EvidenceKombinaciSazekDetailOnEmptyListOpensNothing()
