@@ -299,6 +299,7 @@ Partial Public Class frmMDIparent
                 .stMatch50_VALU = stMATCH_50x
                 .stLeague50_VALU = stLEAGUE_50x
                 .daDateTimeMatchUser_VALU = daDateTime_MATCHuserX
+                .loIdAutListMatch_VALU = loIDaut_ListMATCH
                 .Show()
             End With
         End If

@@ -63,6 +63,33 @@ Public Class ValueBetsFixTests
     End Sub
 
     <Fact>
+    Public Sub VyhodneSazkyProZapasSecondWindowPassesMatchIdToOpti()
+        SubUloha(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikTURBO,
+            Sub()
+                FceCti__IndexDown("", False)
+                Dim loId = FceZapasPremierLeague("E201", "Arsenal v Chelsea", 8)
+                SubMenu("MenuSeznamZapasu")
+                Dim frmSez = MyProject.Forms.frmMDIseznZapa
+                ' Value bets for the match twice: the second window takes the first numbered slot.
+                For inKrat As Integer = 1 To 2
+                    frmSez.DataGridViewSEZA.CurrentCell = frmSez.DataGridViewSEZA.Rows(0).Cells(6)
+                    GetType(frmMDIseznZapa).GetMethod("DataGridViewSEZA_MouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frmSez,
+                        {frmSez.DataGridViewSEZA, New MouseEventArgs(MouseButtons.Right, 1, 10, 10, 0)})
+                    Dim inRad = frmSez.dgSubMenu.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(r.Cells(1).Value) = 6).Index     'enTypCinnValuBetsZap06
+                    GetType(frmMDIseznZapa).GetMethod("dgSubMenu_CellMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frmSez,
+                        {frmSez.dgSubMenu, New DataGridViewCellMouseEventArgs(0, inRad, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
+                Next
+                Dim frm = MyProject.Forms.frmMDIparent.MdiChildren.OfType(Of frmMDIvaluBets)().Single(Function(f) f.Name = "frmMDIvaluBets0")
+                SubZaklTip1(frm)
+                frm.butCalcVkla0.PerformClick()
+                Dim frmOpti = MyProject.Forms.frmMDIparent.MdiChildren.OfType(Of frmMDIsureBets)().Single()
+                Dim stId = frmOpti.Controls.Find("lblIDzapasu", True)(0).Text
+                frmOpti.Dispose()
+                Assert.Equal("#" & loId, stId)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub VyhodneSazkyObecneTwoBetCombinationsComeBeforeThreeBetOnes()
         SubUloha(frmZalteVikDown.enKurzyDowSlowTurboTyp.enKurzyDow_ZalteVikSLOW,
             Sub()
