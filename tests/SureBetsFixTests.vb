@@ -48,7 +48,7 @@ Public Class SureBetsFixTests
 
     ''' <summary>OPTI on a SURE text of F103 at PINA, 10 staked on each bet, one bet a line:
     ''' "index;odds type;odds;currency;VTO stake;VTO win T".</summary>
-    Private Shared Function FceOptiPina(ParamArray stRADY As String()) As Form
+    Friend Shared Function FceOptiPina(ParamArray stRADY As String()) As Form
         Dim frmS = MyProject.Forms.frmMDIsureBets
         Dim stPina = FceSazKanNazZkr5(FceIndBooExc("PINA", ""))
         Dim stObs = frmS.FceGenerujHlavickuVstupSouboruSURE("20", "12", "2030", "18", "00", -1, "Czech 1. Liga", "", "Liberec v Bohemians", 3)
@@ -228,12 +228,11 @@ Public Class SureBetsFixTests
                 Dim txtVto = frmO.Controls.Find("txtVsazVto1", True)(0)
                 ' 10 more on the 60 staked: the limit of 60 for an unregistered user cuts it back to
                 ' 0 (its message box answered), and with it its win "x2".
-                Using tmr As New Timer With {.Interval = 100}
-                    AddHandler tmr.Tick, Sub() Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList().ForEach(Sub(f) f.Close())
-                    tmr.Start()
-                    txtVto.Text = "10"
-                    GetType(frmMDIsureBets).GetMethod("txtVsazVto1_LostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frmO, {txtVto, EventArgs.Empty})
-                End Using
+                SureBetsTests.SubSeZavrenimZprav(
+                    Sub()
+                        txtVto.Text = "10"
+                        GetType(frmMDIsureBets).GetMethod("txtVsazVto1_LostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frmO, {txtVto, EventArgs.Empty})
+                    End Sub)
                 Assert.Equal("0.00", txtVto.Text)
                 Assert.Equal(stVyhra, FceText(frmO, "txtVyhrEur1"))
             End Sub)
@@ -403,13 +402,12 @@ Public Class SureBetsFixTests
     ''' <summary>OPTI's Koeficient input given stKOEF, the message boxes of the limit answered.</summary>
     Private Shared Sub SubKoeficient(frmO As Form, stKOEF As String)
         Dim butKoef = CType(frmO.Controls.Find("cmdVsazCelkKOEF", True)(0), Button)
-        Using tmr As New Timer With {.Interval = 100}
-            AddHandler tmr.Tick, Sub() Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList().ForEach(Sub(f) f.Close())
-            tmr.Start()
-            butKoef.PerformClick()
-            frmO.Controls.Find("txtDesCislo", True)(0).Text = stKOEF
-            butKoef.PerformClick()
-        End Using
+        SureBetsTests.SubSeZavrenimZprav(
+            Sub()
+                butKoef.PerformClick()
+                frmO.Controls.Find("txtDesCislo", True)(0).Text = stKOEF
+                butKoef.PerformClick()
+            End Sub)
     End Sub
 
     <Fact>
@@ -441,12 +439,11 @@ Public Class SureBetsFixTests
                 ' 72 staked, over the limit of 60 for an unregistered user (its message box answered):
                 ' fitted to it by 60/72 they make 29.17 + 16.67 + 14.17 = 60.01, still over, so they
                 ' are cut by 10 % to 26.25 + 15.00 + 12.75.
-                Using tmr As New Timer With {.Interval = 100}
-                    AddHandler tmr.Tick, Sub() Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList().ForEach(Sub(f) f.Close())
-                    tmr.Start()
-                    MyProject.Forms.frmMDIparent.FceFrmSureBets_1to3(False, False, stObs_VSTUt1X2toSURE:=stObs)
-                    Application.DoEvents()
-                End Using
+                SureBetsTests.SubSeZavrenimZprav(
+                    Sub()
+                        MyProject.Forms.frmMDIparent.FceFrmSureBets_1to3(False, False, stObs_VSTUt1X2toSURE:=stObs)
+                        Application.DoEvents()
+                    End Sub)
                 Assert.Equal("54.00", FceText(FceOpti(), "txtCelkVsazEurCom"))
             End Sub)
     End Sub

@@ -333,22 +333,13 @@ Public Class SureBetsTests
                 End Sub)
     End Sub
 
-    ''' <summary>OPTI on the 20.12.2030 18:00 match of Czech 1. Liga with three bets of the default bookmaker.</summary>
+    ''' <summary>OPTI on the 20.12.2030 18:00 match of Czech 1. Liga with three bets.</summary>
     Private Shared Function FceOpti() As Form
-        Dim stBook = modBookExchCurr.FceSazKanNazZkr5(modBookExchCurr.inBookDef)
-        Dim frmS = MyProject.Forms.frmMDIsureBets
-        Dim stObs = frmS.FceGenerujHlavickuVstupSouboruSURE("20", "12", "2030", "18", "00", -1, "Czech 1. Liga", "", "Liberec v Bohemians", 3)
-        For Each stRad In {"0;38;2.6", "1;39;3.3", "2;40;3.4"}
-            Dim ar = stRad.Split(";"c)
-            frmS.SubPripojBeznouVetuVstupSouboruSURE(stObs, CInt(ar(0)), "BAC~" & modKurzyRutiny.FceTypKurText(CShort(ar(1))) & "~" & stBook, ar(2), "10", "EUR", "N", "EUR", "0", "", "")
-        Next
-        MyProject.Forms.frmMDIparent.FceFrmSureBets_1to3(False, False, stObs_VSTUKOKUtoSURE:=stObs)
-        Application.DoEvents()
-        Return MyProject.Forms.frmMDIparent.MdiChildren.First(Function(f) f.Name = "frmMDIsureBets-1")
+        Return SureBetsFixTests.FceOptiPina("0;38;2.6;EUR;0;", "1;39;3.3;EUR;0;", "2;40;3.4;EUR;0;")
     End Function
 
     ''' <summary>Runs akce while a timer answers the message boxes that come up.</summary>
-    Private Shared Sub SubSeZavrenimZprav(akce As Action)
+    Friend Shared Sub SubSeZavrenimZprav(akce As Action)
         Using tmr As New Timer With {.Interval = 100}
             AddHandler tmr.Tick, Sub() Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList().ForEach(Sub(f) f.Close())
             tmr.Start()
